@@ -1,0 +1,177 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmGraphPWM1
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim ChartArea1 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Legend1 As System.Windows.Forms.DataVisualization.Charting.Legend = New System.Windows.Forms.DataVisualization.Charting.Legend()
+        Dim Series2 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmGraphPWM1))
+        Me.ClearButton = New System.Windows.Forms.Button()
+        Me.PWM1Label = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.RefreshRate = New System.Windows.Forms.Label()
+        Me.StartedTimeDateStamp = New System.Windows.Forms.Label()
+        Me.PrintedTimeDateStamp = New System.Windows.Forms.Label()
+        Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.PWM1 = New System.Windows.Forms.Label()
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ClearButton
+        '
+        Me.ClearButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearButton.Location = New System.Drawing.Point(4, 4)
+        Me.ClearButton.Name = "ClearButton"
+        Me.ClearButton.Size = New System.Drawing.Size(70, 22)
+        Me.ClearButton.TabIndex = 244
+        Me.ClearButton.Text = "CLEAR"
+        Me.ClearButton.UseVisualStyleBackColor = True
+        '
+        'PWM1Label
+        '
+        Me.PWM1Label.Location = New System.Drawing.Point(202, 9)
+        Me.PWM1Label.Name = "PWM1Label"
+        Me.PWM1Label.Size = New System.Drawing.Size(100, 13)
+        Me.PWM1Label.TabIndex = 247
+        Me.PWM1Label.Text = "PWM1"
+        Me.PWM1Label.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Location = New System.Drawing.Point(358, 9)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(15, 13)
+        Me.Label20.TabIndex = 246
+        Me.Label20.Text = "%"
+        Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'RefreshRate
+        '
+        Me.RefreshRate.Location = New System.Drawing.Point(76, 9)
+        Me.RefreshRate.Name = "RefreshRate"
+        Me.RefreshRate.Size = New System.Drawing.Size(90, 13)
+        Me.RefreshRate.TabIndex = 254
+        Me.RefreshRate.Text = "Refresh:"
+        Me.RefreshRate.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'StartedTimeDateStamp
+        '
+        Me.StartedTimeDateStamp.BackColor = System.Drawing.SystemColors.Control
+        Me.StartedTimeDateStamp.Location = New System.Drawing.Point(5, 32)
+        Me.StartedTimeDateStamp.Name = "StartedTimeDateStamp"
+        Me.StartedTimeDateStamp.Size = New System.Drawing.Size(175, 13)
+        Me.StartedTimeDateStamp.TabIndex = 267
+        Me.StartedTimeDateStamp.Text = "Start Time and Date"
+        Me.StartedTimeDateStamp.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PrintedTimeDateStamp
+        '
+        Me.PrintedTimeDateStamp.BackColor = System.Drawing.SystemColors.Control
+        Me.PrintedTimeDateStamp.Location = New System.Drawing.Point(185, 32)
+        Me.PrintedTimeDateStamp.Name = "PrintedTimeDateStamp"
+        Me.PrintedTimeDateStamp.Size = New System.Drawing.Size(175, 13)
+        Me.PrintedTimeDateStamp.TabIndex = 264
+        Me.PrintedTimeDateStamp.Text = "Time and Date"
+        Me.PrintedTimeDateStamp.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Chart1
+        '
+        Me.Chart1.BackColor = System.Drawing.SystemColors.Control
+        ChartArea1.AxisX.MajorTickMark.Size = 2.0!
+        ChartArea1.AxisX.MinorTickMark.Enabled = True
+        ChartArea1.AxisY2.MajorTickMark.Size = 2.0!
+        ChartArea1.AxisY2.MinorTickMark.Enabled = True
+        ChartArea1.BackColor = System.Drawing.Color.WhiteSmoke
+        ChartArea1.CursorX.IsUserEnabled = True
+        ChartArea1.CursorX.IsUserSelectionEnabled = True
+        ChartArea1.CursorY.IsUserEnabled = True
+        ChartArea1.CursorY.IsUserSelectionEnabled = True
+        ChartArea1.Name = "ChartArea1"
+        ChartArea1.ShadowOffset = 2
+        Me.Chart1.ChartAreas.Add(ChartArea1)
+        Legend1.Docking = System.Windows.Forms.DataVisualization.Charting.Docking.Top
+        Legend1.Enabled = False
+        Legend1.Name = "Legend1"
+        Me.Chart1.Legends.Add(Legend1)
+        Me.Chart1.Location = New System.Drawing.Point(2, 32)
+        Me.Chart1.Name = "Chart1"
+        Series2.BorderWidth = 2
+        Series2.ChartArea = "ChartArea1"
+        Series2.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
+        Series2.Color = System.Drawing.Color.Blue
+        Series2.LabelToolTip = "#VAL{N1}"
+        Series2.Legend = "Legend1"
+        Series2.Name = "PWM1"
+        Series2.YAxisType = System.Windows.Forms.DataVisualization.Charting.AxisType.Secondary
+        Me.Chart1.Series.Add(Series2)
+        Me.Chart1.Size = New System.Drawing.Size(405, 280)
+        Me.Chart1.SuppressExceptions = True
+        Me.Chart1.TabIndex = 268
+        Me.Chart1.TabStop = False
+        Me.Chart1.Text = "Chart1"
+        '
+        'PWM1
+        '
+        Me.PWM1.BackColor = System.Drawing.Color.White
+        Me.PWM1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PWM1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PWM1.ForeColor = System.Drawing.Color.Black
+        Me.PWM1.Location = New System.Drawing.Point(304, 6)
+        Me.PWM1.Name = "PWM1"
+        Me.PWM1.Size = New System.Drawing.Size(50, 18)
+        Me.PWM1.TabIndex = 405
+        Me.PWM1.Text = "0.0"
+        Me.PWM1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'frmGraphPWM1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(424, 271)
+        Me.Controls.Add(Me.PWM1)
+        Me.Controls.Add(Me.StartedTimeDateStamp)
+        Me.Controls.Add(Me.ClearButton)
+        Me.Controls.Add(Me.PWM1Label)
+        Me.Controls.Add(Me.Label20)
+        Me.Controls.Add(Me.PrintedTimeDateStamp)
+        Me.Controls.Add(Me.RefreshRate)
+        Me.Controls.Add(Me.Chart1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MinimumSize = New System.Drawing.Size(440, 280)
+        Me.Name = "frmGraphPWM1"
+        Me.Text = "PWM Out Channel 1 Graph"
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ClearButton As System.Windows.Forms.Button
+    Friend WithEvents PWM1Label As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents RefreshRate As System.Windows.Forms.Label
+    Friend WithEvents StartedTimeDateStamp As System.Windows.Forms.Label
+    Friend WithEvents PrintedTimeDateStamp As System.Windows.Forms.Label
+    Friend WithEvents Chart1 As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents PWM1 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,180 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmGraphPWM_IN
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim ChartArea1 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Legend1 As System.Windows.Forms.DataVisualization.Charting.Legend = New System.Windows.Forms.DataVisualization.Charting.Legend()
+        Dim Series1 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmGraphPWM_IN))
+        Me.ClearButton = New System.Windows.Forms.Button()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.RefreshRate = New System.Windows.Forms.Label()
+        Me.StartedTimeDateStamp = New System.Windows.Forms.Label()
+        Me.PrintedTimeDateStamp = New System.Windows.Forms.Label()
+        Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.PWM_IN = New System.Windows.Forms.Label()
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ClearButton
+        '
+        Me.ClearButton.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ClearButton.Location = New System.Drawing.Point(4, 4)
+        Me.ClearButton.Name = "ClearButton"
+        Me.ClearButton.Size = New System.Drawing.Size(70, 22)
+        Me.ClearButton.TabIndex = 244
+        Me.ClearButton.Text = "CLEAR"
+        Me.ClearButton.UseVisualStyleBackColor = True
+        '
+        'Label19
+        '
+        Me.Label19.Location = New System.Drawing.Point(202, 9)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(100, 13)
+        Me.Label19.TabIndex = 247
+        Me.Label19.Text = "PWM IN"
+        Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Location = New System.Drawing.Point(358, 9)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(15, 13)
+        Me.Label20.TabIndex = 246
+        Me.Label20.Text = "%"
+        Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'RefreshRate
+        '
+        Me.RefreshRate.Location = New System.Drawing.Point(76, 9)
+        Me.RefreshRate.Name = "RefreshRate"
+        Me.RefreshRate.Size = New System.Drawing.Size(90, 13)
+        Me.RefreshRate.TabIndex = 254
+        Me.RefreshRate.Text = "Refresh:"
+        Me.RefreshRate.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'StartedTimeDateStamp
+        '
+        Me.StartedTimeDateStamp.BackColor = System.Drawing.SystemColors.Control
+        Me.StartedTimeDateStamp.Location = New System.Drawing.Point(5, 32)
+        Me.StartedTimeDateStamp.Name = "StartedTimeDateStamp"
+        Me.StartedTimeDateStamp.Size = New System.Drawing.Size(175, 13)
+        Me.StartedTimeDateStamp.TabIndex = 267
+        Me.StartedTimeDateStamp.Text = "Start Time and Date"
+        Me.StartedTimeDateStamp.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'PrintedTimeDateStamp
+        '
+        Me.PrintedTimeDateStamp.BackColor = System.Drawing.SystemColors.Control
+        Me.PrintedTimeDateStamp.Location = New System.Drawing.Point(185, 32)
+        Me.PrintedTimeDateStamp.Name = "PrintedTimeDateStamp"
+        Me.PrintedTimeDateStamp.Size = New System.Drawing.Size(175, 13)
+        Me.PrintedTimeDateStamp.TabIndex = 264
+        Me.PrintedTimeDateStamp.Text = "Time and Date"
+        Me.PrintedTimeDateStamp.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Chart1
+        '
+        Me.Chart1.BackColor = System.Drawing.SystemColors.Control
+        Me.Chart1.BorderlineColor = System.Drawing.SystemColors.Control
+        ChartArea1.AxisX.MajorTickMark.Size = 2.0!
+        ChartArea1.AxisX.MinorTickMark.Enabled = True
+        ChartArea1.AxisY2.MajorTickMark.Size = 2.0!
+        ChartArea1.AxisY2.Maximum = 100.0R
+        ChartArea1.AxisY2.Minimum = 0.0R
+        ChartArea1.AxisY2.MinorTickMark.Enabled = True
+        ChartArea1.BackColor = System.Drawing.Color.WhiteSmoke
+        ChartArea1.CursorX.IsUserEnabled = True
+        ChartArea1.CursorX.IsUserSelectionEnabled = True
+        ChartArea1.CursorY.IsUserEnabled = True
+        ChartArea1.CursorY.IsUserSelectionEnabled = True
+        ChartArea1.Name = "ChartArea1"
+        ChartArea1.ShadowOffset = 2
+        Me.Chart1.ChartAreas.Add(ChartArea1)
+        Legend1.Docking = System.Windows.Forms.DataVisualization.Charting.Docking.Top
+        Legend1.Enabled = False
+        Legend1.Name = "Legend1"
+        Me.Chart1.Legends.Add(Legend1)
+        Me.Chart1.Location = New System.Drawing.Point(2, 32)
+        Me.Chart1.Name = "Chart1"
+        Series1.BorderWidth = 2
+        Series1.ChartArea = "ChartArea1"
+        Series1.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
+        Series1.Color = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Series1.LabelToolTip = "#VAL{N1}"
+        Series1.Legend = "Legend1"
+        Series1.Name = "PWM_IN"
+        Series1.YAxisType = System.Windows.Forms.DataVisualization.Charting.AxisType.Secondary
+        Me.Chart1.Series.Add(Series1)
+        Me.Chart1.Size = New System.Drawing.Size(405, 280)
+        Me.Chart1.SuppressExceptions = True
+        Me.Chart1.TabIndex = 268
+        Me.Chart1.TabStop = False
+        Me.Chart1.Text = "Chart1"
+        '
+        'PWM_IN
+        '
+        Me.PWM_IN.BackColor = System.Drawing.Color.White
+        Me.PWM_IN.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PWM_IN.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.PWM_IN.ForeColor = System.Drawing.Color.Black
+        Me.PWM_IN.Location = New System.Drawing.Point(304, 6)
+        Me.PWM_IN.Name = "PWM_IN"
+        Me.PWM_IN.Size = New System.Drawing.Size(50, 18)
+        Me.PWM_IN.TabIndex = 404
+        Me.PWM_IN.Text = "0.0"
+        Me.PWM_IN.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'frmGraphPWM_IN
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(424, 271)
+        Me.Controls.Add(Me.PWM_IN)
+        Me.Controls.Add(Me.StartedTimeDateStamp)
+        Me.Controls.Add(Me.ClearButton)
+        Me.Controls.Add(Me.Label19)
+        Me.Controls.Add(Me.Label20)
+        Me.Controls.Add(Me.PrintedTimeDateStamp)
+        Me.Controls.Add(Me.RefreshRate)
+        Me.Controls.Add(Me.Chart1)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MinimumSize = New System.Drawing.Size(440, 280)
+        Me.Name = "frmGraphPWM_IN"
+        Me.Text = "PWM IN Graph"
+        CType(Me.Chart1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ClearButton As System.Windows.Forms.Button
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents RefreshRate As Label
+    Friend WithEvents StartedTimeDateStamp As System.Windows.Forms.Label
+    Friend WithEvents PrintedTimeDateStamp As System.Windows.Forms.Label
+    Friend WithEvents Chart1 As DataVisualization.Charting.Chart
+    Friend WithEvents PWM_IN As Label
+End Class

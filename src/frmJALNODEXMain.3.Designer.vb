@@ -1,0 +1,50 @@
+Partial Class frmJALNODEXMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RedoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ControlPanelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetpointsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommercialWOperationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlarmsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Water_LinesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnalogInputsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InputsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OutputsMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndoorFanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GraphsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EEVGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DXEEVGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RefrigerationPresTemp1GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefrigerationPresTemp2GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents InputPowerGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WaterLinesGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DischargeVsHotTankToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HTSCTSGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OutdoorFanGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OutdoorTemperatureGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AnalogInputsGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConfigurationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FactoryDefaultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DataloggingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MODBUSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GenericMODBUSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WattnodePowerMeterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetDateAndTimeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewWindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CascadeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TileVerticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

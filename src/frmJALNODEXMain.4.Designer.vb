@@ -1,0 +1,53 @@
+Partial Class frmJALNODEXMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TileHorizontalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArrangeIconsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents HydControlGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents ControlSourceHydLabel As System.Windows.Forms.Label
+    Friend WithEvents LedDisableHyd As System.Windows.Forms.PictureBox
+    Friend WithEvents LedControlSourcehyd As System.Windows.Forms.PictureBox
+    Friend WithEvents PWMChannelsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PWMChannelsGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ControlSignalsGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AI0GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AI1GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AI2GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AI3GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AI4GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AI5GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DefrostHistoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PWMINGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PWM1GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PWM2GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PWM3GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PWM4GraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents StageStatsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WhiteOn16 As System.Windows.Forms.PictureBox
+    Friend WithEvents RedOn24 As System.Windows.Forms.PictureBox
+    Friend WithEvents RedOff24 As System.Windows.Forms.PictureBox
+    Friend WithEvents JALNODEXMainAlarmsList As System.Windows.Forms.ListBox
+    Friend WithEvents VaporLineTemperatureGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HaltedLabel As System.Windows.Forms.Label
+    Friend WithEvents ObjectsStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents PoolRoomControlToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PoolRoomTemperatureHumidityGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetAuxiliaryDelaysToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetStage2DelayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CommsTimeoutLabel As System.Windows.Forms.Label
+    Friend WithEvents DelaySendReadParametersTimer As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OperationModeGraphToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenusTimer As System.Windows.Forms.Timer
+End Class
