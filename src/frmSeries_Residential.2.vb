@@ -14,7 +14,7 @@ Partial Public Class frmSeries_Residential
     ''' Puts every service flag, LED and label back to its start state before the first UpdateForm,
     ''' so the form never shows values left from an earlier session.
     ''' </summary>
-    Private Sub DisplayATSeries_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DisplayATSeries_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Opens the screen as a child window inside the main window.
         Me.MdiParent = frmJALNODEXMain

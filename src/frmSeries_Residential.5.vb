@@ -153,11 +153,11 @@ Partial Public Class frmSeries_Residential
 
         SC1TimerFlash.Enabled = True
     End Sub
-    Private Sub Me_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Me_Click(sender As System.Object, e As System.EventArgs) Handles MyBase.Click
         Me.BringToFront()
     End Sub
 
-    Private Sub Me_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub Me_DoubleClick(sender As Object, e As EventArgs) Handles MyBase.DoubleClick
         Me.SendToBack()
     End Sub
 
