@@ -1105,7 +1105,7 @@ Module Gen2_Objects
 
     ' change parameter value
     Public ModbusQty As Int16
-    Public Sub ChangeParameterValue(ByVal index As UInt16, ByVal newvalue As Int16)
+    Public Function ChangeParameterValue(ByVal index As UInt16, ByVal newvalue As Int16) As String
         HoldPoll = True
         Dim compose As String
         ' Trim runs after " S" is appended, so it removes the leading space Str gives a
@@ -1120,7 +1120,8 @@ Module Gen2_Objects
         ' ParameterIndex records which slot the queued WP command targets.
         ParameterIndex = index
         PushComd("WP", compose)
-    End Sub
+        Return compose
+    End Function
 
     Public Sub ChangeName(ByVal index As UInt16, ByVal newvalue As String)
         Dim compose As String

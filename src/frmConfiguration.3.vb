@@ -5,7 +5,7 @@ Partial Public Class frmConfiguration
     ''' Runs in this order: the model size and function variables are set first, then any parameter
     ''' read, then the form is updated.
     ''' </summary>
-    Private Sub Configuration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Configuration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.MdiParent = frmJALNODEXMain
         SetModelSize() 'Set variables for readparameter loops

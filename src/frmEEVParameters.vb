@@ -1,5 +1,9 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmEEVParameters
     Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents Label80 As System.Windows.Forms.Label
     Friend WithEvents Label82 As System.Windows.Forms.Label
@@ -25,7 +29,7 @@ Partial Public Class frmEEVParameters
     ''' Load-time setup: puts the form inside the main window, seeds the change tracking, then
     ''' refreshes the controls from the unit.
     ''' </summary>
-    Private Sub EEV1_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub EEV1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
         ' Seeded two away from the current counter so the stored value starts out different from
         ' it.

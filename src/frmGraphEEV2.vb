@@ -263,7 +263,7 @@ Public Class frmGraphEEV2
         SHerrorChart.Width = EEV2Chart.Width
     End Sub
 
-    Private Sub EEV1Position_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EEV1Position_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EEV2Position.DoubleClick
         If EEV2Chart.ChartAreas("ChartArea1").AxisY2.Maximum = 20 Then
             EEV2Chart.ChartAreas("ChartArea1").AxisY2.Maximum = 30
         Else

@@ -1,7 +1,7 @@
 Partial Public Class frmJALNODEXMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub JALNODEXMain_Load(sender As Object, e As System.EventArgs)
+    Private Sub JALNODEXMain_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' Keep the form title as it was before any loader code runs.
         originalme_text = Me.Text
 

@@ -1,7 +1,7 @@
 Partial Public Class frmSeries_ComW
     Inherits System.Windows.Forms.Form
 
-    Private Sub ComW_Display_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComW_Display_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
         ' Parameters are requested only when none are held yet, so reopening the screen does not
         ' send a second read.

@@ -406,10 +406,10 @@ Partial Public Class frmSeries_ComW
         End If
         SC2TimerFlash.Enabled = True
     End Sub
-    Private Sub Me_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Me_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click
         Me.BringToFront()
     End Sub
-    Private Sub Me_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Me_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DoubleClick
         Me.SendToBack()
     End Sub
 

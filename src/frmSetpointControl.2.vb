@@ -4,7 +4,7 @@ Partial Public Class frmSetpointControl
 
 #Region "Page 1"
 
-    Private Sub Setpoints_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Setpoints_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = My.Forms.frmJALNODEXMain
         ' NumericUpDown clamps S3H_Delay to 0 through 90.
         S3H_Delay.Maximum = 90
