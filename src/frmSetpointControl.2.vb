@@ -372,4 +372,72 @@ Partial Public Class frmSetpointControl
     End Sub
 #End Region
 
+#Region "Delayed writes"
+    Private Sub DelayChangeReadParameters()
+        ' Restarting the timer means a burst of clicks writes once, 3 s after the last one.
+        DelayChangeReadParametersTimer.Enabled = False
+        DelayChangeReadParametersTimer.Interval = 3000
+        DelayChangeReadParametersTimer.Enabled = True
+    End Sub
+    Private Sub DelayChangeReadParametersTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DelayChangeReadParametersTimer.Tick
+        ' Each spinner goes back to the parameter UpdateForm loads it from. The board keeps °F, so
+        ' metric setpoints take * 9 / 5 + 32 and deltas and the reset factor only * 9 / 5.
+        If SetpointsUnitsButton.Checked = False Or CheckBitParameter(CONFIG3, 9) Then
+            ChangeParameterValue(CONFIG200, CShort(Val(S1H_Setpoint.Text) * 9 / 5 + 32))
+            ChangeParameterValue(CONFIG201, CShort(Val(S1H_Delta.Text) * 9 / 5))
+            ChangeParameterValue(CONFIG202, CShort(Val(S2H_Setpoint.Text) * 9 / 5 + 32))
+            ChangeParameterValue(CONFIG203, CShort(Val(S2H_Delta.Text) * 9 / 5))
+            ChangeParameterValue(CONFIG204, CShort(Val(S3H_Setpoint.Text) * 9 / 5 + 32))
+            ChangeParameterValue(CONFIG205, CShort(Val(S3H_Delta.Text) * 9 / 5))
+            ChangeParameterValue(CAL135, CShort(Val(S1C_Setpoint.Text) * 9 / 5 + 32))
+            ChangeParameterValue(CAL136, CShort(Val(S1C_Delta.Text) * 9 / 5))
+            ChangeParameterValue(CAL137, CShort(Val(S2C_Setpoint.Text) * 9 / 5 + 32))
+            ChangeParameterValue(CAL138, CShort(Val(S2C_Delta.Text) * 9 / 5))
+            ChangeParameterValue(CAL143, CShort(Val(OutdoorResetFactorHeat.Text) * 9 / 5))
+        Else
+            ChangeParameterValue(CONFIG200, CShort(Val(S1H_Setpoint.Text)))
+            ChangeParameterValue(CONFIG201, CShort(Val(S1H_Delta.Text)))
+            ChangeParameterValue(CONFIG202, CShort(Val(S2H_Setpoint.Text)))
+            ChangeParameterValue(CONFIG203, CShort(Val(S2H_Delta.Text)))
+            ChangeParameterValue(CONFIG204, CShort(Val(S3H_Setpoint.Text)))
+            ChangeParameterValue(CONFIG205, CShort(Val(S3H_Delta.Text)))
+            ChangeParameterValue(CAL135, CShort(Val(S1C_Setpoint.Text)))
+            ChangeParameterValue(CAL136, CShort(Val(S1C_Delta.Text)))
+            ChangeParameterValue(CAL137, CShort(Val(S2C_Setpoint.Text)))
+            ChangeParameterValue(CAL138, CShort(Val(S2C_Delta.Text)))
+            ChangeParameterValue(CAL143, CShort(Val(OutdoorResetFactorHeat.Text)))
+        End If
+        ' The stage 3 delay is in minutes in both unit systems.
+        ChangeParameterValue(CONFIG206, CShort(Val(S3H_Delay.Text)))
+        DelayChangeReadParametersTimer.Enabled = False
+        DelaySendReadParameters()
+    End Sub
+    Private Sub DelaySendReadParameters()
+        DelaySendReadParametersTimer.Enabled = False
+        DelaySendReadParametersTimer.Interval = 1000
+        DelaySendReadParametersTimer.Enabled = True
+        Me.Text = "Updating Control Board..."
+        Me.Enabled = False
+    End Sub
+    Private Sub DelaySendReadParametersTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DelaySendReadParametersTimer.Tick
+        ' UpdateForm puts the title back on its next pass.
+        SendReadParameters()
+        DelaySendReadParametersTimer.Enabled = False
+        Me.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' Each key typed in a tank box restarts the 3 s window in which UpdateForm leaves the form alone.
+    ''' </summary>
+    Private Sub DelayObjectUpdate()
+        DelayObjectUpdateTimer.Enabled = False
+        DelayObjectUpdateTimer.Interval = 3000
+        DelayObjectUpdateTimer.Enabled = True
+        DelayObjectUpdateFlag = True
+    End Sub
+    Private Sub DelayObjectUpdateTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DelayObjectUpdateTimer.Tick
+        DelayObjectUpdateFlag = False
+        DelayObjectUpdateTimer.Enabled = False
+    End Sub
+#End Region
+
 End Class
