@@ -610,6 +610,8 @@ Module Gen2_Objects
         MODEL_CW
         MODEL_CWT
         LAST_MODEL
+        ACE2_V2 = MODEL_WC          ' two-stage 410-134 unit (frmSeries_ComW.4.vb)
+        ACE2_V2_1 = MODEL_CWT       ' two-EEV unit (frmSeries_ComW.4.vb)
     End Enum
     '*********************************************
     '	Model Size (capacity list)
