@@ -235,6 +235,7 @@ Module Module2
     Public Const S1_COMPRESSOR_DO As Integer = OBJECT_INDEX_E.DI_0
     Public Const S2_COMPRESSOR_DO As Integer = OBJECT_INDEX_E.DI_1
     Public Const DISABLE_SYSTEM As Integer = OBJECT_INDEX_E.DI_2
+    ' The Y1A/Y2A calls carry Y1A_HEAT_STATUS/Y1A_COOL_STATUS; bit 4 of STAGE_1 is STAGE1_STARTING.
     Public Const STAGE1OUT As Integer = OBJECT_INDEX_E.SYSTEM_Y1A
     Public Const STAGE2OUT As Integer = OBJECT_INDEX_E.SYSTEM_Y2A
     Public Const ICR_MODE_ON As Integer = OBJECT_INDEX_E.ICR
@@ -398,6 +399,8 @@ Module Module2
     '*********************************************
     ' Parameter slots and bits by their older names
     '*********************************************
+    ' UNIT_SIZE_EE holds the model: its freeze-warning list (2, 7-11, 13-21) is the water models, and
+    ' SMD180 resets both stages as model 18 resets both short-cycle timers (frmSeries_ComW.3.vb).
     Public Enum EEPROM_TYPE_E
         UNIT_SIZE_EE = PARAMETERS_INDEX_E.ADD_MODEL_SERIES
         RESTART_FAULTS = PARAMETERS_INDEX_E.ADD_JUMPERS2
