@@ -47,9 +47,14 @@ Module Gen2_Packet_System_Functions
     ' RDE / RLE / K             erase defrost log / datalog     empty
     ' Z                         clears status 8 of every object empty
     ' D                         factory default parameters      empty
-    ' B, P, F                   boot loader / reset / defrost   empty
-    ' Objects are named by index on the wire (SendBoolean / SendFloat). The
-    ' logs end when no byte comes for about 1 s.
+    ' B / P / F                 boot loader / power-on reset (timers restart) /
+    '                           force defrost (DEFROST_MODE = 5)                empty
+    ' Objects are named by index on the wire (SendBoolean / SendFloat). The PC
+    ' reads log lines with ReadLine and drops the 2-character mark; a log ends
+    ' when no byte comes for about 1 s.
+    ' Device identity (stand-ins): the board stand-in started with port name
+    ' COMn keeps COMn.usbid in its working directory holding
+    ' USB\VID_04D8&PID_000A\GEN2-STANDIN and deletes it when its input closes.
     '**************************************************************************
 
     Public Enum RX_ENGINE
