@@ -9,7 +9,7 @@ Partial Public Class frmAlarms
     ''' been read, asks the unit for them. The OldParameterChanged offset is taken last, after any
     ''' read request has been sent.
     ''' </summary>
-    Private Sub Alarms_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Alarms_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' define the MDI parent form
         MdiParent = frmJALNODEXMain
         ' initialize the Leds
