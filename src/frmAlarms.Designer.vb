@@ -528,7 +528,7 @@ Partial Class frmAlarms
         'CM1Label
         Me.CM1Label.Location = New System.Drawing.Point(6, 80)
         Me.CM1Label.Name = "CM1Label"
-        Me.CM1Label.Size = New System.Drawing.Size(100, 18)
+        Me.CM1Label.Size = New System.Drawing.Size(160, 18)
         Me.CM1Label.Text = "Compressor"
         'LedDisableCM1
         Me.LedDisableCM1.Location = New System.Drawing.Point(178, 80)
@@ -566,7 +566,7 @@ Partial Class frmAlarms
         'Status1Label
         Me.Status1Label.Location = New System.Drawing.Point(6, 102)
         Me.Status1Label.Name = "Status1Label"
-        Me.Status1Label.Size = New System.Drawing.Size(100, 18)
+        Me.Status1Label.Size = New System.Drawing.Size(160, 18)
         Me.Status1Label.Text = "Compressor Status"
         'LedDisableC1Status
         Me.LedDisableC1Status.Location = New System.Drawing.Point(178, 102)
@@ -604,7 +604,7 @@ Partial Class frmAlarms
         'PM1Label
         Me.PM1Label.Location = New System.Drawing.Point(6, 124)
         Me.PM1Label.Name = "PM1Label"
-        Me.PM1Label.Size = New System.Drawing.Size(100, 18)
+        Me.PM1Label.Size = New System.Drawing.Size(160, 18)
         Me.PM1Label.Text = "Phase Monitor"
         'LedDisablePM1
         Me.LedDisablePM1.Location = New System.Drawing.Point(178, 124)
@@ -642,7 +642,7 @@ Partial Class frmAlarms
         'Label34
         Me.Label34.Location = New System.Drawing.Point(6, 146)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(100, 18)
+        Me.Label34.Size = New System.Drawing.Size(160, 18)
         Me.Label34.Text = "Low Charge"
         'LedLowCharge1
         Me.LedLowCharge1.Image = Global.ALLETO.My.Resources.Resources.red_16
@@ -657,7 +657,7 @@ Partial Class frmAlarms
         'S1NotPumpingLabel
         Me.S1NotPumpingLabel.Location = New System.Drawing.Point(6, 168)
         Me.S1NotPumpingLabel.Name = "S1NotPumpingLabel"
-        Me.S1NotPumpingLabel.Size = New System.Drawing.Size(100, 18)
+        Me.S1NotPumpingLabel.Size = New System.Drawing.Size(160, 18)
         Me.S1NotPumpingLabel.Text = "Not Pumping"
         'LedS1NotPumpingAlarm
         Me.LedS1NotPumpingAlarm.Image = Global.ALLETO.My.Resources.Resources.red_16
@@ -667,7 +667,7 @@ Partial Class frmAlarms
         'Label27
         Me.Label27.Location = New System.Drawing.Point(6, 190)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(100, 18)
+        Me.Label27.Size = New System.Drawing.Size(160, 18)
         Me.Label27.Text = "Master Permanent"
         'LedMaster1Permanent
         Me.LedMaster1Permanent.Image = Global.ALLETO.My.Resources.Resources.red_24
@@ -830,7 +830,7 @@ Partial Class frmAlarms
         'CM2Label
         Me.CM2Label.Location = New System.Drawing.Point(6, 80)
         Me.CM2Label.Name = "CM2Label"
-        Me.CM2Label.Size = New System.Drawing.Size(100, 18)
+        Me.CM2Label.Size = New System.Drawing.Size(160, 18)
         Me.CM2Label.Text = "Compressor"
         'LedDisableCM2
         Me.LedDisableCM2.Location = New System.Drawing.Point(178, 80)
@@ -868,7 +868,7 @@ Partial Class frmAlarms
         'Status2Label
         Me.Status2Label.Location = New System.Drawing.Point(6, 102)
         Me.Status2Label.Name = "Status2Label"
-        Me.Status2Label.Size = New System.Drawing.Size(100, 18)
+        Me.Status2Label.Size = New System.Drawing.Size(160, 18)
         Me.Status2Label.Text = "Compressor Status"
         'LedDisableC2Status
         Me.LedDisableC2Status.Location = New System.Drawing.Point(178, 102)
@@ -906,7 +906,7 @@ Partial Class frmAlarms
         'PM2Label
         Me.PM2Label.Location = New System.Drawing.Point(6, 124)
         Me.PM2Label.Name = "PM2Label"
-        Me.PM2Label.Size = New System.Drawing.Size(100, 18)
+        Me.PM2Label.Size = New System.Drawing.Size(160, 18)
         Me.PM2Label.Text = "Phase Monitor"
         'LedDisablePM2
         Me.LedDisablePM2.Location = New System.Drawing.Point(178, 124)
@@ -944,7 +944,7 @@ Partial Class frmAlarms
         'Label35
         Me.Label35.Location = New System.Drawing.Point(6, 146)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(100, 18)
+        Me.Label35.Size = New System.Drawing.Size(160, 18)
         Me.Label35.Text = "Low Charge"
         'LedLowCharge2
         Me.LedLowCharge2.Image = Global.ALLETO.My.Resources.Resources.red_16
@@ -959,7 +959,7 @@ Partial Class frmAlarms
         'S2NotPumpingLabel
         Me.S2NotPumpingLabel.Location = New System.Drawing.Point(6, 168)
         Me.S2NotPumpingLabel.Name = "S2NotPumpingLabel"
-        Me.S2NotPumpingLabel.Size = New System.Drawing.Size(100, 18)
+        Me.S2NotPumpingLabel.Size = New System.Drawing.Size(160, 18)
         Me.S2NotPumpingLabel.Text = "Not Pumping"
         'LedS2NotPumpingAlarm
         Me.LedS2NotPumpingAlarm.Image = Global.ALLETO.My.Resources.Resources.red_16
@@ -969,7 +969,7 @@ Partial Class frmAlarms
         'Label28
         Me.Label28.Location = New System.Drawing.Point(6, 190)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(100, 18)
+        Me.Label28.Size = New System.Drawing.Size(160, 18)
         Me.Label28.Text = "Master Permanent"
         'LedMaster2Permanent
         Me.LedMaster2Permanent.Image = Global.ALLETO.My.Resources.Resources.red_24
