@@ -11,8 +11,8 @@ Partial Public Class frmConfiguration
         SetModelSize() 'Set variables for readparameter loops
         SetModelFunction() 'Set variables for zone heating or cooling
         OutdoorFluidMixDropBox.Items.Clear()
-        ' Each fluid mix list holds only a blank entry and stays disabled, so no mix can be picked
-        ' from this screen.
+        ' Each fluid mix list holds only a blank entry and stays disabled until UpdateForm loads
+        ' the range of the stored fluid type.
         OutdoorFluidMixDropBox.Items.Add(" ")
         OutdoorFluidMixDropBox.SelectedIndex = 0
         OutdoorFluidMixDropBox.Enabled = False
