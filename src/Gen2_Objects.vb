@@ -610,6 +610,8 @@ Module Gen2_Objects
         MODEL_CW
         MODEL_CWT
         LAST_MODEL
+        ACE2_V2 = MODEL_WC          ' two-stage 410-134 unit (frmSeries_ComW.4.vb)
+        ACE2_V2_1 = MODEL_CWT       ' two-EEV unit (frmSeries_ComW.4.vb)
     End Enum
     '*********************************************
     '	Model Size (capacity list)
@@ -1105,7 +1107,7 @@ Module Gen2_Objects
 
     ' change parameter value
     Public ModbusQty As Int16
-    Public Sub ChangeParameterValue(ByVal index As UInt16, ByVal newvalue As Int16)
+    Public Function ChangeParameterValue(ByVal index As UInt16, ByVal newvalue As Int16) As String
         HoldPoll = True
         Dim compose As String
         ' Trim runs after " S" is appended, so it removes the leading space Str gives a
@@ -1120,7 +1122,8 @@ Module Gen2_Objects
         ' ParameterIndex records which slot the queued WP command targets.
         ParameterIndex = index
         PushComd("WP", compose)
-    End Sub
+        Return compose
+    End Function
 
     Public Sub ChangeName(ByVal index As UInt16, ByVal newvalue As String)
         Dim compose As String

@@ -5,14 +5,14 @@ Partial Public Class frmConfiguration
     ''' Runs in this order: the model size and function variables are set first, then any parameter
     ''' read, then the form is updated.
     ''' </summary>
-    Private Sub Configuration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Configuration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.MdiParent = frmJALNODEXMain
         SetModelSize() 'Set variables for readparameter loops
         SetModelFunction() 'Set variables for zone heating or cooling
         OutdoorFluidMixDropBox.Items.Clear()
-        ' Each fluid mix list holds only a blank entry and stays disabled, so no mix can be picked
-        ' from this screen.
+        ' Each fluid mix list holds only a blank entry and stays disabled until UpdateForm loads
+        ' the range of the stored fluid type.
         OutdoorFluidMixDropBox.Items.Add(" ")
         OutdoorFluidMixDropBox.SelectedIndex = 0
         OutdoorFluidMixDropBox.Enabled = False
