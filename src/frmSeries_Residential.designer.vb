@@ -196,9 +196,9 @@ Partial Class frmSeries_Residential
         Me.Label48 = New System.Windows.Forms.Label()
         Me.LiquidLineTemp1 = New System.Windows.Forms.TextBox()
         Me.Label29 = New System.Windows.Forms.Label()
-        Me.A_LINE_TEMP = New System.Windows.Forms.CheckBox()
         Me.VaporLineTemp1 = New System.Windows.Forms.TextBox()
         Me.UnitsLabel5 = New System.Windows.Forms.Label()
+        Me.A_LINE_TEMP = New System.Windows.Forms.CheckBox()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.SH_Value = New System.Windows.Forms.Label()
         Me.UnitsLabel7 = New System.Windows.Forms.Label()
@@ -514,7 +514,7 @@ Partial Class frmSeries_Residential
         Me.HydControlLabel.AutoSize = True
         Me.HydControlLabel.Location = New System.Drawing.Point(6, 14)
         Me.HydControlLabel.Name = "HydControlLabel"
-        Me.HydControlLabel.Text = "Hydronic Control"
+        Me.HydControlLabel.Text = "Hydronic"
         Me.Label28.AutoSize = True
         Me.Label28.Location = New System.Drawing.Point(96, 14)
         Me.Label28.Name = "Label28"
@@ -714,10 +714,10 @@ Partial Class frmSeries_Residential
         Me.Label40.Location = New System.Drawing.Point(6, 20)
         Me.Label40.Name = "Label40"
         Me.Label40.Text = "Stage 1"
-        Me.PHS1Led.Location = New System.Drawing.Point(50, 18)
+        Me.PHS1Led.Location = New System.Drawing.Point(54, 18)
         Me.PHS1Led.Name = "PHS1Led"
         Me.PHS1Led.Size = New System.Drawing.Size(18, 18)
-        Me.AuxStage1Delay.Location = New System.Drawing.Point(72, 16)
+        Me.AuxStage1Delay.Location = New System.Drawing.Point(74, 16)
         Me.AuxStage1Delay.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
         Me.AuxStage1Delay.Name = "AuxStage1Delay"
         Me.AuxStage1Delay.Size = New System.Drawing.Size(40, 20)
@@ -725,10 +725,10 @@ Partial Class frmSeries_Residential
         Me.Label41.Location = New System.Drawing.Point(120, 20)
         Me.Label41.Name = "Label41"
         Me.Label41.Text = "Stage 2"
-        Me.PHS2Led.Location = New System.Drawing.Point(164, 18)
+        Me.PHS2Led.Location = New System.Drawing.Point(168, 18)
         Me.PHS2Led.Name = "PHS2Led"
         Me.PHS2Led.Size = New System.Drawing.Size(18, 18)
-        Me.AuxStage2Delay.Location = New System.Drawing.Point(186, 16)
+        Me.AuxStage2Delay.Location = New System.Drawing.Point(188, 16)
         Me.AuxStage2Delay.Maximum = New Decimal(New Integer() {30, 0, 0, 0})
         Me.AuxStage2Delay.Name = "AuxStage2Delay"
         Me.AuxStage2Delay.Size = New System.Drawing.Size(40, 20)
@@ -890,7 +890,7 @@ Partial Class frmSeries_Residential
             Me.RedOn24, Me.RedOff24, Me.BlueOn24, Me.BlueOff24, Me.YelOn24, Me.YelOff24, Me.AmberOn16, Me.AmberOff16, _
             Me.AmberOn24, Me.AmberOff24, Me.WhiteOn16, Me.WhiteOff24, Me.PurpleOn24, Me.WhiteOff16, Me.WhiteOn24, _
             Me.Label11, Me.CondensingTemp1, Me.UnitsLabel10, Me.Label14, Me.EvaporatingTemp1, Me.UnitsLabel6, _
-            Me.Label48, Me.LiquidLineTemp1, Me.Label29, Me.A_LINE_TEMP, Me.VaporLineTemp1, Me.UnitsLabel5, _
+            Me.Label48, Me.LiquidLineTemp1, Me.Label29, Me.VaporLineTemp1, Me.UnitsLabel5, Me.A_LINE_TEMP, _
             Me.Label27, Me.SH_Value, Me.UnitsLabel7, Me.Label42, Me.SC_Value, Me.Label17, Me.SH_Setpoint, _
             Me.UnitsLabel8, Me.Label33, Me.VaporLineTemp2})
         Me.TemperaturesGroup.Location = New System.Drawing.Point(6, 182)
@@ -1005,62 +1005,62 @@ Partial Class frmSeries_Residential
         Me.LiquidLineTemp1.Size = New System.Drawing.Size(50, 20)
         Me.LiquidLineTemp1.Text = "0.0"
         Me.Label29.AutoSize = True
-        Me.Label29.Location = New System.Drawing.Point(160, 17)
+        Me.Label29.Location = New System.Drawing.Point(156, 17)
         Me.Label29.Name = "Label29"
         Me.Label29.Text = "Suction Line"
-        Me.A_LINE_TEMP.Appearance = System.Windows.Forms.Appearance.Button
-        Me.A_LINE_TEMP.Location = New System.Drawing.Point(226, 13)
-        Me.A_LINE_TEMP.Name = "A_LINE_TEMP"
-        Me.A_LINE_TEMP.Size = New System.Drawing.Size(48, 21)
-        Me.A_LINE_TEMP.Text = "Auto"
-        Me.A_LINE_TEMP.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.VaporLineTemp1.Location = New System.Drawing.Point(276, 14)
+        Me.VaporLineTemp1.Location = New System.Drawing.Point(232, 14)
         Me.VaporLineTemp1.Name = "VaporLineTemp1"
         Me.VaporLineTemp1.Size = New System.Drawing.Size(50, 20)
         Me.VaporLineTemp1.Text = "0.0"
         Me.UnitsLabel5.AutoSize = True
-        Me.UnitsLabel5.Location = New System.Drawing.Point(328, 17)
+        Me.UnitsLabel5.Location = New System.Drawing.Point(284, 17)
         Me.UnitsLabel5.Name = "UnitsLabel5"
         Me.UnitsLabel5.Text = "°F"
+        Me.A_LINE_TEMP.Appearance = System.Windows.Forms.Appearance.Button
+        Me.A_LINE_TEMP.Location = New System.Drawing.Point(302, 13)
+        Me.A_LINE_TEMP.Name = "A_LINE_TEMP"
+        Me.A_LINE_TEMP.Size = New System.Drawing.Size(56, 21)
+        Me.A_LINE_TEMP.Text = "Auto"
+        Me.A_LINE_TEMP.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.Label27.AutoSize = True
-        Me.Label27.Location = New System.Drawing.Point(160, 37)
+        Me.Label27.Location = New System.Drawing.Point(156, 37)
         Me.Label27.Name = "Label27"
         Me.Label27.Text = "Superheat"
         Me.SH_Value.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.SH_Value.Location = New System.Drawing.Point(276, 34)
+        Me.SH_Value.Location = New System.Drawing.Point(232, 34)
         Me.SH_Value.Name = "SH_Value"
         Me.SH_Value.Size = New System.Drawing.Size(50, 20)
         Me.SH_Value.Text = "0.0"
         Me.UnitsLabel7.AutoSize = True
-        Me.UnitsLabel7.Location = New System.Drawing.Point(328, 37)
+        Me.UnitsLabel7.Location = New System.Drawing.Point(284, 37)
         Me.UnitsLabel7.Name = "UnitsLabel7"
         Me.UnitsLabel7.Text = "°F"
         Me.Label42.AutoSize = True
-        Me.Label42.Location = New System.Drawing.Point(160, 57)
+        Me.Label42.Location = New System.Drawing.Point(156, 57)
         Me.Label42.Name = "Label42"
         Me.Label42.Text = "Subcooling"
-        Me.SC_Value.Location = New System.Drawing.Point(276, 54)
+        Me.SC_Value.Location = New System.Drawing.Point(232, 54)
         Me.SC_Value.Name = "SC_Value"
         Me.SC_Value.Size = New System.Drawing.Size(50, 20)
         Me.SC_Value.Text = "0.0"
         Me.Label17.AutoSize = True
-        Me.Label17.Location = New System.Drawing.Point(356, 17)
+        Me.Label17.Location = New System.Drawing.Point(362, 17)
         Me.Label17.Name = "Label17"
         Me.Label17.Text = "Setpoint"
         Me.SH_Setpoint.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.SH_Setpoint.Location = New System.Drawing.Point(414, 14)
+        Me.SH_Setpoint.Location = New System.Drawing.Point(420, 14)
         Me.SH_Setpoint.Name = "SH_Setpoint"
         Me.SH_Setpoint.Size = New System.Drawing.Size(50, 20)
         Me.SH_Setpoint.Text = "0.0"
         Me.UnitsLabel8.AutoSize = True
-        Me.UnitsLabel8.Location = New System.Drawing.Point(466, 17)
+        Me.UnitsLabel8.Location = New System.Drawing.Point(471, 17)
         Me.UnitsLabel8.Name = "UnitsLabel8"
         Me.UnitsLabel8.Text = "°F"
         Me.Label33.AutoSize = True
-        Me.Label33.Location = New System.Drawing.Point(356, 37)
+        Me.Label33.Location = New System.Drawing.Point(362, 37)
         Me.Label33.Name = "Label33"
         Me.Label33.Text = "Suction 2"
-        Me.VaporLineTemp2.Location = New System.Drawing.Point(414, 34)
+        Me.VaporLineTemp2.Location = New System.Drawing.Point(420, 34)
         Me.VaporLineTemp2.Name = "VaporLineTemp2"
         Me.VaporLineTemp2.Size = New System.Drawing.Size(50, 20)
         Me.VaporLineTemp2.Text = "0.0"
@@ -1098,7 +1098,7 @@ Partial Class frmSeries_Residential
         Me.Label26.Name = "Label26"
         Me.Label26.Text = "Override"
         Me.A_EEV1.Appearance = System.Windows.Forms.Appearance.Button
-        Me.A_EEV1.Location = New System.Drawing.Point(56, 42)
+        Me.A_EEV1.Location = New System.Drawing.Point(62, 42)
         Me.A_EEV1.Name = "A_EEV1"
         Me.A_EEV1.Size = New System.Drawing.Size(54, 24)
         Me.A_EEV1.Text = "Auto"
@@ -1145,7 +1145,7 @@ Partial Class frmSeries_Residential
         Me.Label12.Name = "Label12"
         Me.Label12.Text = "Override"
         Me.A_EEV2.Appearance = System.Windows.Forms.Appearance.Button
-        Me.A_EEV2.Location = New System.Drawing.Point(56, 42)
+        Me.A_EEV2.Location = New System.Drawing.Point(62, 42)
         Me.A_EEV2.Name = "A_EEV2"
         Me.A_EEV2.Size = New System.Drawing.Size(54, 24)
         Me.A_EEV2.Text = "Auto"
@@ -1385,8 +1385,8 @@ Partial Class frmSeries_Residential
         Me.DelayObjectUpdateTimer.Interval = 5000
         Me.SC1TimerFlash.Interval = 2000
         'frmSeries_Residential
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.ClientSize = New System.Drawing.Size(518, 766)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.ZoneCircGroup, Me.SystemModeGroup, _
             Me.PCRejectionModeGroup, Me.PriorityGroup, Me.Y2DisableCoolGroup, Me.AirControlsGroup, _
