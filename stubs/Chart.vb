@@ -19,12 +19,13 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Series As New ChartNamedElementCollection(Of Series)(Me)
         Public ReadOnly Property Legends As New ChartNamedElementCollection(Of Legend)(Me)
 
+        Public Property SuppressExceptions As Boolean
+
         ' Look of the chart's border and background; kept only.
         Public ReadOnly Property BorderSkin As New BorderSkin
         Public Property BorderlineColor As Color
         Public Property BorderlineDashStyle As ChartDashStyle
         Public Property BackSecondaryColor As Color
-        Public Property SuppressExceptions As Boolean
 
         Public Sub New()
             SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
@@ -57,7 +58,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             For k As Integer = 0 To 1
                 Dim secondary As Boolean = (k = 1)
                 Dim onAxis As List(Of Series) = shown.Where(Function(s) (s.YAxisType = AxisType.Secondary) = secondary).ToList()
-                Dim ys As List(Of Double) = onAxis.SelectMany(Function(s) s.Points).Select(Function(p) p.YValues(0)).ToList()
+                Dim ys As List(Of Double) = onAxis.SelectMany(Function(s) s.Points).Where(Function(p) Not p.IsEmpty).Select(Function(p) p.YValues(0)).ToList()
                 Dim ax As Axis = axes(k)
                 used(k) = onAxis.Count > 0
                 lo(k) = ax.Minimum
@@ -67,9 +68,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 If ax.IsStartedFromZero AndAlso Double.IsNaN(ax.Minimum) Then lo(k) = Math.Min(lo(k), 0)
                 If ax.IsStartedFromZero AndAlso Double.IsNaN(ax.Maximum) Then hi(k) = Math.Max(hi(k), 0)
                 If hi(k) <= lo(k) Then hi(k) = lo(k) + 1
-                If used(k) AndAlso ax.LabelStyle.Enabled Then
-                    margin(k) += CInt(Math.Max(g.MeasureString(hi(k).ToString("G6"), LabelFont(ax)).Width, g.MeasureString(lo(k).ToString("G6"), LabelFont(ax)).Width))
-                End If
+                If used(k) Then margin(k) += CInt(AxisLabelWidth(g, ax, lo(k), hi(k)))
                 If used(k) AndAlso ax.Title <> "" Then
                     margin(k) += If(ax.TextOrientation = TextOrientation.Horizontal, CInt(g.MeasureString(ax.Title, Font).Width), Font.Height)
                 End If
@@ -85,42 +84,46 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 If used(k) Then PaintAxis(g, axes(k), k = 1, lo(k), hi(k), plot)
             Next
 
-            Dim n As Integer = shown.Select(Function(s) s.Points.Count).Max()
+            Dim n As Integer = shown.Select(Function(s) s.Points.Count).DefaultIfEmpty().Max()
             g.SetClip(plot)
             For Each s As Series In shown
-                If s.Points.Count < 2 Then Continue For
                 Dim k As Integer = If(s.YAxisType = AxisType.Secondary, 1, 0)
-                Dim line(s.Points.Count - 1) As PointF
-                For i As Integer = 0 To s.Points.Count - 1
-                    line(i) = New PointF(CSng(plot.Left + i * plot.Width / (n - 1)),
-                                         CSng(plot.Bottom - (s.Points(i).YValues(0) - lo(k)) * plot.Height / (hi(k) - lo(k))))
-                Next
                 Using pen As New Pen(s.Color, s.BorderWidth)
                     ' ChartDashStyle Dash..Dot have the numbers of DashStyle Dash..Dot.
                     If s.BorderDashStyle >= ChartDashStyle.Dash AndAlso s.BorderDashStyle <= ChartDashStyle.Dot Then
                         pen.DashStyle = CType(CInt(s.BorderDashStyle), Drawing2D.DashStyle)
                     End If
-                    g.DrawLines(pen, line)
+                    ' Runs of points between empty ones; the pass one past the end draws the last run.
+                    Dim run As New List(Of PointF)
+                    For i As Integer = 0 To s.Points.Count
+                        If i < s.Points.Count AndAlso Not s.Points(i).IsEmpty Then
+                            run.Add(New PointF(CSng(plot.Left + i * plot.Width / Math.Max(n - 1, 1)),
+                                               CSng(plot.Bottom - (s.Points(i).YValues(0) - lo(k)) * plot.Height / (hi(k) - lo(k)))))
+                        Else
+                            If run.Count > 1 Then g.DrawLines(pen, run.ToArray())
+                            run.Clear()
+                        End If
+                    Next
                 End Using
             Next
             g.ResetClip()
         End Sub
 
-        Private Function LabelFont(ByVal ax As Axis) As Font
-            Return If(ax.LabelStyle.Font, Font)
+        Private Function AxisLabelWidth(ByVal g As Graphics, ByVal ax As Axis, ByVal lo As Double, ByVal hi As Double) As Single
+            If Not ax.LabelStyle.Enabled Then Return 0
+            Dim f As Font = If(ax.LabelStyle.Font, Font)
+            Return Math.Max(g.MeasureString(hi.ToString("G6"), f).Width, g.MeasureString(lo.ToString("G6"), f).Width)
         End Function
 
         ' Minimum and Maximum at the bottom and top of the axis, and its title beside them.
         Private Sub PaintAxis(ByVal g As Graphics, ByVal ax As Axis, ByVal secondary As Boolean, ByVal lo As Double, ByVal hi As Double, ByVal plot As Rectangle)
             Dim h As Integer = Font.Height
-            Dim labelWidth As Single = 0
+            Dim labelWidth As Single = AxisLabelWidth(g, ax, lo, hi)
             If ax.LabelStyle.Enabled Then
-                Dim f As Font = LabelFont(ax)
-                labelWidth = Math.Max(g.MeasureString(hi.ToString("G6"), f).Width, g.MeasureString(lo.ToString("G6"), f).Width)
                 Dim x As Single = If(secondary, plot.Right + 2, plot.Left - 2 - labelWidth)
                 Using brush As New SolidBrush(ax.LabelStyle.ForeColor)
-                    g.DrawString(hi.ToString("G6"), f, brush, x, plot.Top - h \ 2)
-                    g.DrawString(lo.ToString("G6"), f, brush, x, plot.Bottom - h \ 2)
+                    g.DrawString(hi.ToString("G6"), If(ax.LabelStyle.Font, Font), brush, x, plot.Top - h \ 2)
+                    g.DrawString(lo.ToString("G6"), If(ax.LabelStyle.Font, Font), brush, x, plot.Bottom - h \ 2)
                 End Using
             End If
             If ax.Title = "" Then Return
@@ -348,6 +351,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
     Public Class DataPoint
         Public Property YValues As Double()
+        Public Property IsEmpty As Boolean
     End Class
 
     Public Class DataPointCollection
@@ -359,8 +363,19 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
             series = owner
         End Sub
 
-        Public Function AddY(ByVal yValue As Double) As Integer
-            Add(New DataPoint With {.YValues = {yValue}})
+        ' Text that is no number (e.g. "NC") gives an empty point, a gap in the line, where the chart
+        ' suppresses exceptions, as every chart of the program does.
+        Public Function AddY(ByVal yValue As Object) As Integer
+            Dim point As New DataPoint With {.YValues = {0.0}}
+            If TypeOf yValue Is String AndAlso Not IsNumeric(yValue) Then
+                If series.Owner Is Nothing OrElse Not series.Owner.SuppressExceptions Then
+                    Throw New ArgumentException("The Y value '" & CStr(yValue) & "' is not a number.")
+                End If
+                point.IsEmpty = True
+            Else
+                point.YValues(0) = CDbl(yValue)
+            End If
+            Add(point)
             Return Count - 1
         End Function
 
