@@ -9,11 +9,14 @@ Public Class frmGraphAI_3
     End Sub
 
     Sub UpdateForm()
+        Dim UnitIndex As Integer
 
         RefreshRate.Text = "Refresh: " & frmJALNODEXMain.GraphRefreshRate.Text
 
         AI3Label.Text = obj(OBJECT_INDEX_E.AI3).devName
-        UnitsLabel1.Text = UnitNames(GetUnitIndex(obj(OBJECT_INDEX_E.AI3).unit)).name
+        ' GetUnitIndex gives -1 for a unit not in UnitNames (or not read yet): the label stays.
+        UnitIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI3).unit)
+        If UnitIndex >= 0 Then UnitsLabel1.Text = UnitNames(UnitIndex).name
         AI3.Text = FormatNumber(obj(OBJECT_INDEX_E.AI3).SingleValue, 2)
 
         Chart1.Series("AI_3").Points.AddY(obj(OBJECT_INDEX_E.AI3).SingleValue)

@@ -9,11 +9,14 @@ Public Class frmGraphAI_5
     End Sub
 
     Sub UpdateForm()
+        Dim UnitIndex As Integer
 
         RefreshRate.Text = "Refresh: " & frmJALNODEXMain.GraphRefreshRate.Text
 
         AI5Label.Text = obj(OBJECT_INDEX_E.AI5).devName
-        UnitsLabel1.Text = UnitNames(GetUnitIndex(obj(OBJECT_INDEX_E.AI5).unit)).name
+        ' GetUnitIndex gives -1 for a unit not in UnitNames (or not read yet): the label stays.
+        UnitIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI5).unit)
+        If UnitIndex >= 0 Then UnitsLabel1.Text = UnitNames(UnitIndex).name
         AI5.Text = FormatNumber(obj(OBJECT_INDEX_E.AI5).SingleValue, 2)
 
         Chart1.Series("AI_5").Points.AddY(obj(OBJECT_INDEX_E.AI5).SingleValue)
