@@ -159,6 +159,8 @@ Public Class PacketTests
         Finally
             sp.Close()
             socat.Kill()
+            File.Delete("COM98")
+            File.Delete("PEER98")
         End Try
     End Sub
 
@@ -223,6 +225,7 @@ Public Class PacketTests
             f.Timer1.Enabled = False
             f.SerialPort1.Close()
             socat.Kill()
+            File.Delete("COM97")
         End Try
     End Sub
 
