@@ -8,7 +8,8 @@ Module Gen2_Packet_System_Functions
     ' every other line once, in order.
     '
     ' Board -> PC, framed reply: [len_hi][len_lo][payload ...], big-endian,
-    ' len = 2 + payload bytes (an empty payload is 00 02).
+    ' len = 2 + payload bytes. A reply with nothing else to carry ("ack"
+    ' below) is the one byte 06 (ACK): 00 03 06.
     '
     ' Tagged unsigned: one tag byte n = 1..4, then n bytes, most significant
     ' first (1 byte, 2 GetUint16, 3 GetUint24, 4 GetUint32); the smallest n
@@ -27,7 +28,7 @@ Module Gen2_Packet_System_Functions
     ' RP                                                        unsigned per parameter 0..211
     ' WP i v / WP i v S         p(i) = v (S = not saved)        unsigned: p(i)
     ' RF 87                                                     ASCII "MM/DD/YYYY HH:MM:SS"
-    ' WF h m s d M yyyy         sets the clock                  empty
+    ' WF h m s d M yyyy         sets the clock                  ack
     ' RT                                                        unsigned per system timer 0..48 (seconds)
     ' RTX n                                                     unsigned n, unsigned SysTimers(n)
     ' WT n v                    SysTimers(n) = v                object record of OPERATION_MODE
@@ -38,17 +39,17 @@ Module Gen2_Packet_System_Functions
     ' OP n v                    present value (Bool/Int/Single) object record n
     ' OT n v                    SingleValue (EEV position)      object record n
     ' OL/OH/OE n v              LowLimit/high_limit/Limit_Enable object record n
-    ' WM fn slave reg qty|value fn 3/4 read qty registers,      empty
+    ' WM fn slave reg qty|value fn 3/4 read qty registers,      ack
     '                           fn 6 write one register
     ' RM                                                        unsigned per register of the last WM 3/4
     ' RD                        not framed: "D:" Log# TAB MM/DD/YYYY TAB HH:MM TAB OutdoorF CR LF per record
     ' RL                        not framed: "L:" Log# TAB MM/DD/YYYY TAB HH:MM:SS TAB Mode TAB OutdoorF
     '                           TAB Suction1 TAB Discharge1 TAB Vapor1F TAB HotTankF TAB ColdTankF CR LF
-    ' RDE / RLE / K             erase defrost log / datalog     empty
-    ' Z                         clears status 8 of every object empty
-    ' D                         factory default parameters      empty
+    ' RDE / RLE / K             erase defrost log / datalog     ack
+    ' Z                         clears status 8 of every object ack
+    ' D                         factory default parameters      ack
     ' B / P / F                 boot loader / power-on reset (timers restart) /
-    '                           force defrost (DEFROST_MODE = 5)                empty
+    '                           force defrost (DEFROST_MODE = 5)                ack
     ' Objects are named by index on the wire (SendBoolean / SendFloat). The PC
     ' reads log lines with ReadLine and drops the 2-character mark; a log ends
     ' when no byte comes for about 1 s.

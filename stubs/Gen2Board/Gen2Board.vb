@@ -210,9 +210,11 @@ Module Gen2Board
                     objects(88).IntValue = 5            ' DEFROST_MODE = DEFROST_ON
             End Select
         Catch ex As Exception
-            ' a line the board cannot read gets an empty reply
+            ' a line the board cannot read gets the acknowledgement below
             reply.Clear()
         End Try
+        ' a reply with nothing else to carry is the one byte ACK
+        If reply.Count = 0 Then reply.Add(6)
         n = reply.Count + 2
         reply.InsertRange(0, New Byte() {n >> 8, n And 255})
         output.Write(reply.ToArray(), 0, reply.Count)
