@@ -288,7 +288,7 @@ Partial Public Class frmJALNODEXMain
                                 BoardDateAndTime.Text = "    GEN2 Date and Time: "
                                 ' Starts at 2 to skip the length bytes; CR and LF are dropped so
                                 ' the text stays on one line.
-                                For index = 2 To sizeofpacket - 1
+                                For index = 2 To sizeofpacket
                                     If (inpacket(index) <> 13) And (inpacket(index) <> 10) Then BoardDateAndTime.Text = BoardDateAndTime.Text + Chr(inpacket(index))
                                 Next
                             End If
