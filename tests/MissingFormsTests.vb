@@ -6,13 +6,11 @@ Public Class MissingFormsTests
 
     Private Shared ReadOnly Forms As ALLETO.My.MyProject.MyForms = Global.ALLETO.My.MyProject.Forms
 
-    Private Shared Function Queued() As List(Of String)
-        Dim sent As New List(Of String)
-        While PopComd()
-            sent.Add(SetPropertyComd)
-        End While
-        Return sent
-    End Function
+    ' Fahrenheit/PSIG, no sensor faults.
+    Public Sub New()
+        eepromparameters(6) = 0
+        obj(OBJECT_INDEX_E.TS_FAULTS).IntValue = 0
+    End Sub
 
     ' J37-J42: one point of the input's value, captioned with its name and unit.
     <Fact>
@@ -67,7 +65,6 @@ Public Class MissingFormsTests
         Dim f = Forms.frmGraphRefrigerationStage1
         obj(OBJECT_INDEX_E.LPS1).SingleValue = 50
         obj(OBJECT_INDEX_E.TS1).SingleValue = 212
-        obj(OBJECT_INDEX_E.TS_FAULTS).IntValue = 0
         eepromparameters(6) = 1 << 9
         f.UpdateForm()
         Assert.Equal("446", f.Suction1.Text)
@@ -75,7 +72,6 @@ Public Class MissingFormsTests
         Assert.Equal("100.0", f.Vapor1.Text)
         Dim vapor = f.Chart1.Series("Vapor Line").Points
         Assert.Equal(100.0, vapor(vapor.Count - 1).YValues(0))
-        eepromparameters(6) = 0
     End Sub
 
     ' J129: a spinner change is written to parameter 23 (ADD_S2_TIMED_ON) and the parameters are read back.
