@@ -160,6 +160,7 @@ Public Class MissingFormsTests
             main.GraphRefreshTimer.Enabled = False
             main.SerialPort1.Close()
             socat.Kill()
+            File.Delete("COM96")
         End Try
     End Sub
 
