@@ -25,7 +25,8 @@ Public Class frmDatalog
             For ExportCurrent = 1 To ExportTotal
                 My.Computer.FileSystem.WriteAllText(fname, DatalogListBox1.Items(ExportCurrent - 1) & vbCrLf, True)
                 frmExportDatalogPopUp.UpdateForm()
-                frmExportDatalogPopUp.Refresh()
+                ' Lets the bar repaint, and leaves no paint for the form once it is closed.
+                Application.DoEvents()
             Next
             frmExportDatalogPopUp.Close()
         End If

@@ -102,23 +102,21 @@ Partial Class frmEEV_Test
         '
         'EEV1Position
         '
-        Me.EEV1Position.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EEV1Position.Location = New System.Drawing.Point(109, 58)
         Me.EEV1Position.Minimum = New Decimal(New Integer() {1, 0, 0, -2147483648})
         Me.EEV1Position.Name = "EEV1Position"
         Me.EEV1Position.Size = New System.Drawing.Size(65, 22)
         Me.EEV1Position.TabIndex = 7
-        Me.EEV1Position.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.EEV1Position.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'EEV2Position
         '
-        Me.EEV2Position.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EEV2Position.Location = New System.Drawing.Point(180, 58)
         Me.EEV2Position.Minimum = New Decimal(New Integer() {1, 0, 0, -2147483648})
         Me.EEV2Position.Name = "EEV2Position"
         Me.EEV2Position.Size = New System.Drawing.Size(65, 22)
         Me.EEV2Position.TabIndex = 8
-        Me.EEV2Position.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.EEV2Position.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'EEV1Actual
         '

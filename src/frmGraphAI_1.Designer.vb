@@ -57,10 +57,9 @@ Partial Class frmGraphAI_1
         '
         'UnitsLabel1
         '
-        Me.UnitsLabel1.AutoSize = True
         Me.UnitsLabel1.Location = New System.Drawing.Point(358, 9)
         Me.UnitsLabel1.Name = "UnitsLabel1"
-        Me.UnitsLabel1.Size = New System.Drawing.Size(0, 13)
+        Me.UnitsLabel1.Size = New System.Drawing.Size(60, 13)
         Me.UnitsLabel1.TabIndex = 246
         Me.UnitsLabel1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '

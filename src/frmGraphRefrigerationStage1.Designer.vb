@@ -186,7 +186,6 @@ Partial Class frmGraphRefrigerationStage1
         '
         'UnitsLabel1
         '
-        Me.UnitsLabel1.AutoSize = True
         Me.UnitsLabel1.ForeColor = System.Drawing.Color.Blue
         Me.UnitsLabel1.Location = New System.Drawing.Point(120, 29)
         Me.UnitsLabel1.Name = "UnitsLabel1"
@@ -222,7 +221,6 @@ Partial Class frmGraphRefrigerationStage1
         '
         'UnitsLabel2
         '
-        Me.UnitsLabel2.AutoSize = True
         Me.UnitsLabel2.ForeColor = System.Drawing.Color.Red
         Me.UnitsLabel2.Location = New System.Drawing.Point(270, 29)
         Me.UnitsLabel2.Name = "UnitsLabel2"
@@ -258,7 +256,6 @@ Partial Class frmGraphRefrigerationStage1
         '
         'UnitsLabel3
         '
-        Me.UnitsLabel3.AutoSize = True
         Me.UnitsLabel3.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.UnitsLabel3.Location = New System.Drawing.Point(420, 29)
         Me.UnitsLabel3.Name = "UnitsLabel3"
@@ -294,7 +291,6 @@ Partial Class frmGraphRefrigerationStage1
         '
         'UnitsLabel4
         '
-        Me.UnitsLabel4.AutoSize = True
         Me.UnitsLabel4.ForeColor = System.Drawing.Color.DarkOrchid
         Me.UnitsLabel4.Location = New System.Drawing.Point(570, 29)
         Me.UnitsLabel4.Name = "UnitsLabel4"

@@ -200,7 +200,6 @@ Partial Class frmGraphRefrigerationStage2
         '
         'UnitsLabel1
         '
-        Me.UnitsLabel1.AutoSize = True
         Me.UnitsLabel1.ForeColor = System.Drawing.Color.Blue
         Me.UnitsLabel1.Location = New System.Drawing.Point(120, 29)
         Me.UnitsLabel1.Name = "UnitsLabel1"
@@ -236,7 +235,6 @@ Partial Class frmGraphRefrigerationStage2
         '
         'UnitsLabel2
         '
-        Me.UnitsLabel2.AutoSize = True
         Me.UnitsLabel2.ForeColor = System.Drawing.Color.Red
         Me.UnitsLabel2.Location = New System.Drawing.Point(270, 29)
         Me.UnitsLabel2.Name = "UnitsLabel2"
@@ -272,7 +270,6 @@ Partial Class frmGraphRefrigerationStage2
         '
         'UnitsLabel3
         '
-        Me.UnitsLabel3.AutoSize = True
         Me.UnitsLabel3.ForeColor = System.Drawing.Color.DarkSlateGray
         Me.UnitsLabel3.Location = New System.Drawing.Point(420, 29)
         Me.UnitsLabel3.Name = "UnitsLabel3"
@@ -308,7 +305,6 @@ Partial Class frmGraphRefrigerationStage2
         '
         'UnitsLabel4
         '
-        Me.UnitsLabel4.AutoSize = True
         Me.UnitsLabel4.ForeColor = System.Drawing.Color.DarkOrchid
         Me.UnitsLabel4.Location = New System.Drawing.Point(570, 29)
         Me.UnitsLabel4.Name = "UnitsLabel4"
@@ -344,7 +340,6 @@ Partial Class frmGraphRefrigerationStage2
         '
         'UnitsLabel5
         '
-        Me.UnitsLabel5.AutoSize = True
         Me.UnitsLabel5.ForeColor = System.Drawing.Color.DarkOrange
         Me.UnitsLabel5.Location = New System.Drawing.Point(720, 29)
         Me.UnitsLabel5.Name = "UnitsLabel5"

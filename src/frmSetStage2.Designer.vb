@@ -54,7 +54,7 @@ Partial Class frmSetStage2
         Me.Stage2TimedOn.Name = "Stage2TimedOn"
         Me.Stage2TimedOn.Size = New System.Drawing.Size(65, 22)
         Me.Stage2TimedOn.TabIndex = 380
-        Me.Stage2TimedOn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Stage2TimedOn.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'Label19
         '
