@@ -16,15 +16,6 @@ Public Class AlarmsTests
         Main.JALNODEXMainAlarmsList.Items.Clear()
     End Sub
 
-    ' Everything queued for the board, oldest first, taken off the packet layer's queue.
-    Private Shared Function Queued() As List(Of String)
-        Dim sent As New List(Of String)
-        While PopComd()
-            sent.Add(SetPropertyComd)
-        End While
-        Return sent
-    End Function
-
     ' Opens the window with parameters already held (so Load sends no RP) and an empty queue.
     Private Shared Function OpenAlarms() As frmAlarms
         Global.ALLETO.My.MyProject.Forms.frmAlarms.Close()

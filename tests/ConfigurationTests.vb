@@ -5,15 +5,6 @@ Imports System.Reflection
 ' message boxes and are not driven here.
 Public Class ConfigurationTests
 
-    ' Everything queued for the board, oldest first, taken off the packet layer's queue.
-    Private Shared Function Queued() As List(Of String)
-        Dim sent As New List(Of String)
-        While PopComd()
-            sent.Add(SetPropertyComd)
-        End While
-        Return sent
-    End Function
-
     ' A fresh page (Load runs again) with parameters already held, so Load sends no RP, and an
     ' empty queue.
     Private Shared Function OpenConfiguration() As frmConfiguration
