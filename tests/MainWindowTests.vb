@@ -9,7 +9,17 @@ Public Class MainWindowTests
 
     Private ReadOnly parms As UShort() = CType(eepromparameters.Clone(), UShort())
 
+    ' Starts with an empty queue and without the delayed writes/reads other windows' tests left armed.
     Public Sub New()
+        Dim forms = Global.ALLETO.My.MyProject.Forms
+        For Each instance In forms.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance)
+            Dim f = TryCast(instance.GetValue(forms), Form)
+            If f Is Nothing OrElse f.IsDisposed Then Continue For
+            For Each field In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                Dim t = TryCast(field.GetValue(f), Windows.Forms.Timer)
+                If t IsNot Nothing AndAlso field.Name.StartsWith("_Delay") Then t.Enabled = False
+            Next
+        Next
         head = 0
         tail = 0
         SkipSave = False
@@ -67,6 +77,12 @@ Public Class MainWindowTests
                            End Sub
         t.Start()
     End Sub
+
+    ' The commands queued across message boxes. A box runs the message loop, in which the Configuration page of an
+    ' earlier test, though closed, may still read the parameters (its delayed-read timer outlives it), so RP is left out.
+    Private Shared Function Sent() As List(Of String)
+        Return Queued().Where(Function(c) c <> "RP").ToList()
+    End Function
 
     ' The board stand-in behind COM61 in the working directory, as the device list finds it.
     Private Shared Function StartBoard() As Process
@@ -156,7 +172,7 @@ Public Class MainWindowTests
         Raise(Main.ConnectButton, "OnClick")
         Assert.Equal("Connect", Main.ConnectButton.Text)
         Assert.False(Main.SerialPort1.IsOpen)
-        Assert.Empty(Queued())
+        Assert.Empty(Sent())
     End Sub
 
     <Fact>
@@ -182,6 +198,25 @@ Public Class MainWindowTests
             socat.Kill()
             File.Delete("COM62")
             File.Delete("PEER62")
+        End Try
+    End Sub
+
+    ' A port closed under the program (firmware update, power-on reset) is found by the next poll tick, which clicks
+    ' Disconnect; that click only goes through on a window that is shown.
+    <Fact>
+    Public Sub A_port_closed_under_the_program_disconnects_on_the_next_tick()
+        Main.Show()
+        Try
+            Main.ConnectButton.Text = "Disconnect"
+            Main.SerialPort1.Close()
+            Main.Timer1.Enabled = True
+            Assert.True(WaitFor(Function() Main.ConnectButton.Text = "Connect"))
+            Assert.False(Main.Timer1.Enabled)
+            Assert.Equal({"Z"}, Queued())
+        Finally
+            Main.Timer1.Enabled = False
+            Main.CloseSerialPortTimer.Enabled = False
+            Main.Hide()
         End Try
     End Sub
 
@@ -258,10 +293,10 @@ Public Class MainWindowTests
         AnswerMessageBoxes({"Set Time and Date", "OK"})
         Dim clicked = Now
         Main.SetDateAndTimeToolStripMenuItem.PerformClick()
-        Dim f = Queued().Single().Split(" "c)
+        Dim f = Sent().Single().Split(" "c)
         Assert.Equal("WF", f(0))
-        Dim sent As New Date(CInt(f(6)), CInt(f(5)), CInt(f(4)), CInt(f(1)), CInt(f(2)), CInt(f(3)))
-        Assert.InRange(sent, clicked.AddSeconds(-1), Now)
+        Dim clock As New Date(CInt(f(6)), CInt(f(5)), CInt(f(4)), CInt(f(1)), CInt(f(2)), CInt(f(3)))
+        Assert.InRange(clock, clicked.AddSeconds(-1), Now)
     End Sub
 
     <Fact>
@@ -269,16 +304,20 @@ Public Class MainWindowTests
         eepromparameters(124) = 0
         AnswerMessageBoxes({"Factory Defaults", "Yes"}, {"Set Time and Date", "OK"}, {"Factory Defaults", "OK"})
         Main.FactoryDefaultsToolStripMenuItem.PerformClick()
-        Dim sent = Queued()
-        Assert.Equal(2, sent.Count)
-        Assert.StartsWith("WF ", sent(0))
-        Assert.Equal("D", sent(1))
-        Assert.Same(Main.RedOn16.Image, Main.ParametersLED.Image)
-        Assert.Equal(3000, Main.DelaySendReadParametersTimer.Interval)
-        Raise(Main.DelaySendReadParametersTimer, "OnTick")
-        Assert.Equal({"RP"}, Queued())
-        Assert.True(Main.DelaySendReadParametersTimer.Enabled)
-        Main.DelaySendReadParametersTimer.Enabled = False
+        Try
+            Dim boxes = Sent()
+            Assert.Equal(2, boxes.Count)
+            Assert.StartsWith("WF ", boxes(0))
+            Assert.Equal("D", boxes(1))
+            Assert.Same(Main.RedOn16.Image, Main.ParametersLED.Image)
+            Assert.Equal(3000, Main.DelaySendReadParametersTimer.Interval)
+            Raise(Main.DelaySendReadParametersTimer, "OnTick")
+            Assert.Equal({"RP"}, Queued())
+            Assert.True(Main.DelaySendReadParametersTimer.Enabled)
+        Finally
+            Main.DelaySendReadParametersTimer.Enabled = False
+            ResetPerformed = False
+        End Try
     End Sub
 
     ' A pool board (p124 = 271, p126 = 1) first gets its vapor line enabled, or it will not initialize after the reset.
@@ -289,14 +328,15 @@ Public Class MainWindowTests
         AnswerMessageBoxes({"Factory Defaults", "Yes"}, {"Set Time and Date", "OK"}, {"Factory Defaults", "OK"})
         Main.FactoryDefaultsToolStripMenuItem.PerformClick()
         Main.DelaySendReadParametersTimer.Enabled = False
-        Assert.Equal({"WP 128 1", "WP 127 24", "WP 130 0", "WP 129 124"}, Queued().Take(4).ToArray())
+        ResetPerformed = False
+        Assert.Equal({"WP 128 1", "WP 127 24", "WP 130 0", "WP 129 124"}, Sent().Take(4).ToArray())
     End Sub
 
     <Fact>
     Public Sub J13_Erase_all_datalogs_asks_then_sends_RLE()
         AnswerMessageBoxes({"Erase Datalog", "Yes"}, {"Erase Datalog", "OK"})
         Main.EraseAllDatalogsToolStripMenuItem.PerformClick()
-        Assert.Equal({"RLE"}, Queued())
+        Assert.Equal({"RLE"}, Sent())
     End Sub
 
     ' A layout row: name, an empty column, X, Y, height, width, each number as Str writes it (leading space).
@@ -336,6 +376,14 @@ Public Class MainWindowTests
         Finally
             File.Delete(layout)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub J17_Close_All_closes_every_window_inside_the_main_window()
+        Global.ALLETO.My.MyProject.Forms.frmStageStats.Show()
+        Assert.NotEmpty(Main.MdiChildren)
+        Main.CloseAllToolStripMenuItem.PerformClick()
+        Assert.Empty(Main.MdiChildren)
     End Sub
 
     <Fact>
