@@ -30,6 +30,7 @@ Namespace Global.System.IO.Ports
         Public Property ReadBufferSize As Integer = 4096
 
         Private stream As FileStream
+        Private sink As FileStream          ' writes; the reader thread alone uses stream (a FileStream is not thread-safe)
         Private reader As Thread
         Private ReadOnly received As New Queue(Of Byte)
 
@@ -61,7 +62,8 @@ Namespace Global.System.IO.Ports
         ' A missing device file throws FileNotFoundException, an IOException as the framework's missing port.
         Public Sub Open()
             If IsOpen Then Throw New InvalidOperationException("The port is already open.")
-            stream = New FileStream(PortName, FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
+            stream = New FileStream(PortName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
+            sink = New FileStream(PortName, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
             reader = New Thread(AddressOf ReadLoop)
             reader.IsBackground = True
             reader.Start()
@@ -79,12 +81,13 @@ Namespace Global.System.IO.Ports
                 Monitor.PulseAll(received)
             End SyncLock
             device.Dispose()
+            sink.Dispose()
         End Sub
 
         Public Sub Write(text As String)
             Dim bytes As Byte() = Encoding.ASCII.GetBytes(text)
-            stream.Write(bytes, 0, bytes.Length)
-            stream.Flush()
+            sink.Write(bytes, 0, bytes.Length)
+            sink.Flush()
         End Sub
 
         ' Blocks until at least one byte is queued, then returns up to count bytes.
