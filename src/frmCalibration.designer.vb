@@ -208,7 +208,7 @@ Partial Class frmCalibration
         Me.HTSAI5Calibration.ReadOnly = True
         Me.HTSAI5Calibration.Size = New System.Drawing.Size(45, 20)
         Me.HTSAI5Calibration.TabIndex = 400
-        Me.HTSAI5Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.HTSAI5Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Label35
         '
@@ -334,7 +334,7 @@ Partial Class frmCalibration
         Me.CTSAI4Calibration.ReadOnly = True
         Me.CTSAI4Calibration.Size = New System.Drawing.Size(45, 20)
         Me.CTSAI4Calibration.TabIndex = 285
-        Me.CTSAI4Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.CTSAI4Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'TemperaturesGroup
         '
@@ -739,7 +739,7 @@ Partial Class frmCalibration
         Me.I_INCalibration.ReadOnly = True
         Me.I_INCalibration.Size = New System.Drawing.Size(45, 20)
         Me.I_INCalibration.TabIndex = 267
-        Me.I_INCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.I_INCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Label6
         '
@@ -783,7 +783,7 @@ Partial Class frmCalibration
         Me.O_OUTCalibration.ReadOnly = True
         Me.O_OUTCalibration.Size = New System.Drawing.Size(45, 20)
         Me.O_OUTCalibration.TabIndex = 265
-        Me.O_OUTCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.O_OUTCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'HTSCalibration
         '
@@ -797,7 +797,7 @@ Partial Class frmCalibration
         Me.HTSCalibration.ReadOnly = True
         Me.HTSCalibration.Size = New System.Drawing.Size(45, 20)
         Me.HTSCalibration.TabIndex = 271
-        Me.HTSCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.HTSCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'I_OUTCalibration
         '
@@ -811,7 +811,7 @@ Partial Class frmCalibration
         Me.I_OUTCalibration.ReadOnly = True
         Me.I_OUTCalibration.Size = New System.Drawing.Size(45, 20)
         Me.I_OUTCalibration.TabIndex = 269
-        Me.I_OUTCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.I_OUTCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'CTSCalibration
         '
@@ -827,7 +827,7 @@ Partial Class frmCalibration
         Me.CTSCalibration.ReadOnly = True
         Me.CTSCalibration.Size = New System.Drawing.Size(45, 20)
         Me.CTSCalibration.TabIndex = 273
-        Me.CTSCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.CTSCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         Me.CTSCalibration.Visible = False
         '
         'O_INCalibration
@@ -842,7 +842,7 @@ Partial Class frmCalibration
         Me.O_INCalibration.ReadOnly = True
         Me.O_INCalibration.Size = New System.Drawing.Size(45, 20)
         Me.O_INCalibration.TabIndex = 263
-        Me.O_INCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.O_INCalibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Label8
         '
@@ -1072,7 +1072,7 @@ Partial Class frmCalibration
         Me.VaporLineTemp2Calibration.ReadOnly = True
         Me.VaporLineTemp2Calibration.Size = New System.Drawing.Size(45, 20)
         Me.VaporLineTemp2Calibration.TabIndex = 285
-        Me.VaporLineTemp2Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.VaporLineTemp2Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Label52
         '
@@ -1094,7 +1094,7 @@ Partial Class frmCalibration
         Me.LPS2Calibration.ReadOnly = True
         Me.LPS2Calibration.Size = New System.Drawing.Size(45, 20)
         Me.LPS2Calibration.TabIndex = 281
-        Me.LPS2Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.LPS2Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'HPS2Calibration
         '
@@ -1106,7 +1106,7 @@ Partial Class frmCalibration
         Me.HPS2Calibration.ReadOnly = True
         Me.HPS2Calibration.Size = New System.Drawing.Size(45, 20)
         Me.HPS2Calibration.TabIndex = 275
-        Me.HPS2Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.HPS2Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Stage1CalibrationGroup
         '
@@ -1285,7 +1285,7 @@ Partial Class frmCalibration
         Me.VaporLineTemp1Calibration.ReadOnly = True
         Me.VaporLineTemp1Calibration.Size = New System.Drawing.Size(45, 20)
         Me.VaporLineTemp1Calibration.TabIndex = 283
-        Me.VaporLineTemp1Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.VaporLineTemp1Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Label42
         '
@@ -1307,7 +1307,7 @@ Partial Class frmCalibration
         Me.HPS1Calibration.ReadOnly = True
         Me.HPS1Calibration.Size = New System.Drawing.Size(45, 20)
         Me.HPS1Calibration.TabIndex = 279
-        Me.HPS1Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.HPS1Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'Label41
         '
@@ -1339,7 +1339,7 @@ Partial Class frmCalibration
         Me.LPS1Calibration.ReadOnly = True
         Me.LPS1Calibration.Size = New System.Drawing.Size(45, 20)
         Me.LPS1Calibration.TabIndex = 277
-        Me.LPS1Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.LPS1Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'SuctionTemp1Calibration
         '
@@ -1351,7 +1351,7 @@ Partial Class frmCalibration
         Me.SuctionTemp1Calibration.Name = "SuctionTemp1Calibration"
         Me.SuctionTemp1Calibration.Size = New System.Drawing.Size(45, 20)
         Me.SuctionTemp1Calibration.TabIndex = 283
-        Me.SuctionTemp1Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.SuctionTemp1Calibration.TextAlign = System.Windows.Forms.HorizontalAlignment.Left
         '
         'DelaySendReadParametersTimer
         '
