@@ -42,8 +42,8 @@ Module Gen2_Packet_System_Functions
     ' WM fn slave reg qty|value fn 3/4 read qty registers,      ack
     '                           fn 6 write one register
     ' RM                                                        unsigned per register of the last WM 3/4
-    ' RD                        not framed: "D:" Log# TAB MM/DD/YYYY TAB HH:MM TAB OutdoorF CR LF per record
-    ' RL                        not framed: "L:" Log# TAB MM/DD/YYYY TAB HH:MM:SS TAB Mode TAB OutdoorF
+    ' RD                        not framed: "D:" Log# TAB DD/MM/YYYY TAB HH:MM TAB OutdoorF CR LF per record
+    ' RL                        not framed: "L:" Log# TAB DD/MM/YYYY TAB HH:MM:SS TAB Mode TAB OutdoorF
     '                           TAB Suction1 TAB Discharge1 TAB Vapor1F TAB HotTankF TAB ColdTankF CR LF
     ' RDE / RLE / K             erase defrost log / datalog     ack
     ' Z                         clears status 8 of every object ack

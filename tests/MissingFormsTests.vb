@@ -149,7 +149,7 @@ Public Class MissingFormsTests
 
             Assert.False(DataLogInProgress)
             Assert.Equal(3, f.DatalogListBox1.Items.Count)
-            Assert.Equal("1" & vbTab & "11/04/2025" & vbTab & "08:00:00" & vbTab & "2" & vbTab & "31.0" & vbTab & "118.0" & vbTab &
+            Assert.Equal("1" & vbTab & "04/11/2025" & vbTab & "08:00:00" & vbTab & "2" & vbTab & "31.0" & vbTab & "118.0" & vbTab &
                          "385.0" & vbTab & "44.0" & vbTab & "120.0" & vbTab & "52.0", f.DatalogListBox1.Items(0))
             Assert.Equal("3", f.NumberOfLogsLoaded.Text)
             Assert.NotEqual("Timer Ticks: 0", f.Timer1TicksCountStatusLabel.Text)
