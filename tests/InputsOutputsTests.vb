@@ -275,7 +275,7 @@ Public Class InputsOutputsTests
             End While
             Assert.Equal("3", f.NumberOfRecords.Text)
             Assert.Equal(4, f.DefrostTable.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
-            Assert.Equal({"1" & vbTab, "11/02/2025" & vbTab, "06:30" & vbTab, "28.4" & vbTab, "-2"},
+            Assert.Equal({"1" & vbTab, "02/11/2025" & vbTab, "06:30" & vbTab, "28.4" & vbTab, "-2"},
                          Enumerable.Range(0, 5).Select(Function(c) CStr(f.DefrostTable(c, 1).Value)).ToArray())
             Assert.True(main.Timer1.Enabled)
         Finally
