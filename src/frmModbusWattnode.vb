@@ -345,12 +345,14 @@ Public Class frmModbusWattnode
     End Sub
 
     Private Sub UpdateValuesTimer_Tick(sender As Object, e As EventArgs) Handles UpdateValuesTimer.Tick
-        ' Runs once per start and hands over to AutoPollTimer only in auto mode.
+        ' Runs once per start and hands over to AutoPollTimer only in auto mode. In manual mode it
+        ' asks for the registers of the Read button's WM, as the Generic MODBUS window does.
         UpdateValuesTimer.Enabled = False
         If AutoRefresh.SelectedIndex = 1 Then
             AutoPollTimer.Enabled = True
         Else
             AutoPollTimer.Enabled = False
+            PushComd("RM", "RM")
         End If
 
     End Sub
