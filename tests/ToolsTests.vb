@@ -12,10 +12,12 @@ Public Class ToolsTests
     Private ReadOnly objs As BAC_OBJECT() = CType(obj.Clone(), BAC_OBJECT())
     Private ReadOnly parms As UShort() = CType(eepromparameters.Clone(), UShort())
 
-    ' Each test starts from an empty object table, zero parameters and an empty command queue.
+    ' Each test starts from an empty object table, zero parameters and an empty command queue (after letting overdue
+    ' timers of windows other tests left open queue theirs, so none lands inside a message box below).
     Public Sub New()
         Array.Clear(obj, 0, obj.Length)
         Array.Clear(eepromparameters, 0, eepromparameters.Length)
+        Application.DoEvents()
         Queued()
     End Sub
 
