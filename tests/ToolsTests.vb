@@ -12,12 +12,10 @@ Public Class ToolsTests
     Private ReadOnly objs As BAC_OBJECT() = CType(obj.Clone(), BAC_OBJECT())
     Private ReadOnly parms As UShort() = CType(eepromparameters.Clone(), UShort())
 
-    ' Each test starts from an empty object table, zero parameters and an empty command queue (after letting overdue
-    ' timers of windows other tests left open queue theirs, so none lands inside a message box below).
+    ' Each test starts from an empty object table, zero parameters and an empty command queue.
     Public Sub New()
         Array.Clear(obj, 0, obj.Length)
         Array.Clear(eepromparameters, 0, eepromparameters.Length)
-        Application.DoEvents()
         Queued()
     End Sub
 
@@ -47,13 +45,21 @@ Public Class ToolsTests
         Raise(spinner, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
     End Sub
 
+    ' Commands queued before the first box of Answer was answered (timers of windows other tests left open may add
+    ' theirs while a box waits, so Answer takes them off the queue there).
+    Private Shared beforeBox As List(Of String)
+
     ' Runs action and answers each message box it shows with the given button (Mono's box is a MessageBoxForm);
-    ' returns the last box's title, Nothing when none was shown.
+    ' returns the last box's title, Nothing when none was shown. What is pending is handled first (so it ends no
+    ' box early) and the queue emptied.
     Private Shared Function Answer(ByVal result As DialogResult, ByVal action As Action) As String
         Dim title As String = Nothing
+        Application.DoEvents()
+        Queued()
         Using t As New System.Windows.Forms.Timer With {.Interval = 50}
             AddHandler t.Tick, Sub()
                                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
+                                       If title Is Nothing Then beforeBox = Queued()
                                        title = box.Text
                                        box.DialogResult = result
                                    Next
@@ -192,8 +198,9 @@ Public Class ToolsTests
             Load(f)
             f.ParameterList.Item(1, 28).Value = "90"
             Assert.Equal("System Parameters", Answer(DialogResult.OK, Sub() Raise(f.ParameterList, "OnCellEndEdit", New DataGridViewCellEventArgs(1, 28))))
+            Assert.Equal({"WP 28 90", "RP"}, beforeBox.Take(2))
             Raise(f.SYNCParameters, "OnClick")
-            Assert.Equal({"WP 28 90", "RP", "RP"}, Queued())
+            Assert.Equal({"RP"}, Queued())
         End Using
     End Sub
 
@@ -419,7 +426,8 @@ Public Class ToolsTests
             Queued()
             f.RoomTemp.Text = "95"
             Assert.NotNull(Answer(DialogResult.OK, Sub() Raise(f.RoomTemp, "OnValidating", New CancelEventArgs())))
-            Assert.Equal({"OS 107 1"}, Queued())
+            Assert.Equal("OS 107 1", beforeBox.First())
+            Assert.Empty(Queued())
             Assert.Equal("0", f.RoomTemp.Text)
         End Using
     End Sub
