@@ -268,14 +268,14 @@ Public Class EEVParameterTests
                 Application.DoEvents()
                 Thread.Sleep(5)
             End While
-            Dim sent = Queued()
+            Dim sent = Queued().Where(Function(c) c <> "RP").ToList()     ' a read other tests' windows may queue meanwhile
             Assert.Equal({"WP 132 2", "WP 133 35", "WP 134 0"}, sent.Take(3))
             Assert.Contains("WP 4 10", sent)
             Assert.Contains("WP 93 150", sent)
             Assert.Equal(30, sent.Count)
             Assert.Equal("Updating Control Board...", f.Text)
             SavedBoard.Raise(f.DelaySendReadParametersTimer, "OnTick")
-            Assert.Equal({"RP"}, Queued())
+            Assert.Contains("RP", Queued())
             Assert.True(f.Enabled)
             SavedBoard.Shut(f)
         End Using

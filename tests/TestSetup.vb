@@ -15,7 +15,8 @@ Module TestSetup
     Public AnsweredTitle As String
 
     ' Clicks the named button (OK, Cancel...) of the next message box the program shows, which would
-    ' otherwise wait for a user; gives up after 5 s if none comes.
+    ' otherwise wait for a user; gives up after 5 s if none comes. What the timers of windows other tests
+    ' left open queue while the box waits is dropped (the box comes before anything its action sends).
     Sub Answer(ByVal button As String)
         AnsweredTitle = Nothing
         Dim ticks As Integer
@@ -27,6 +28,7 @@ Module TestSetup
                                    For Each b In box.Controls.OfType(Of Button)().Where(Function(c) c.Text = button).ToList()
                                        t.Dispose()
                                        AnsweredTitle = box.Text
+                                       Queued()
                                        b.PerformClick()
                                    Next
                                Next
