@@ -63,8 +63,11 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 used(k) = onAxis.Count > 0
                 lo(k) = ax.Minimum
                 hi(k) = ax.Maximum
-                If Double.IsNaN(lo(k)) Then lo(k) = If(ys.Count > 0, ys.Min(), 0)
-                If Double.IsNaN(hi(k)) Then hi(k) = If(ys.Count > 0, ys.Max(), 1)
+                ' Ends taken from the data keep a twentieth of its range (1 for a flat line) free, so no line
+                ' runs on the plot's border (invented margin).
+                Dim pad As Double = If(ys.Count > 0 AndAlso ys.Max() > ys.Min(), (ys.Max() - ys.Min()) / 20, 1)
+                If Double.IsNaN(lo(k)) Then lo(k) = If(ys.Count > 0, ys.Min() - pad, 0)
+                If Double.IsNaN(hi(k)) Then hi(k) = If(ys.Count > 0, ys.Max() + pad, 1)
                 If ax.IsStartedFromZero AndAlso Double.IsNaN(ax.Minimum) Then lo(k) = Math.Min(lo(k), 0)
                 If ax.IsStartedFromZero AndAlso Double.IsNaN(ax.Maximum) Then hi(k) = Math.Max(hi(k), 0)
                 If hi(k) <= lo(k) Then hi(k) = lo(k) + 1
