@@ -91,6 +91,8 @@ Partial Class frmSystemTimers
         Me.ColTimeValue.HeaderText = "Time Value"
         Me.ColTimeValue.Name = "ColTimeValue"
         Me.ColTimeValue.ReadOnly = True
+        ' Mono sizes the column to its still empty cells when it is added; 100 is the width it keeps on Windows.
+        Me.ColTimeValue.Width = 100
         '
         'PollTimer
         '

@@ -105,7 +105,8 @@ Public Class frmSystemTimers
     End Sub
 
 
-    Private Sub TimersList_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TimersList.CellContentDoubleClick
+    ' Handles CellDoubleClick: Mono never raises CellContentDoubleClick, so a double-click on the text sent nothing there.
+    Private Sub TimersList_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TimersList.CellDoubleClick
         Dim rIndex As Integer = TimersList.CurrentRow.Index
         Dim TimerName As String = CStr(TimersList.Item("ColName", rIndex).Value)
 
