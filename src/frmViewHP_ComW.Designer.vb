@@ -709,7 +709,8 @@ Partial Class frmViewHP_ComW
         Me.SH1_Value.ForeColor = System.Drawing.SystemColors.GrayText
         Me.SH1_Value.Location = New System.Drawing.Point(46, 106)
         Me.SH1_Value.Name = "SH1_Value"
-        Me.SH1_Value.Size = New System.Drawing.Size(50, 16)
+        ' The ten stage value labels are 20 high (were 16): Mono draws no text in a 3D-bordered label lower than one line.
+        Me.SH1_Value.Size = New System.Drawing.Size(50, 20)
         Me.SH1_Value.TabIndex = 351
         Me.SH1_Value.Text = "0.0"
         Me.SH1_Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -734,7 +735,7 @@ Partial Class frmViewHP_ComW
         Me.CurrentPosition1.ForeColor = System.Drawing.Color.Purple
         Me.CurrentPosition1.Location = New System.Drawing.Point(46, 126)
         Me.CurrentPosition1.Name = "CurrentPosition1"
-        Me.CurrentPosition1.Size = New System.Drawing.Size(50, 16)
+        Me.CurrentPosition1.Size = New System.Drawing.Size(50, 20)
         Me.CurrentPosition1.TabIndex = 346
         Me.CurrentPosition1.Text = "0.0"
         Me.CurrentPosition1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -747,7 +748,7 @@ Partial Class frmViewHP_ComW
         Me.HPS1.ForeColor = System.Drawing.Color.Red
         Me.HPS1.Location = New System.Drawing.Point(46, 86)
         Me.HPS1.Name = "HPS1"
-        Me.HPS1.Size = New System.Drawing.Size(50, 16)
+        Me.HPS1.Size = New System.Drawing.Size(50, 20)
         Me.HPS1.TabIndex = 347
         Me.HPS1.Text = "0.0"
         Me.HPS1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -760,7 +761,7 @@ Partial Class frmViewHP_ComW
         Me.AI_0.ForeColor = System.Drawing.Color.Green
         Me.AI_0.Location = New System.Drawing.Point(46, 46)
         Me.AI_0.Name = "AI_0"
-        Me.AI_0.Size = New System.Drawing.Size(50, 16)
+        Me.AI_0.Size = New System.Drawing.Size(50, 20)
         Me.AI_0.TabIndex = 349
         Me.AI_0.Text = "0.0"
         Me.AI_0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -773,7 +774,7 @@ Partial Class frmViewHP_ComW
         Me.LPS1.ForeColor = System.Drawing.Color.Blue
         Me.LPS1.Location = New System.Drawing.Point(46, 66)
         Me.LPS1.Name = "LPS1"
-        Me.LPS1.Size = New System.Drawing.Size(50, 16)
+        Me.LPS1.Size = New System.Drawing.Size(50, 20)
         Me.LPS1.TabIndex = 348
         Me.LPS1.Text = "0.0"
         Me.LPS1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -919,7 +920,7 @@ Partial Class frmViewHP_ComW
         Me.SH2_Value.ForeColor = System.Drawing.SystemColors.GrayText
         Me.SH2_Value.Location = New System.Drawing.Point(46, 106)
         Me.SH2_Value.Name = "SH2_Value"
-        Me.SH2_Value.Size = New System.Drawing.Size(50, 16)
+        Me.SH2_Value.Size = New System.Drawing.Size(50, 20)
         Me.SH2_Value.TabIndex = 347
         Me.SH2_Value.Text = "0.0"
         Me.SH2_Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -944,7 +945,7 @@ Partial Class frmViewHP_ComW
         Me.CurrentPosition2.ForeColor = System.Drawing.Color.Purple
         Me.CurrentPosition2.Location = New System.Drawing.Point(46, 126)
         Me.CurrentPosition2.Name = "CurrentPosition2"
-        Me.CurrentPosition2.Size = New System.Drawing.Size(50, 16)
+        Me.CurrentPosition2.Size = New System.Drawing.Size(50, 20)
         Me.CurrentPosition2.TabIndex = 345
         Me.CurrentPosition2.Text = "0.0"
         Me.CurrentPosition2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -957,7 +958,7 @@ Partial Class frmViewHP_ComW
         Me.HPS2.ForeColor = System.Drawing.Color.Red
         Me.HPS2.Location = New System.Drawing.Point(46, 86)
         Me.HPS2.Name = "HPS2"
-        Me.HPS2.Size = New System.Drawing.Size(50, 16)
+        Me.HPS2.Size = New System.Drawing.Size(50, 20)
         Me.HPS2.TabIndex = 344
         Me.HPS2.Text = "0.0"
         Me.HPS2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -970,7 +971,7 @@ Partial Class frmViewHP_ComW
         Me.AI_1.ForeColor = System.Drawing.Color.Green
         Me.AI_1.Location = New System.Drawing.Point(46, 46)
         Me.AI_1.Name = "AI_1"
-        Me.AI_1.Size = New System.Drawing.Size(50, 16)
+        Me.AI_1.Size = New System.Drawing.Size(50, 20)
         Me.AI_1.TabIndex = 342
         Me.AI_1.Text = "0.0"
         Me.AI_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -983,7 +984,7 @@ Partial Class frmViewHP_ComW
         Me.LPS2.ForeColor = System.Drawing.Color.Blue
         Me.LPS2.Location = New System.Drawing.Point(46, 66)
         Me.LPS2.Name = "LPS2"
-        Me.LPS2.Size = New System.Drawing.Size(50, 16)
+        Me.LPS2.Size = New System.Drawing.Size(50, 20)
         Me.LPS2.TabIndex = 343
         Me.LPS2.Text = "0.0"
         Me.LPS2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
