@@ -1140,7 +1140,6 @@ Partial Public Class frmJALNODEXMain
                 If ChildForm.Name = "frmGraphIndoorFan" Then frmGraphIndoorFan.UpdateForm()
                 If ChildForm.Name = "frmGraphOutdoorFan" Then frmGraphOutdoorFan.UpdateForm()
                 If ChildForm.Name = "frmGraphOutdoorTemp" Then frmGraphOutdoorTemp.UpdateForm()
-                If ChildForm.Name = "frmGraphIndoorFan" Then frmGraphIndoorFan.UpdateForm()
                 If ChildForm.Name = "frmGraphDischargeVsHotTank" Then frmGraphDischargeVsHotTank.UpdateForm()
                 If ChildForm.Name = "frmGraphPoolRoomTemperatureHumidity" Then frmGraphPoolRoomTemperatureHumidity.UpdateForm()
                 If ChildForm.Name = "frmGraphInputPower" Then frmGraphInputPower.UpdateForm()
