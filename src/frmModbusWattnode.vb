@@ -257,10 +257,10 @@ Public Class frmModbusWattnode
             CDGLabel3.Text = "COP"
 
 
-            Dim BTUH As UInteger = 500 * obj(58).SingleValue * (obj(42).SingleValue - obj(41).SingleValue)
+            Dim BTUH As Integer = 500 * obj(58).SingleValue * (obj(42).SingleValue - obj(41).SingleValue)
             CurentDraw1.Text = FormatNumber(BTUH, 0)
             ' For example, 34130 BTU/h / 3.413 gives 10000 W.
-            Dim capW As UInteger = BTUH / 3.413
+            Dim capW As Integer = BTUH / 3.413
             CurentDraw2.Text = FormatNumber(capW, 0)
             ' The COP is capacity in watts over measured input power. For example, 10000 / 2500
             ' gives 4.00.
