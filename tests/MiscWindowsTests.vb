@@ -4,6 +4,7 @@ Imports System.Reflection
 ' J120-J127 (Stage Stats, System Timers, Water Lines, Commercial W Operation, Jumpers) through each window's own
 ' code, and the graph windows (J22-J49) as the main window's Graphs menu opens them and its refresh fills them.
 Public Class MiscWindowsTests
+    Implements IDisposable
 
     Private Shared ReadOnly Forms As ALLETO.My.MyProject.MyForms = Global.ALLETO.My.MyProject.Forms
 
@@ -16,6 +17,12 @@ Public Class MiscWindowsTests
         SkipSave = False
         head = 0
         tail = 0
+    End Sub
+
+    ' Hidden again after each test: under Mono a window that sets its MdiParent in Load while the main window is
+    ' shown can be disposed again right after it opens, which other classes' tests that reopen windows would meet.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Forms.frmJALNODEXMain.Hide()
     End Sub
 
     ' The main window shown, as the windows' buttons and menu items need; the window itself shown as the menu does.
@@ -264,6 +271,9 @@ Public Class MiscWindowsTests
         Dim windows = names.Select(Function(n) main.MdiChildren.FirstOrDefault(Function(c) c.Name = "frmGraph" & n)).ToList()
         Assert.Equal(names, names.Where(Function(n, i) windows(i) IsNot Nothing))
 
+        obj(58).SingleValue = 10                    ' cooling: the indoor water leaves colder than it enters, so the
+        obj(41).SingleValue = 50                    ' Wattnode readout that the power graph turns on works out a
+        obj(42).SingleValue = 45                    ' negative capacity
         Dim before = windows.Select(Function(w) Points(w)).ToList()
         main.RefreshGraphs = True
         main.UpdateForms()
