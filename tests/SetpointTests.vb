@@ -268,16 +268,19 @@ Public Class EEVParameterTests
                 Application.DoEvents()
                 Thread.Sleep(5)
             End While
-            Dim sent = Queued().Where(Function(c) c <> "RP").ToList()     ' a read other tests' windows may queue meanwhile
+            Dim sent = Queued().Where(Function(c) c.StartsWith("WP ")).ToList()  ' other tests' windows may queue reads meanwhile
+            Dim caption = f.Text
+            SavedBoard.Raise(f.DelaySendReadParametersTimer, "OnTick")
+            Dim read = Queued()
+            Dim enabled = f.Enabled
+            SavedBoard.Shut(f)
             Assert.Equal({"WP 132 2", "WP 133 35", "WP 134 0"}, sent.Take(3))
             Assert.Contains("WP 4 10", sent)
             Assert.Contains("WP 93 150", sent)
             Assert.Equal(30, sent.Count)
-            Assert.Equal("Updating Control Board...", f.Text)
-            SavedBoard.Raise(f.DelaySendReadParametersTimer, "OnTick")
-            Assert.Contains("RP", Queued())
-            Assert.True(f.Enabled)
-            SavedBoard.Shut(f)
+            Assert.Equal("Updating Control Board...", caption)
+            Assert.Contains("RP", read)
+            Assert.True(enabled)
         End Using
     End Sub
 End Class
