@@ -1,9 +1,21 @@
 Public Class frmGraphAI_0
+    ' The analog input this window graphs; frmGraphAI_1 to frmGraphAI_5 are this window for AI1 to AI5.
+    Private ReadOnly Input As OBJECT_INDEX_E
+
+    Public Sub New()
+        Me.New(OBJECT_INDEX_E.AI0)
+    End Sub
+
+    Friend Sub New(ByVal input As OBJECT_INDEX_E)
+        InitializeComponent()
+        Me.Input = input
+    End Sub
+
     Private Sub frmGraphAI_0_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = frmJALNODEXMain
         ' The caption shows the input's name and unit, which the board sends only when asked.
-        PushComd("RN", "RN " & Trim(Str(OBJECT_INDEX_E.AI0)))
-        PushComd("RU", "RU " & Trim(Str(OBJECT_INDEX_E.AI0)))
+        PushComd("RN", "RN " & Trim(Str(Input)))
+        PushComd("RU", "RU " & Trim(Str(Input)))
         StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
         UpdateForm()
     End Sub
@@ -13,18 +25,18 @@ Public Class frmGraphAI_0
 
         RefreshRate.Text = "Refresh: " & frmJALNODEXMain.GraphRefreshRate.Text
 
-        AI0Label.Text = obj(OBJECT_INDEX_E.AI0).devName
+        AI0Label.Text = obj(Input).devName
         ' GetUnitIndex gives -1 for a unit not in UnitNames (or not read yet): the label stays.
-        UnitIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI0).unit)
+        UnitIndex = GetUnitIndex(obj(Input).unit)
         If UnitIndex >= 0 Then UnitsLabel1.Text = UnitNames(UnitIndex).name
-        AI0.Text = FormatNumber(obj(OBJECT_INDEX_E.AI0).SingleValue, 2)
+        AI0.Text = FormatNumber(obj(Input).SingleValue, 2)
 
-        Chart1.Series("AI_0").Points.AddY(obj(OBJECT_INDEX_E.AI0).SingleValue)
+        Chart1.Series(0).Points.AddY(obj(Input).SingleValue)
 
     End Sub
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
-        While Chart1.Series("AI_0").Points.Count <> 0
-            Chart1.Series("AI_0").Points.RemoveAt(0)
+        While Chart1.Series(0).Points.Count <> 0
+            Chart1.Series(0).Points.RemoveAt(0)
         End While
 
         StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)

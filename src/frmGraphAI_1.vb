@@ -1,47 +1,12 @@
+' The Analog Input AI_1 graph: the frmGraphAI_0 window for input AI1.
 Public Class frmGraphAI_1
-    Private Sub frmGraphAI_1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.MdiParent = frmJALNODEXMain
-        ' The caption shows the input's name and unit, which the board sends only when asked.
-        PushComd("RN", "RN " & Trim(Str(OBJECT_INDEX_E.AI1)))
-        PushComd("RU", "RU " & Trim(Str(OBJECT_INDEX_E.AI1)))
-        StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
-        UpdateForm()
+    Inherits frmGraphAI_0
+
+    Public Sub New()
+        MyBase.New(OBJECT_INDEX_E.AI1)
+        Me.Name = "frmGraphAI_1"
+        Me.Text = "Analog Input AI_1 Graph"
+        Me.AI0Label.Text = "AI_1"
+        Me.Chart1.Series(0).Name = "AI_1"
     End Sub
-
-    Sub UpdateForm()
-        Dim UnitIndex As Integer
-
-        RefreshRate.Text = "Refresh: " & frmJALNODEXMain.GraphRefreshRate.Text
-
-        AI1Label.Text = obj(OBJECT_INDEX_E.AI1).devName
-        ' GetUnitIndex gives -1 for a unit not in UnitNames (or not read yet): the label stays.
-        UnitIndex = GetUnitIndex(obj(OBJECT_INDEX_E.AI1).unit)
-        If UnitIndex >= 0 Then UnitsLabel1.Text = UnitNames(UnitIndex).name
-        AI1.Text = FormatNumber(obj(OBJECT_INDEX_E.AI1).SingleValue, 2)
-
-        Chart1.Series("AI_1").Points.AddY(obj(OBJECT_INDEX_E.AI1).SingleValue)
-
-    End Sub
-    Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
-        While Chart1.Series("AI_1").Points.Count <> 0
-            Chart1.Series("AI_1").Points.RemoveAt(0)
-        End While
-
-        StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
-        UpdateForm()
-    End Sub
-
-    Private Sub Chart1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-        Chart1.Height = Me.Height - 60
-        Chart1.Width = Me.Width - 20
-    End Sub
-
-    Private Sub Me_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Click, Chart1.Click
-        Me.BringToFront()
-    End Sub
-
-    Private Sub Me_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.DoubleClick, Chart1.DoubleClick
-        Me.SendToBack()
-    End Sub
-
 End Class

@@ -26,7 +26,7 @@ Public Class MissingFormsTests
 
         Assert.Equal(before + 1, points.Count)
         Assert.Equal(42.5, points(points.Count - 1).YValues(0))
-        Assert.Equal("Supply_PSI", f.AI2Label.Text)
+        Assert.Equal("Supply_PSI", f.AI0Label.Text)
         Assert.Equal("PSI", f.UnitsLabel1.Text)
     End Sub
 
