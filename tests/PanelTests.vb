@@ -1,46 +1,14 @@
 Imports System.ComponentModel
-Imports System.Reflection
 
 ' The Commercial W control panel (frmSeries_ComW, jobs J61-J66 for models 18, 20 and 21) through its own
 ' handlers and UpdateForm. J67-J69 are Residential jobs (tests/ResidentialTests.vb).
 Public Class PanelTests
+    Inherits CleanTest
 
-    ' Clears the object table, the parameters and the command queue for one test and puts them back afterwards.
-    Private Class BoardState
-        Implements IDisposable
-        Private ReadOnly objs As BAC_OBJECT() = CType(obj.Clone(), BAC_OBJECT())
-        Private ReadOnly parms As UShort() = CType(eepromparameters.Clone(), UShort())
-        Private ReadOnly timers As UInt32() = CType(SysTimers.Clone(), UInt32())
-        Private ReadOnly model As UShort = Unit_Model
-        Private ReadOnly changed As UShort = ParameterChanged
-
-        Public Sub New(ByVal model As UShort)
-            Array.Clear(obj, 0, obj.Length)
-            Array.Clear(eepromparameters, 0, eepromparameters.Length)
-            Array.Clear(SysTimers, 0, SysTimers.Length)
-            eepromparameters(0) = model
-            eepromparameters(7) = &H700US               ' stages and system enabled
-            Unit_Model = model
-            sizeofparameters = 212
-            SkipSave = False
-            Queued()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            objs.CopyTo(obj, 0)
-            parms.CopyTo(eepromparameters, 0)
-            timers.CopyTo(SysTimers, 0)
-            Unit_Model = model
-            ParameterChanged = changed
-            Global.ALLETO.My.MyProject.Forms.frmJALNODEXMain.ManualOverrideButton.Checked = False
-            SavedBoard.Shut(Global.ALLETO.My.MyProject.Forms.frmServicePopUp)
-            Queued()
-        End Sub
-    End Class
-
-    ' Raises an event the way the user's action does (e.g. OnClick toggles a CheckBox, then raises Click).
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {If(e, EventArgs.Empty)})
+    ' A board of the given model with its stages and system enabled.
+    Private Shared Sub Panel(ByVal model As UShort)
+        Board(model)
+        eepromparameters(7) = &H700US
     End Sub
 
     ' The board stand-in's two running stages in hydronic heating.
@@ -65,7 +33,8 @@ Public Class PanelTests
 
     <Fact>
     Public Sub J61_UpdateForm_shows_the_two_stage_board()
-        Using board As New BoardState(20), f As New frmSeries_ComW()
+        Panel(20)
+        Using f As New frmSeries_ComW()
             RunningStages()
             f.UpdateForm()
             Assert.Equal("Hydronic Heating", f.OperatingModeLabel.Text)
@@ -80,7 +49,8 @@ Public Class PanelTests
 
     <Fact>
     Public Sub Model_18_shows_its_refrigerants_and_heats_stage_2_against_parameter_65()
-        Using board As New BoardState(18), f As New frmSeries_ComW()
+        Panel(18)
+        Using f As New frmSeries_ComW()
             RunningStages()
             eepromparameters(6) = 0                     ' no stage 2 bit: model 18 always has two
             eepromparameters(65) = 400
@@ -98,7 +68,8 @@ Public Class PanelTests
 
     <Fact>
     Public Sub Model_21_names_its_EEVs_by_mode_and_hides_stage_2_without_bit_12()
-        Using board As New BoardState(21), f As New frmSeries_ComW()
+        Panel(21)
+        Using f As New frmSeries_ComW()
             RunningStages()
             eepromparameters(6) = 0
             f.UpdateForm()
@@ -110,10 +81,11 @@ Public Class PanelTests
 
     <Fact>
     Public Sub J62_calls_are_sent_only_in_manual_override()
-        Using board As New BoardState(20), f As New frmSeries_ComW()
+        Panel(20)
+        Using f As New frmSeries_ComW()
             Raise(f.T_Y1A, "OnClick")                   ' checked, but nothing sent
             Assert.Empty(Queued())
-            Global.ALLETO.My.MyProject.Forms.frmJALNODEXMain.ManualOverrideButton.Checked = True
+            Main.ManualOverrideButton.Checked = True
             Raise(f.T_Y1A, "OnClick")
             Raise(f.T_O, "OnClick")
             Assert.Equal({"OP 7 0", "OP 5 1"}, Queued())
@@ -122,7 +94,8 @@ Public Class PanelTests
 
     <Fact>
     Public Sub J63_suction_pressure_and_EEV_position_in_manual()
-        Using board As New BoardState(20), f As New frmSeries_ComW()
+        Panel(20)
+        Using f As New frmSeries_ComW()
             obj(70).SingleValue = 45.4F
             Raise(f.A_LPS1, "OnClick")                  ' Auto -> Man
             f.LPS1.Text = "95"
@@ -137,7 +110,8 @@ Public Class PanelTests
 
     <Fact>
     Public Sub Metric_entries_are_sent_in_psig_and_degrees_F()
-        Using board As New BoardState(20), f As New frmSeries_ComW()
+        Panel(20)
+        Using f As New frmSeries_ComW()
             eepromparameters(6) = &H200US               ' bit 9: metric
             f.A_LPS1.Checked = False
             f.A_LINE_TEMP.Checked = False
@@ -151,19 +125,21 @@ Public Class PanelTests
 
     <Fact>
     Public Sub An_EEV_position_over_100_percent_is_refused()
-        Using board As New BoardState(20), f As New frmSeries_ComW()
+        Panel(20)
+        Using f As New frmSeries_ComW()
             f.A_EEV2.Checked = False
             f.ManualPosition2.Text = "150"
             Answer("OK")
             Raise(f.ManualPosition2, "OnValidating", New CancelEventArgs())
-            Assert.NotNull(AnsweredTitle)
+            Assert.NotEmpty(Answered)
             Assert.Empty(Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub Typing_a_value_holds_UpdateForm_until_Enter()
-        Using board As New BoardState(20), f As New frmSeries_ComW()
+        Panel(20)
+        Using f As New frmSeries_ComW()
             Raise(f.HPS1, "OnKeyPress", New KeyPressEventArgs("5"c))
             obj(70).SingleValue = 30
             f.UpdateForm()
@@ -176,7 +152,8 @@ Public Class PanelTests
 
     <Fact>
     Public Sub J64_short_cycle_override_model_20_one_timer_model_18_both()
-        Using board As New BoardState(20), f As New frmSeries_ComW()
+        Panel(20)
+        Using f As New frmSeries_ComW()
             Raise(f.SC1_OverrideButton, "OnClick")
             eepromparameters(0) = 18
             Raise(f.SC2_OverrideButton, "OnClick")
@@ -186,7 +163,8 @@ Public Class PanelTests
 
     <Fact>
     Public Sub J65_water_valve_override_from_the_LEDs()
-        Using board As New BoardState(20), f As New frmSeries_ComW()
+        Panel(20)
+        Using f As New frmSeries_ComW()
             Raise(f.LEDY1A, "OnDoubleClick")            ' no water-valve delay running: nothing
             SysTimers(29) = 40
             Raise(f.LEDY2A, "OnDoubleClick")
@@ -198,33 +176,28 @@ Public Class PanelTests
 
     <Fact>
     Public Sub J66_stage_1_service_mode_from_the_Tools_menu_then_the_warning()
-        Using board As New BoardState(20)
-            Dim main = Global.ALLETO.My.MyProject.Forms.frmJALNODEXMain
-            eepromparameters(6) = &H1000US
-            Answer("OK")
-            Raise(main.Stage1ServiceToolStripMenuItem, "OnClick")
-            Dim f = Global.ALLETO.My.MyProject.Forms.frmSeries_ComW
-            Try
-                Assert.Equal("Service Mode", AnsweredTitle)
-                Assert.Equal({"WP 6 4112", "WP 7 1536", "RP", "OP 7 0", "OS 7 1"}, Queued())
-                Assert.Equal("Please wait, Stage1 entering service mode... ", Global.ALLETO.My.MyProject.Forms.frmServicePopUp.ServiceMessage.Text)
-                Assert.Equal("100", f.ManualPosition1.Text)
-                obj(70).SingleValue = 100                       ' the board drives the valve open
-                Answer("OK")
-                f.UpdateForm()
-                Assert.Equal("SERVICE MODE", AnsweredTitle)     ' "STAGE 1 (BOTTOM) IN SERVICE MODE ..."
-                Assert.Equal("SERVICE MODE", f.Service1Button.Text)
-                Assert.False(f.Stage1Group.Enabled)
-                Assert.True(f.Stage2Group.Enabled)
-            Finally
-                SavedBoard.Shut(f)
-            End Try
-        End Using
+        Panel(20)
+        eepromparameters(6) = &H1000US
+        Answer("OK")
+        Raise(Main.Stage1ServiceToolStripMenuItem, "OnClick")
+        Dim f = Forms.frmSeries_ComW
+        Assert.Equal({"Service Mode"}, Answered)
+        Assert.Equal({"WP 6 4112", "WP 7 1536", "RP", "OP 7 0", "OS 7 1"}, Queued())
+        Assert.Equal("Please wait, Stage1 entering service mode... ", Forms.frmServicePopUp.ServiceMessage.Text)
+        Assert.Equal("100", f.ManualPosition1.Text)
+        obj(70).SingleValue = 100                       ' the board drives the valve open
+        Answer("OK")
+        f.UpdateForm()
+        Assert.Equal({"SERVICE MODE"}, Answered)        ' "STAGE 1 (BOTTOM) IN SERVICE MODE ..."
+        Assert.Equal("SERVICE MODE", f.Service1Button.Text)
+        Assert.False(f.Stage1Group.Enabled)
+        Assert.True(f.Stage2Group.Enabled)
     End Sub
 
     <Fact>
     Public Sub Model_18_enters_service_mode_with_both_stages()
-        Using board As New BoardState(18), f As New frmSeries_ComW()
+        Panel(18)
+        Using f As New frmSeries_ComW()
             Answer("OK")
             f.Service1_Mode()
             Assert.Equal({"WP 6 16", "WP 7 1536", "WP 6 48", "WP 7 1024", "RP", "OP 7 0", "OS 7 1", "OP 8 0", "OS 8 1"}, Queued())

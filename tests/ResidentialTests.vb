@@ -1,44 +1,8 @@
 Imports System.ComponentModel
-Imports System.Reflection
 
 ' The Residential control panel (frmSeries_Residential, jobs J61-J69) through its own handlers and UpdateForm.
 Public Class ResidentialTests
-
-    ' Clears the object table, the parameters and the command queue for one test and puts them back afterwards.
-    Private Class BoardState
-        Implements IDisposable
-        Private ReadOnly objs As BAC_OBJECT() = CType(obj.Clone(), BAC_OBJECT())
-        Private ReadOnly parms As UShort() = CType(eepromparameters.Clone(), UShort())
-        Private ReadOnly changed As UShort = ParameterChanged
-
-        Public Sub New()
-            Array.Clear(obj, 0, obj.Length)
-            Array.Clear(eepromparameters, 0, eepromparameters.Length)
-            AT_In_Defrost = False
-            Sent()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            objs.CopyTo(obj, 0)
-            parms.CopyTo(eepromparameters, 0)
-            ParameterChanged = changed
-            Global.ALLETO.My.MyProject.Forms.frmJALNODEXMain.ManualOverrideButton.Checked = False
-        End Sub
-    End Class
-
-    ' Takes every queued command off the queue, oldest first.
-    Private Shared Function Sent() As List(Of String)
-        Dim list As New List(Of String)
-        While PopComd()
-            list.Add(SetPropertyComd)
-        End While
-        Return list
-    End Function
-
-    ' Raises an event the way the user's action does (e.g. OnClick toggles a CheckBox, then raises Click).
-    Private Shared Sub Raise(ByVal target As Control, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {If(e, EventArgs.Empty)})
-    End Sub
+    Inherits CleanTest
 
     Private Shared Function Index(ByVal point As OBJECT_INDEX_E) As String
         Return CInt(point).ToString()
@@ -46,7 +10,7 @@ Public Class ResidentialTests
 
     <Fact>
     Public Sub J61_UpdateForm_shows_the_mode_and_EEV_position_and_sets_an_unlisted_aux_only_temperature()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             eepromparameters(7) = &H100US               ' bit 8: stages enabled
             obj(Module2.AR_REV).IntValue = 1
             obj(Module2.EEV1_POS).SingleValue = 42.5F
@@ -56,55 +20,55 @@ Public Class ResidentialTests
             Assert.Equal("42.5", f.CurrentPosition1.Text)
             Assert.Equal("PSIG", f.UnitsLabel1.Text)
             Assert.Equal(12, f.AuxOnlyTempDropBox.SelectedIndex)
-            Assert.Equal({"WP 26 -7", "RP"}, Sent())
+            Assert.Equal({"WP 26 -7", "RP"}, Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub J62_Y3A_in_manual_override_drives_DO_2_L4_and_DO_3()
-        Using board As New BoardState(), f As New frmSeries_Residential()
-            Global.ALLETO.My.MyProject.Forms.frmJALNODEXMain.ManualOverrideButton.Checked = True
+        Using f As New frmSeries_Residential()
+            Main.ManualOverrideButton.Checked = True
             Raise(f.T_Y3A, "OnClick")
             Assert.Equal({"OP " & Index(OBJECT_INDEX_E.DO_2) & " 1", "OP " & Index(OBJECT_INDEX_E.L4) & " 0",
-                          "OP " & Index(OBJECT_INDEX_E.DO_3) & " 1"}, Sent())
+                          "OP " & Index(OBJECT_INDEX_E.DO_3) & " 1"}, Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub Thermostat_calls_send_nothing_outside_manual_override()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             Raise(f.T_Y1, "OnClick")
             Raise(f.T_O_HYD, "OnClick")
-            Assert.Empty(Sent())
+            Assert.Empty(Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub J63_reversing_valve_to_manual_then_on()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             Raise(f.A_RV1, "OnClick")                   ' Auto: back in service, manual button locked
             Assert.False(f.T_RV1.Enabled)
             Raise(f.A_RV1, "OnClick")
             Assert.True(f.T_RV1.Enabled)
             Raise(f.T_RV1, "OnClick")
             Dim rv = Index(OBJECT_INDEX_E.RV_1)
-            Assert.Equal({"OS " & rv & " 0", "OS " & rv & " 1", "OP " & rv & " 1"}, Sent())
+            Assert.Equal({"OS " & rv & " 0", "OS " & rv & " 1", "OP " & rv & " 1"}, Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub Suction_pressure_typed_in_kPa_is_sent_as_psig()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             eepromparameters(6) = &H200US               ' bit 9: metric
             f.LPS1.Text = "689.475729"                  ' 100 psia
             Raise(f.LPS1, "OnValidating", New CancelEventArgs())
-            Assert.Equal({"OP " & Index(OBJECT_INDEX_E.LPS1) & " 85"}, Sent())
+            Assert.Equal({"OP " & Index(OBJECT_INDEX_E.LPS1) & " 85"}, Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub Typing_in_a_box_holds_UpdateForm_until_Enter()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             Raise(f.OutdoorTemp, "OnKeyPress", New KeyPressEventArgs("5"c))
             obj(Module2.EEV1_POS).SingleValue = 30
             f.UpdateForm()
@@ -118,24 +82,24 @@ Public Class ResidentialTests
 
     <Fact>
     Public Sub J64_short_cycle_override_writes_timer_0()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             Raise(f.SC1_OverrideButton, "OnClick")
-            Assert.Equal({"WT  0 10"}, Sent())
+            Assert.Equal({"WT  0 10"}, Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub J65_double_click_on_the_mode_LED_offers_the_water_valve_override()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             Raise(f.OperatingModeLED, "OnDoubleClick")
             Raise(f.WV_OverrideButton, "OnClick")
-            Assert.Equal({"WT  29 6"}, Sent())
+            Assert.Equal({"WT  29 6"}, Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub J66_service_mode_locks_the_panel()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             eepromparameters(6) = &H10US                ' bit 4: service mode
             f.UpdateForm()
             Assert.False(f.Service1Button.Enabled)
@@ -147,44 +111,41 @@ Public Class ResidentialTests
 
     <Fact>
     Public Sub J67_defrost_override_depends_on_the_defrost_state_and_force_sends_F()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             obj(88).IntValue = 1
             Raise(f.OverrideDefrostButton, "OnClick")
             obj(88).IntValue = 5
             Raise(f.OverrideDefrostButton, "OnClick")
             Raise(f.ForceDefrostButton, "OnClick")
-            Assert.Equal({"WT  10 5", "WT  11 32", "F"}, Sent())
+            Assert.Equal({"WT  10 5", "WT  11 32", "F"}, Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub J68_unchecking_the_Y2_cooling_jumper_sets_parameter_6_bit_14()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             f.JumperY2CoolDisabled.Checked = True
             Raise(f.JumperY2CoolDisabled, "OnClick")
             Raise(f.AuxStage1Delay, "OnClick")
-            Assert.Equal({"WP 6 16384", "RP", "WP 24 0"}, Sent())
+            Assert.Equal({"WP 6 16384", "RP", "WP 24 0"}, Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub Aux_only_list_entry_n_writes_41_minus_4n()
-        Using board As New BoardState(), f As New frmSeries_Residential()
-            f.AuxOnlyTempDropBox.SelectedIndex = 3
-            Raise(f.AuxOnlyTempDropBox, "OnSelectionChangeCommitted")
-            f.AuxOnlyTempDropBox.SelectedIndex = 12
-            Raise(f.AuxOnlyTempDropBox, "OnSelectionChangeCommitted")
-            Assert.Equal({"WP 26 29", "RP", "WP 26 -7", "RP"}, Sent())
+        Using f As New frmSeries_Residential()
+            Choose(f.AuxOnlyTempDropBox, 3)
+            Choose(f.AuxOnlyTempDropBox, 12)
+            Assert.Equal({"WP 26 29", "RP", "WP 26 -7", "RP"}, Queued())
         End Using
     End Sub
 
     <Fact>
     Public Sub J69_Set_Air_AUX_opens_its_window_beside_the_panel()
-        Using board As New BoardState(), f As New frmSeries_Residential()
+        Using f As New frmSeries_Residential()
             Raise(f.SetAirAUXButton, "OnClick")
-            Dim aux = Global.ALLETO.My.MyProject.Forms.frmSetAirAUX
+            Dim aux = Forms.frmSetAirAUX
             Assert.Equal(New Point(533, 0), aux.Location)
-            aux.Close()
         End Using
     End Sub
 End Class
