@@ -1,61 +1,12 @@
-Imports System.Reflection
-
 ' J70-J74: the Alarms window (frmAlarms) through its own code.
 Public Class AlarmsTests
-    Implements IDisposable
-
-    ' Each test gets the parameters, timers and objects back as they were, and an empty main list.
-    Private ReadOnly parms As UShort() = CType(eepromparameters.Clone(), UShort())
-    Private ReadOnly timers As UInteger() = CType(SysTimers.Clone(), UInteger())
-    Private ReadOnly objs As BAC_OBJECT() = CType(obj.Clone(), BAC_OBJECT())
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        parms.CopyTo(eepromparameters, 0)
-        timers.CopyTo(SysTimers, 0)
-        objs.CopyTo(obj, 0)
-        Main.JALNODEXMainAlarmsList.Items.Clear()
-    End Sub
+    Inherits CleanTest
 
     ' Opens the window with parameters already held (so Load sends no RP) and an empty queue.
     Private Shared Function OpenAlarms() As frmAlarms
-        Global.ALLETO.My.MyProject.Forms.frmAlarms.Close()
         sizeofparameters = 10
-        Dim f = Global.ALLETO.My.MyProject.Forms.frmAlarms
-        f.Show()
-        Application.DoEvents()
-        Queued()
-        Return f
+        Return Shown(Forms.frmAlarms)
     End Function
-
-    Private Shared ReadOnly Property Main As frmJALNODEXMain
-        Get
-            Return Global.ALLETO.My.MyProject.Forms.frmJALNODEXMain
-        End Get
-    End Property
-
-    ' Clicks a button as the user does.
-    Private Shared Sub Click(button As Button)
-        button.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
-    End Sub
-
-    ' Answers the next message box titled title by clicking its button captioned button.
-    Private Shared Sub AnswerMessageBox(title As String, button As String)
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each box As Form In Application.OpenForms
-                                   If box.Text = title Then
-                                       For Each c As Control In box.Controls
-                                           If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = button Then
-                                               t.Stop()
-                                               CType(c, Button).PerformClick()
-                                               Exit Sub
-                                           End If
-                                       Next
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
 
     <Fact>
     Public Sub J70_UpdateForm_shows_counts_limits_timers_and_the_alarm_list()
@@ -80,7 +31,7 @@ Public Class AlarmsTests
         eepromparameters(EEPROM_TYPE_E.UNIT_SIZE_EE) = 0
         eepromparameters(EEPROM_TYPE_E.RESTART_FAULTS) = 0
         Main.AlarmRecordedLPS1 = True
-        Click(f.ResetStage1Button)
+        Raise(f.ResetStage1Button, "OnClick")
         Assert.Equal({"WP " & CInt(EEPROM_TYPE_E.RESTART_FAULTS) & " 16",
                       "WT  18 2", "WT  20 2", "WT  38 2", "WT  40 2", "WT  36 2", "WT  22 2", "WT  23 2", "RP"},
                      Queued().ToArray())
@@ -92,8 +43,9 @@ Public Class AlarmsTests
         Dim f = OpenAlarms()
         eepromparameters(EEPROM_TYPE_E.UNIT_SIZE_EE) = PUMP_DRIVES.SMD180
         eepromparameters(EEPROM_TYPE_E.RESTART_FAULTS) = 0
-        AnswerMessageBox("Reset Warning", "OK")
-        Click(f.ResetStage1Button)
+        Answer("OK")
+        Raise(f.ResetStage1Button, "OnClick")
+        Assert.Equal({"Reset Warning"}, Answered)
         Assert.Equal({"WP " & CInt(EEPROM_TYPE_E.RESTART_FAULTS) & " 16",
                       "WT  18 2", "WT  20 2", "WT  38 2", "WT  40 2", "WT  36 2", "WT  22 2", "WT  23 2",
                       "WP " & CInt(EEPROM_TYPE_E.RESTART_FAULTS) & " 48",
@@ -106,8 +58,9 @@ Public Class AlarmsTests
         Dim f = OpenAlarms()
         eepromparameters(EEPROM_TYPE_E.UNIT_SIZE_EE) = 0
         eepromparameters(EEPROM_TYPE_E.RESTART_FAULTS) = 0
-        AnswerMessageBox("Reset Warning", "OK")
-        Click(f.ResetStage2Button)
+        Answer("OK")
+        Raise(f.ResetStage2Button, "OnClick")
+        Assert.Equal({"Reset Warning"}, Answered)
         Assert.Equal({"WP " & CInt(EEPROM_TYPE_E.RESTART_FAULTS) & " 32",
                       "WT  19 2", "WT  21 2", "WT  39 2", "WT  41 2", "WT  37 2", "WT  22 2", "WT  23 2", "RP"},
                      Queued().ToArray())
@@ -132,8 +85,8 @@ Public Class AlarmsTests
     <Fact>
     Public Sub J73_Skip_short_cycle_writes_10_to_each_stage_short_cycle_timer()
         Dim f = OpenAlarms()
-        Click(f.SC1_OverrideButton)
-        Click(f.SC2_OverrideButton)
+        Raise(f.SC1_OverrideButton, "OnClick")
+        Raise(f.SC2_OverrideButton, "OnClick")
         Assert.Equal({"WT  0 10", "WT  1 10"}, Queued().ToArray())
     End Sub
 
@@ -143,8 +96,9 @@ Public Class AlarmsTests
         f.AlarmsList.Items.Add("LPS1 ALARM")
         Main.JALNODEXMainAlarmsList.Items.Add("LPS1 ALARM")
         Main.FaultRecordedHOT_TANK = True
-        AnswerMessageBox("Clear Alarm List", "Yes")
-        Click(f.ClearButton)
+        Answer("Yes")
+        Raise(f.ClearButton, "OnClick")
+        Assert.Equal({"Clear Alarm List"}, Answered)
         Assert.Empty(f.AlarmsList.Items)
         Assert.Empty(Main.JALNODEXMainAlarmsList.Items)
         Assert.False(Main.FaultRecordedHOT_TANK)

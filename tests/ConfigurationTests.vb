@@ -1,35 +1,23 @@
 Imports System.ComponentModel
-Imports System.Reflection
 
 ' J50-J58: the Configuration page (frmConfiguration) through its own code. J59/J60 open modal
 ' message boxes and are not driven here.
 Public Class ConfigurationTests
+    Inherits CleanTest
 
-    ' A fresh page (Load runs again) with parameters already held, so Load sends no RP, and an
-    ' empty queue.
+    ' The page opened with parameters already held, so Load sends no RP, and an empty queue.
     Private Shared Function OpenConfiguration() As frmConfiguration
-        Global.ALLETO.My.MyProject.Forms.frmConfiguration.Close()
         sizeofparameters = 212
-        Dim f = Global.ALLETO.My.MyProject.Forms.frmConfiguration
-        f.Show()
-        Application.DoEvents()
-        Queued()
-        Return f
+        Return Shown(Forms.frmConfiguration)
     End Function
 
-    ' Raises a control's event the way the user's commit, click, mouse-up or leaving a box does.
-    Private Shared Sub Raise(target As Object, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-    End Sub
-
-    ' Picks an item of a drop box as the user does: select it, then commit.
-    Private Shared Sub Choose(box As ComboBox, item As String)
-        box.SelectedItem = item
-        Raise(box, "OnSelectionChangeCommitted", EventArgs.Empty)
-    End Sub
-
-    ' The parameters of a two-stage W-WH Commercial board as RP would read them.
+    ' The parameters of a two-stage W-WH Commercial board as RP reads them, shown by the page.
     Private Shared Sub ReadParameters(f As frmConfiguration)
+        BoardParameters()
+        f.UpdateForm()
+    End Sub
+
+    Private Shared Sub BoardParameters()
         Array.Clear(eepromparameters, 0, eepromparameters.Length)
         eepromparameters(0) = 20
         eepromparameters(3) = 3
@@ -44,11 +32,11 @@ Public Class ConfigurationTests
         eepromparameters(130) = 1
         eepromparameters(156) = 3193
         ParameterChanged += 1US
-        f.UpdateForm()
     End Sub
 
     <Fact>
     Public Sub J50_UpdateForm_after_a_read_shows_the_parameters_and_enables_the_page_again()
+        BoardParameters()                               ' held when the page opens: its first pass fills the serial
         Dim f = OpenConfiguration()
         SendReadParameters()
         Assert.False(f.ConfigurationTabs.Enabled)
@@ -121,7 +109,7 @@ Public Class ConfigurationTests
     Public Sub J55_An_alarm_enable_button_toggles_its_bit()
         Dim f = OpenConfiguration()
         ReadParameters(f)
-        Raise(f.PM2EnableButton, "OnClick", EventArgs.Empty)
+        Raise(f.PM2EnableButton, "OnClick")
         Assert.Equal({"WP 8 3", "RP"}, Queued().ToArray())
     End Sub
 
@@ -137,9 +125,9 @@ Public Class ConfigurationTests
         ParameterChanged += 1US
         f.UpdateForm()
         f.ShortCycleDelay.Value = 12
-        Raise(f.ShortCycleDelay, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+        MouseUp(f.ShortCycleDelay)
         Assert.Empty(Queued())
-        Raise(f.DelayChangeReadParametersTimer, "OnTick", EventArgs.Empty)
+        Raise(f.DelayChangeReadParametersTimer, "OnTick")
         value(1) = 12
         Assert.Equal(index.Select(Function(p, i) "WP " & p & " " & value(i)).ToArray(), Queued().ToArray())
         Assert.True(f.DelaySendReadParametersTimer.Enabled)
@@ -150,7 +138,7 @@ Public Class ConfigurationTests
         Dim f = OpenConfiguration()
         ReadParameters(f)
         eepromparameters(7) = 0
-        Raise(f.Stage1EnableChkBox, "OnClick", EventArgs.Empty)
+        Raise(f.Stage1EnableChkBox, "OnClick")
         Assert.Equal({"WP 7 256", "WP 7 1280", "RP"}, Queued().ToArray())
     End Sub
 

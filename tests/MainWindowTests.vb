@@ -1,101 +1,9 @@
 Imports System.IO
-Imports System.Reflection
-Imports System.Threading
 
 ' J1-J21: the main window (frmJALNODEXMain) through its own handlers; Connect and the parameter round trip against
 ' the board stand-in through socat.
 Public Class MainWindowTests
-    Implements IDisposable
-
-    Private ReadOnly parms As UShort() = CType(eepromparameters.Clone(), UShort())
-
-    ' Starts with an empty queue and without the delayed writes/reads other windows' tests left armed.
-    Public Sub New()
-        Dim forms = Global.ALLETO.My.MyProject.Forms
-        For Each instance In forms.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance)
-            Dim f = TryCast(instance.GetValue(forms), Form)
-            If f Is Nothing OrElse f.IsDisposed Then Continue For
-            For Each field In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
-                Dim t = TryCast(field.GetValue(f), Windows.Forms.Timer)
-                If t IsNot Nothing AndAlso field.Name.StartsWith("_Delay") Then t.Enabled = False
-            Next
-        Next
-        head = 0
-        tail = 0
-        SkipSave = False
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        parms.CopyTo(eepromparameters, 0)
-        head = 0
-        tail = 0
-        HoldPoll = False
-    End Sub
-
-    Private Shared ReadOnly Property Main As frmJALNODEXMain
-        Get
-            Return Global.ALLETO.My.MyProject.Forms.frmJALNODEXMain
-        End Get
-    End Property
-
-    ' Raises a control's or timer's event the way the user or the timer does (OnClick, OnDoubleClick, OnTick).
-    Private Shared Sub Raise(target As Object, method As String)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Function WaitFor(condition As Func(Of Boolean)) As Boolean
-        Dim deadline As DateTime = Now.AddSeconds(20)
-        Do Until condition()
-            If Now > deadline Then Return False
-            Application.DoEvents()
-            Thread.Sleep(5)
-        Loop
-        Return True
-    End Function
-
-    ' Answers the message boxes and file dialogs to come, in order: each (title, button) clicks that button of the box
-    ' so titled; a file dialog's answer has the file name third.
-    Private Shared Sub AnswerMessageBoxes(ParamArray answers As String()())
-        Dim pending As New Queue(Of String())(answers)
-        Dim t As New Windows.Forms.Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each box As Form In Application.OpenForms
-                                   If pending.Count > 0 AndAlso box.Text = pending.Peek()(0) Then
-                                       For Each c As Control In box.Controls
-                                           If TypeOf c Is ComboBox AndAlso c.Text = "*.set" Then c.Text = pending.Peek()(2)
-                                       Next
-                                       For Each c As Control In box.Controls
-                                           If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = pending.Peek()(1) Then
-                                               pending.Dequeue()
-                                               If pending.Count = 0 Then t.Stop()
-                                               CType(c, Button).PerformClick()
-                                               Exit Sub
-                                           End If
-                                       Next
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-    End Sub
-
-    ' The commands queued across message boxes. A box runs the message loop, in which the Configuration page of an
-    ' earlier test, though closed, may still read the parameters (its delayed-read timer outlives it), so RP is left out.
-    Private Shared Function Sent() As List(Of String)
-        Return Queued().Where(Function(c) c <> "RP").ToList()
-    End Function
-
-    ' The board stand-in behind COM61 in the working directory, as the device list finds it.
-    Private Shared Function StartBoard() As Process
-        Dim folder = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(folder, "stubs", "Gen2Board"))
-            folder = Path.GetDirectoryName(folder.TrimEnd("/"c))
-        Loop
-        Dim board = Path.Combine(folder, "stubs", "Gen2Board", "bin", "Debug", "net48", "Gen2Board.exe")
-        File.Delete("COM61.usbid")
-        Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,link=COM61,raw,echo=0 EXEC:""mono " & board & " COM61""") With {.UseShellExecute = False})
-        Assert.True(WaitFor(Function() File.Exists("COM61") And File.Exists("COM61.usbid")), "no board behind COM61")
-        Return socat
-    End Function
+    Inherits CleanTest
 
     ' Connect clicked with the board attached; waits until it is online and its parameters are read.
     Private Shared Sub ClickConnect()
@@ -106,22 +14,10 @@ Public Class MainWindowTests
         Assert.True(WaitFor(Function() Main.OnLineLabel.Text = " ONLINE" AndAlso Main.ParametersLED.Image Is Main.GrnOn16.Image AndAlso head = tail AndAlso Not HoldPoll), "not online")
     End Sub
 
-    Private Shared Sub Unplug(socat As Process)
-        Main.Timer1.Enabled = False
-        Main.CloseSerialPortTimer.Enabled = False
-        Main.SerialPort1.Close()
-        Main.ConnectButton.Text = "Connect"
-        socat.Kill()
-        socat.WaitForExit()
-        File.Delete("COM61")
-        File.Delete("COM61.usbid")
-        Raise(Main.PortStatusTimer, "OnTick")
-    End Sub
-
     <Fact>
     Public Sub J1_Connect_finds_the_board_opens_its_port_and_reads_its_objects_and_parameters()
         Raise(Main.PortStatusTimer, "OnTick")
-        Dim socat = StartBoard()
+        Dim socat = StartBoard("COM61")
         Try
             Raise(Main.PortStatusTimer, "OnTick")
             Assert.Equal("   GEN2 Detected (COM 61 )  ", Main.ConnectionStatus.Text)
@@ -137,14 +33,14 @@ Public Class MainWindowTests
             Raise(Main.PortStatusTimer, "OnTick")
             Assert.Equal("   GEN2 Connected COM 61  ", Main.ConnectionStatus.Text)
         Finally
-            Unplug(socat)
+            Unplug(socat, "COM61")
         End Try
     End Sub
 
     ' Issue 7: a parameter written from a window is what the board returns on the next read.
     <Fact>
     Public Sub J5_J6_units_switched_on_the_main_window_are_what_SYNC_reads_back_from_the_board()
-        Dim socat = StartBoard()
+        Dim socat = StartBoard("COM61")
         Try
             ClickConnect()
             Assert.Equal(4096, CInt(eepromparameters(6)))
@@ -157,7 +53,7 @@ Public Class MainWindowTests
             Assert.True(WaitFor(Function() ParameterChanged <> before AndAlso Main.UnitsButton.Text = "METRIC"))
             Assert.Equal(4096 Or 512, CInt(eepromparameters(6)))
         Finally
-            Unplug(socat)
+            Unplug(socat, "COM61")
         End Try
     End Sub
 
@@ -168,19 +64,18 @@ Public Class MainWindowTests
         Assert.Equal("    GEN2 NOT DETECTED    ", Main.ConnectionStatus.Text)
         Assert.Equal(" OFFLINE", Main.OnLineLabel.Text)
         Main.ConnectButton.Text = "Connect"
-        AnswerMessageBoxes({"ALLETO", "OK"})
+        Answer("OK")
         Raise(Main.ConnectButton, "OnClick")
+        Assert.Equal({"ALLETO"}, Answered)
         Assert.Equal("Connect", Main.ConnectButton.Text)
         Assert.False(Main.SerialPort1.IsOpen)
-        Assert.Empty(Sent())
+        Assert.Empty(Queued())
     End Sub
 
     <Fact>
     Public Sub J2_Disconnect_releases_the_override_stops_polling_and_closes_the_port()
-        File.Delete("COM62")
-        Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,link=COM62,raw,echo=0 pty,link=PEER62,raw,echo=0") With {.UseShellExecute = False})
+        Dim socat = StartSocat("pty,link=COM62,raw,echo=0 pty,link=PEER62,raw,echo=0", "COM62", "PEER62")
         Try
-            Assert.True(WaitFor(Function() File.Exists("COM62")))
             Main.SerialPort1.PortName = "COM62"
             Main.SerialPort1.Open()
             Main.ConnectButton.Text = "Disconnect"
@@ -193,11 +88,7 @@ Public Class MainWindowTests
             Assert.Equal({"Z"}, Queued())
             Assert.True(WaitFor(Function() Not Main.SerialPort1.IsOpen))
         Finally
-            Main.Timer1.Enabled = False
-            Main.SerialPort1.Close()
-            socat.Kill()
-            File.Delete("COM62")
-            File.Delete("PEER62")
+            Unplug(socat, "COM62", "PEER62")
         End Try
     End Sub
 
@@ -206,18 +97,12 @@ Public Class MainWindowTests
     <Fact>
     Public Sub A_port_closed_under_the_program_disconnects_on_the_next_tick()
         Main.Show()
-        Try
-            Main.ConnectButton.Text = "Disconnect"
-            Main.SerialPort1.Close()
-            Main.Timer1.Enabled = True
-            Assert.True(WaitFor(Function() Main.ConnectButton.Text = "Connect"))
-            Assert.False(Main.Timer1.Enabled)
-            Assert.Equal({"Z"}, Queued())
-        Finally
-            Main.Timer1.Enabled = False
-            Main.CloseSerialPortTimer.Enabled = False
-            Main.Hide()
-        End Try
+        Main.ConnectButton.Text = "Disconnect"
+        Main.SerialPort1.Close()
+        Main.Timer1.Enabled = True
+        Assert.True(WaitFor(Function() Main.ConnectButton.Text = "Connect"))
+        Assert.False(Main.Timer1.Enabled)
+        Assert.Equal({"Z"}, Queued())
     End Sub
 
     <Fact>
@@ -236,26 +121,20 @@ Public Class MainWindowTests
         Main.RefreshGraphs = False
         Raise(Main.GraphRefreshTimer, "OnTick")
         Assert.True(Main.RefreshGraphs)
-        Main.GraphRefreshTimer.Enabled = False
     End Sub
 
     ' The CLEAR buttons only click on a graph that is shown, so the main window is shown for this test.
     <Fact>
     Public Sub J9_Clear_all_graphs_restarts_each_open_graph()
-        Dim graph = Global.ALLETO.My.MyProject.Forms.frmGraphHTS_CTS
+        Dim graph = Forms.frmGraphHTS_CTS
         Main.Show()
         graph.Show()
-        Try
-            graph.UpdateForm()
-            Assert.True(graph.Chart1.Series("Hot Tank").Points.Count > 1)
-            Main.RefreshGraphs = False
-            Raise(Main.GraphClearButton, "OnClick")
-            Assert.Equal(1, graph.Chart1.Series("Hot Tank").Points.Count)
-            Assert.True(Main.RefreshGraphs)
-        Finally
-            graph.Hide()
-            Main.Hide()
-        End Try
+        graph.UpdateForm()
+        Assert.True(graph.Chart1.Series("Hot Tank").Points.Count > 1)
+        Main.RefreshGraphs = False
+        Raise(Main.GraphClearButton, "OnClick")
+        Assert.Equal(1, graph.Chart1.Series("Hot Tank").Points.Count)
+        Assert.True(Main.RefreshGraphs)
     End Sub
 
     <Fact>
@@ -267,10 +146,10 @@ Public Class MainWindowTests
         Main.ManualOverrideButton.Checked = False
         Raise(Main.ManualOverrideButton, "OnClick")
         Assert.Equal({"OS 7 1", "OS 8 1", "OS 33 1", "OS 26 1", "OS 1 1", "OS 2 1", "OS 5 1", "OS 0 1", "OS 3 1"}, Queued())
-        Assert.True(Global.ALLETO.My.MyProject.Forms.frmDigitalOutputs.A_DO0.Enabled)
+        Assert.True(Forms.frmDigitalOutputs.A_DO0.Enabled)
         Raise(Main.ManualOverrideButton, "OnClick")
         Assert.Equal({"Z"}, Queued())
-        Assert.False(Global.ALLETO.My.MyProject.Forms.frmDigitalOutputs.A_DO0.Enabled)
+        Assert.False(Forms.frmDigitalOutputs.A_DO0.Enabled)
     End Sub
 
     ' Model 12 (pool) has no cooling valve or pump override but the pressure switch input; the menu item flips the button.
@@ -290,10 +169,11 @@ Public Class MainWindowTests
     ' The board clock gets the PC's time, unpadded: hour minute second day month year.
     <Fact>
     Public Sub J11_Set_Date_and_Time_sends_the_PC_clock()
-        AnswerMessageBoxes({"Set Time and Date", "OK"})
+        Answer("OK")
         Dim clicked = Now
         Main.SetDateAndTimeToolStripMenuItem.PerformClick()
-        Dim f = Sent().Single().Split(" "c)
+        Assert.Equal({"Set Time and Date"}, Answered)
+        Dim f = Queued().Single().Split(" "c)
         Assert.Equal("WF", f(0))
         Dim clock As New Date(CInt(f(6)), CInt(f(5)), CInt(f(4)), CInt(f(1)), CInt(f(2)), CInt(f(3)))
         Assert.InRange(clock, clicked.AddSeconds(-1), Now)
@@ -302,22 +182,18 @@ Public Class MainWindowTests
     <Fact>
     Public Sub J12_Factory_defaults_sets_the_clock_resets_the_board_and_reads_the_parameters_3_s_later()
         eepromparameters(124) = 0
-        AnswerMessageBoxes({"Factory Defaults", "Yes"}, {"Set Time and Date", "OK"}, {"Factory Defaults", "OK"})
+        Answer("Yes", "OK", "OK")
         Main.FactoryDefaultsToolStripMenuItem.PerformClick()
-        Try
-            Dim boxes = Sent()
-            Assert.Equal(2, boxes.Count)
-            Assert.StartsWith("WF ", boxes(0))
-            Assert.Equal("D", boxes(1))
-            Assert.Same(Main.RedOn16.Image, Main.ParametersLED.Image)
-            Assert.Equal(3000, Main.DelaySendReadParametersTimer.Interval)
-            Raise(Main.DelaySendReadParametersTimer, "OnTick")
-            Assert.Equal({"RP"}, Queued())
-            Assert.True(Main.DelaySendReadParametersTimer.Enabled)
-        Finally
-            Main.DelaySendReadParametersTimer.Enabled = False
-            ResetPerformed = False
-        End Try
+        Assert.Equal({"Factory Defaults", "Set Time and Date", "Factory Defaults"}, Answered)
+        Dim boxes = Queued()
+        Assert.Equal(2, boxes.Count)
+        Assert.StartsWith("WF ", boxes(0))
+        Assert.Equal("D", boxes(1))
+        Assert.Same(Main.RedOn16.Image, Main.ParametersLED.Image)
+        Assert.Equal(3000, Main.DelaySendReadParametersTimer.Interval)
+        Raise(Main.DelaySendReadParametersTimer, "OnTick")
+        Assert.Equal({"RP"}, Queued())
+        Assert.True(Main.DelaySendReadParametersTimer.Enabled)
     End Sub
 
     ' A pool board (p124 = 271, p126 = 1) first gets its vapor line enabled, or it will not initialize after the reset.
@@ -325,18 +201,18 @@ Public Class MainWindowTests
     Public Sub Factory_defaults_on_a_pool_board_first_writes_the_vapor_line_settings()
         eepromparameters(124) = 271
         eepromparameters(126) = 1
-        AnswerMessageBoxes({"Factory Defaults", "Yes"}, {"Set Time and Date", "OK"}, {"Factory Defaults", "OK"})
+        Answer("Yes", "OK", "OK")
         Main.FactoryDefaultsToolStripMenuItem.PerformClick()
-        Main.DelaySendReadParametersTimer.Enabled = False
-        ResetPerformed = False
-        Assert.Equal({"WP 128 1", "WP 127 24", "WP 130 0", "WP 129 124"}, Sent().Take(4).ToArray())
+        Assert.Equal({"Factory Defaults", "Set Time and Date", "Factory Defaults"}, Answered)
+        Assert.Equal({"WP 128 1", "WP 127 24", "WP 130 0", "WP 129 124"}, Queued().Take(4).ToArray())
     End Sub
 
     <Fact>
     Public Sub J13_Erase_all_datalogs_asks_then_sends_RLE()
-        AnswerMessageBoxes({"Erase Datalog", "Yes"}, {"Erase Datalog", "OK"})
+        Answer("Yes", "OK")
         Main.EraseAllDatalogsToolStripMenuItem.PerformClick()
-        Assert.Equal({"RLE"}, Sent())
+        Assert.Equal({"Erase Datalog", "Erase Datalog"}, Answered)
+        Assert.Equal({"RLE"}, Queued())
     End Sub
 
     ' A layout row: name, an empty column, X, Y, height, width, each number as Str writes it (leading space).
@@ -348,16 +224,16 @@ Public Class MainWindowTests
     <Fact>
     Public Sub J14_Save_writes_each_open_window_with_its_place_and_size()
         Dim layout = Path.Combine(Path.GetTempPath(), "alleto-j14.set")
-        Dim stats = Global.ALLETO.My.MyProject.Forms.frmStageStats
+        Dim stats = Forms.frmStageStats
         stats.Show()
         Try
             stats.Size = New Size(200, 100)
-            AnswerMessageBoxes({"Save As", "Save", layout})
+            AnswerFile(layout, "Save")
             Main.SaveToolStripMenuItem.PerformClick()
+            Assert.Equal({"Save As"}, Answered)
             Assert.Contains(LayoutLine("frmStageStats", stats.Location, New Size(200, 100)), File.ReadAllLines(layout))
             Assert.Equal("File Saved", Main.StatusStrip.Text)
         Finally
-            stats.Hide()
             File.Delete(layout)
         End Try
     End Sub
@@ -367,12 +243,12 @@ Public Class MainWindowTests
         Dim layout = Path.Combine(Path.GetTempPath(), "alleto-j15.set")
         File.WriteAllText(layout, LayoutLine("frmGraphHTS_CTS", New Point(30, 40), New Size(400, 300)) & vbCrLf)
         Try
-            AnswerMessageBoxes({"Open", "Open", layout})
+            AnswerFile(layout, "Open")
             Main.OpenToolStripMenuItem.PerformClick()
-            Dim graph = Global.ALLETO.My.MyProject.Forms.frmGraphHTS_CTS
+            Assert.Equal({"Open"}, Answered)
+            Dim graph = Forms.frmGraphHTS_CTS
             Assert.Contains(graph, Main.MdiChildren)
             Assert.Equal(New Size(400, 300), graph.Size)
-            graph.Hide()
         Finally
             File.Delete(layout)
         End Try
@@ -380,7 +256,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub J17_Close_All_closes_every_window_inside_the_main_window()
-        Global.ALLETO.My.MyProject.Forms.frmStageStats.Show()
+        Forms.frmStageStats.Show()
         Assert.NotEmpty(Main.MdiChildren)
         Main.CloseAllToolStripMenuItem.PerformClick()
         Assert.Empty(Main.MdiChildren)
@@ -388,15 +264,11 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub J18_double_click_on_the_polling_LED_turns_debug_mode_on_and_reads_the_parameters()
-        Try
-            Raise(Main.PollingLed, "OnDoubleClick")
-            Assert.True(DebugManualTemps)
-            Assert.True(Main.DebugModeToolStripMenuItem.Available)
-            Assert.True(Global.ALLETO.My.MyProject.Forms.frmDigitalOutputs.A_DO0.Enabled)
-            Assert.Equal({"RP"}, Queued())
-        Finally
-            DebugManualTemps = False
-        End Try
+        Raise(Main.PollingLed, "OnDoubleClick")
+        Assert.True(DebugManualTemps)
+        Assert.True(Main.DebugModeToolStripMenuItem.Available)
+        Assert.True(Forms.frmDigitalOutputs.A_DO0.Enabled)
+        Assert.Equal({"RP"}, Queued())
     End Sub
 
     <Fact>
@@ -415,26 +287,18 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub J20_About_shows_the_About_box()
-        Dim about = Global.ALLETO.My.MyProject.Forms.AboutBox1
+        Dim about = Forms.AboutBox1
         Main.AboutToolStripMenuItem.PerformClick()
-        Try
-            Assert.True(about.Visible)
-            Assert.StartsWith("Version ", about.LabelVersion.Text)
-        Finally
-            about.Hide()
-        End Try
+        Assert.True(about.Visible)
+        Assert.StartsWith("Version ", about.LabelVersion.Text)
     End Sub
 
     <Fact>
     Public Sub J21_EEV_Operation_Test_opens_the_test_window_inside_the_main_window()
-        Dim eev = Global.ALLETO.My.MyProject.Forms.frmEEV_Test
+        Dim eev = Forms.frmEEV_Test
         Main.EEVTestToolStripMenuItem.PerformClick()
-        Try
-            Assert.Contains(eev, Main.MdiChildren)
-            Assert.True(eev.UpdateTimer.Enabled)
-        Finally
-            eev.Hide()
-        End Try
+        Assert.Contains(eev, Main.MdiChildren)
+        Assert.True(eev.UpdateTimer.Enabled)
     End Sub
 
 End Class
