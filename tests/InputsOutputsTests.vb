@@ -1,68 +1,14 @@
 Imports System.ComponentModel
-Imports System.IO
-Imports System.Reflection
-Imports System.Threading
 
 ' J75-J89: Analog Inputs, Calibration, Defrost History, Digital Inputs and Digital Outputs through their own handlers.
 Public Class InputsOutputsTests
-
-    Private Shared ReadOnly Forms As ALLETO.My.MyProject.MyForms = Global.ALLETO.My.MyProject.Forms
-
-    ' Clears the objects, parameters, timers and the command queue for one test and puts them back afterwards.
-    Private Class BoardState
-        Implements IDisposable
-        Private ReadOnly objs As BAC_OBJECT() = CType(obj.Clone(), BAC_OBJECT())
-        Private ReadOnly parms As UShort() = CType(eepromparameters.Clone(), UShort())
-        Private ReadOnly timers As UInt32() = CType(SysTimers.Clone(), UInt32())
-
-        Public Sub New()
-            Array.Clear(obj, 0, obj.Length)
-            Array.Clear(eepromparameters, 0, eepromparameters.Length)
-            Array.Clear(SysTimers, 0, SysTimers.Length)
-            Queued()
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            objs.CopyTo(obj, 0)
-            parms.CopyTo(eepromparameters, 0)
-            timers.CopyTo(SysTimers, 0)
-            Queued()
-        End Sub
-    End Class
-
-    ' Raises a control's event the way the user's click, key, mouse-up or leaving a box does.
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing,
-                                   {If(e, EventArgs.Empty).GetType()}, Nothing).Invoke(target, {If(e, EventArgs.Empty)})
-    End Sub
-
-    ' Answers the message boxes the next action shows, in order, by clicking the button with each text; a box
-    ' with none of them is closed after 5 s so that a failing test ends.
-    Private Shared Sub Answer(ByVal ParamArray buttons() As String)
-        Dim pending As New Queue(Of String)(buttons)
-        Dim ticks = 0
-        Dim t As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               ticks += 1
-                               For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                   Dim b = box.Controls.OfType(Of Button)().FirstOrDefault(Function(x) pending.Count > 0 AndAlso x.Text.Replace("&", "") = pending.Peek())
-                                   If b IsNot Nothing Then
-                                       pending.Dequeue()
-                                       b.PerformClick()
-                                   ElseIf ticks > 100 Then
-                                       box.Close()
-                                   End If
-                               Next
-                               If pending.Count = 0 Or ticks > 100 Then t.Dispose()
-                           End Sub
-        t.Start()
-    End Sub
+    Inherits CleanTest
 
     '---------------------------------------------------------------- frmAnalogInputs
     ' J75: Load reads every input's name and unit; UpdateForm shows them with the scaled parameters and values.
     <Fact>
     Public Sub J75_Load_reads_names_and_units_and_UpdateForm_shows_them()
-        Using board As New BoardState(), f As New frmAnalogInputs()
+        Using f As New frmAnalogInputs()
             Raise(f, "OnLoad")
             Assert.Equal({"RN 56", "RN 57", "RN 58", "RN 59", "RN 60", "RN 61", "RU 56", "RU 57", "RU 58", "RU 59", "RU 60", "RU 61"}, Queued())
             obj(58).devName = "Supply_Temp"
@@ -81,7 +27,7 @@ Public Class InputsOutputsTests
 
     <Fact>
     Public Sub A_parameter_change_disables_the_rows_the_model_does_not_use_and_rereads_AI4_AI5()
-        Using board As New BoardState(), f As New frmAnalogInputs()
+        Using f As New frmAnalogInputs()
             Raise(f, "OnLoad")
             Queued()
             eepromparameters(0) = 20
@@ -100,7 +46,7 @@ Public Class InputsOutputsTests
     ' J76: a typed space becomes "_", leaving the box writes the name; a name over 16 characters is refused.
     <Fact>
     Public Sub J76_Renaming_an_input_writes_its_name()
-        Using board As New BoardState(), f As New frmAnalogInputs()
+        Using f As New frmAnalogInputs()
             Raise(f, "OnLoad")
             Raise(f.AI_Edit, "OnClick")                 ' EDIT -> SAVE
             Queued()
@@ -119,7 +65,7 @@ Public Class InputsOutputsTests
     ' J77: multiplier and offset in hundredths; AI0 rounds its offset to a whole number first.
     <Fact>
     Public Sub J77_Multiplier_and_offset_are_written_in_hundredths()
-        Using board As New BoardState(), f As New frmAnalogInputs()
+        Using f As New frmAnalogInputs()
             f.AI1_Mult.Text = "2.5"
             Raise(f.AI1_Mult, "OnValidating", New CancelEventArgs())
             f.AI1_Offset.Text = "1.25"
@@ -132,7 +78,7 @@ Public Class InputsOutputsTests
 
     <Fact>
     Public Sub A_zero_multiplier_becomes_1_and_one_over_500_is_refused()
-        Using board As New BoardState(), f As New frmAnalogInputs()
+        Using f As New frmAnalogInputs()
             f.AI2_Mult.Text = "0"
             Answer("OK")
             Raise(f.AI2_Mult, "OnValidating", New CancelEventArgs())
@@ -147,7 +93,7 @@ Public Class InputsOutputsTests
     ' J78: only in SAVE mode; a temperature unit on AI3-AI5 first resets the multiplier to 1.00 and the offset to 0.
     <Fact>
     Public Sub J78_A_unit_is_written_in_SAVE_mode_only()
-        Using board As New BoardState(), f As New frmAnalogInputs()
+        Using f As New frmAnalogInputs()
             Raise(f, "OnLoad")
             Queued()
             f.AI2_Units.SelectedIndex = 1               ' Amps
@@ -165,11 +111,11 @@ Public Class InputsOutputsTests
     ' J79: pressures in whole units, temperatures in tenths; the read-back follows 5 s after the last change.
     <Fact>
     Public Sub J79_Spinners_write_the_offsets_and_read_back_later()
-        Using board As New BoardState(), f As New frmCalibration()
+        Using f As New frmCalibration()
             f.LPS1Calibration.Value = -3
-            Raise(f.LPS1Calibration, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            MouseUp(f.LPS1Calibration)
             f.VaporLineTemp1Calibration.Value = 1.5D
-            Raise(f.VaporLineTemp1Calibration, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            MouseUp(f.VaporLineTemp1Calibration)
             Assert.Equal({"WP 183 -3", "WP 185 15"}, Queued())
             Assert.True(f.DelaySendReadParametersTimer.Enabled)
             Assert.Equal(5000, f.DelaySendReadParametersTimer.Interval)
@@ -181,7 +127,7 @@ Public Class InputsOutputsTests
 
     <Fact>
     Public Sub Stored_offsets_over_100_are_shown_negative()
-        Using board As New BoardState(), f As New frmCalibration()
+        Using f As New frmCalibration()
             eepromparameters(183) = 65533               ' -3
             eepromparameters(185) = 65521               ' -15 tenths
             eepromparameters(184) = 7
@@ -194,7 +140,7 @@ Public Class InputsOutputsTests
     ' J80: Yes zeroes every offset (AI4/AI5 only when those inputs are used) and reads back at once.
     <Fact>
     Public Sub J80_Reset_all_calibrations()
-        Using board As New BoardState(), f As New frmCalibration()
+        Using f As New frmCalibration()
             eepromparameters(9) = &H200US               ' bit 9: AI5 used, AI4 not
             Answer("Yes", "OK")
             Raise(f.ResetCalibrationButton, "OnClick")
@@ -224,7 +170,7 @@ Public Class InputsOutputsTests
     ' J82: the defrost state in words with its running timer.
     <Fact>
     Public Sub J82_UpdateForm_shows_the_defrost_state_and_timers()
-        Using board As New BoardState(), f As New frmDefrostHistory()
+        Using f As New frmDefrostHistory()
             SysTimers(11) = 125
             obj(88).IntValue = 5
             f.UpdateForm()
@@ -240,56 +186,30 @@ Public Class InputsOutputsTests
     ' the table with °C added, then gives polling back.
     <Fact>
     Public Sub J83_Load_downloads_the_defrost_log_from_the_board()
-        Dim folder = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(folder, "stubs", "Gen2Board"))
-            folder = Path.GetDirectoryName(folder.TrimEnd("/"c))
-        Loop
-        Dim boardExe = Path.Combine(folder, "stubs", "Gen2Board", "bin", "Debug", "net48", "Gen2Board.exe")
-        File.Delete("COM94")
-        Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,link=COM94,raw,echo=0 EXEC:""mono " & boardExe & " COM94""") With {.UseShellExecute = False})
-        Dim main = Forms.frmJALNODEXMain
+        Dim socat = StartBoard("COM94")
         Dim f = Forms.frmDefrostHistory
         Try
-            Dim deadline = Now.AddSeconds(15)
-            While Not File.Exists("COM94") And Now < deadline
-                Thread.Sleep(5)
-            End While
-            main.SerialPort1.PortName = "COM94"
-            main.SerialPort1.Open()
-            DataLogInProgress = False
-            DefrostLogInProgress = False
-            rxstate = RX_ENGINE.RX_IDLE
-            Timerstate = T_STATE.TIMER_WAIT_POLLTIME
-            RXTimeout = 250
-            head = 0
-            tail = 0
+            Main.SerialPort1.PortName = "COM94"
+            Main.SerialPort1.Open()
             PollTimer = 15
             Raise(f.RefreshButton, "OnClick")
-            main.Timer1.Enabled = True
-            While Not DefrostLogInProgress And Now < deadline
-                Application.DoEvents()
-            End While
-            While DefrostLogInProgress And Now < deadline
-                Application.DoEvents()
-                Thread.Sleep(5)
-            End While
+            Main.Timer1.Enabled = True
+            WaitFor(Function() DefrostLogInProgress)
+            WaitFor(Function() Not DefrostLogInProgress)
             Assert.Equal("3", f.NumberOfRecords.Text)
             Assert.Equal(4, f.DefrostTable.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
             Assert.Equal({"1" & vbTab, "02/11/2025" & vbTab, "06:30" & vbTab, "28.4" & vbTab, "-2"},
                          Enumerable.Range(0, 5).Select(Function(c) CStr(f.DefrostTable(c, 1).Value)).ToArray())
-            Assert.True(main.Timer1.Enabled)
+            Assert.True(Main.Timer1.Enabled)
         Finally
-            main.Timer1.Enabled = False
-            main.SerialPort1.Close()
-            socat.Kill()
-            File.Delete("COM94")
+            Unplug(socat, "COM94")
         End Try
     End Sub
 
     ' J85: Yes queues RDE and empties the table; No keeps it.
     <Fact>
     Public Sub J85_Erase_log_sends_RDE_after_Yes()
-        Using board As New BoardState(), f As New frmDefrostHistory()
+        Using f As New frmDefrostHistory()
             f.DefrostTable.Rows.Add()
             Answer("No")
             Raise(f.EraseButton, "OnClick")
@@ -306,7 +226,7 @@ Public Class InputsOutputsTests
     ' J86: Auto/Man from the out-of-service bit, the state button from the value.
     <Fact>
     Public Sub J86_Digital_inputs_show_manual_points_and_values()
-        Using board As New BoardState(), f As New frmDigitalInputs()
+        Using f As New frmDigitalInputs()
             obj(OBJECT_INDEX_E.SYSTEM_Y1).status = 8
             obj(OBJECT_INDEX_E.SYSTEM_Y1).BoolValue = 1
             obj(OBJECT_INDEX_E.IDFLO).BoolValue = 1
@@ -319,7 +239,7 @@ Public Class InputsOutputsTests
     ' J87: Man takes the point out of service and unlocks the panel's button; only then is the value sent.
     <Fact>
     Public Sub J87_Overriding_an_input_needs_Man_first()
-        Using board As New BoardState(), f As New frmDigitalInputs()
+        Using f As New frmDigitalInputs()
             Raise(f.DI2, "OnClick")                     ' Auto: undone, nothing sent
             Assert.False(f.DI2.Checked)
             Raise(f.A_DI2, "OnClick")
@@ -335,7 +255,7 @@ Public Class InputsOutputsTests
     ' J88: the same view for outputs; parameter 6 bit 4 locks stage 1.
     <Fact>
     Public Sub J88_Digital_outputs_show_manual_points_and_values()
-        Using board As New BoardState(), f As New frmDigitalOutputs()
+        Using f As New frmDigitalOutputs()
             obj(OBJECT_INDEX_E.RV_1).status = 8
             obj(OBJECT_INDEX_E.RV_1).BoolValue = 1
             eepromparameters(6) = &H10US
@@ -350,7 +270,7 @@ Public Class InputsOutputsTests
     ' J89: Man then the output's button forces it; in Auto its button sends nothing.
     <Fact>
     Public Sub J89_Overriding_an_output_needs_Man_first()
-        Using board As New BoardState(), f As New frmDigitalOutputs()
+        Using f As New frmDigitalOutputs()
             Raise(f.SH, "OnClick")
             Raise(f.A_RV1, "OnClick")
             Raise(f.RV1, "OnClick")

@@ -1,16 +1,6 @@
-Imports System.IO
-Imports System.Threading
-
 ' The windows the main form opens that the first commit lacked (issue 6): graphs, datalog, stage 2 delay, EEV test.
 Public Class MissingFormsTests
-
-    Private Shared ReadOnly Forms As ALLETO.My.MyProject.MyForms = Global.ALLETO.My.MyProject.Forms
-
-    ' Fahrenheit/PSIG, no sensor faults.
-    Public Sub New()
-        eepromparameters(6) = 0
-        obj(OBJECT_INDEX_E.TS_FAULTS).IntValue = 0
-    End Sub
+    Inherits CleanTest
 
     ' J37-J42: one point of the input's value, captioned with its name and unit.
     <Fact>
@@ -37,7 +27,7 @@ Public Class MissingFormsTests
         Dim f = Forms.frmGraphHTS_CTS
         f.UpdateForm()
         f.UpdateForm()
-        GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ClearButton, {EventArgs.Empty})
+        Raise(f.ClearButton, "OnClick")
         Assert.Equal(1, f.Chart1.Series("Hot Tank").Points.Count)
         Assert.Equal(1, f.Chart1.Series("Cold Tank").Points.Count)
     End Sub
@@ -78,17 +68,10 @@ Public Class MissingFormsTests
     <Fact>
     Public Sub Stage2_delay_change_queues_WP_23_and_RP()
         Dim f = Forms.frmSetStage2
-        head = 0
-        tail = 0
-        SkipSave = False
         f.Stage2TimedOn.Value = 12
         f.DelayChangeReadParametersTimer.Interval = 10
         f.DelayChangeReadParametersTimer.Enabled = True
-        Dim deadline = Now.AddSeconds(10)
-        While head = tail And Now < deadline
-            Application.DoEvents()
-            Thread.Sleep(5)
-        End While
+        WaitFor(Function() head <> tail)
         Assert.Equal({"WP 23 12", "RP"}, Queued())
         Assert.False(f.DelayChangeReadParametersTimer.Enabled)
     End Sub
@@ -97,9 +80,7 @@ Public Class MissingFormsTests
     <Fact>
     Public Sub EEV_test_drives_and_releases_the_valve()
         Dim f = Forms.frmEEV_Test
-        head = 0
-        tail = 0
-        Forms.frmJALNODEXMain.ObjectsRead.Text = "110"
+        Main.ObjectsRead.Text = "110"
         f.EEV2Position.Value = 35
         f.EEV2Test.Checked = True
         f.EEV2Position.Value = 40
@@ -111,41 +92,17 @@ Public Class MissingFormsTests
     ' "L:" mark, counts them and hands the port back to polling and graph refresh.
     <Fact>
     Public Sub Datalog_download_lists_the_boards_records_and_ends()
-        Dim folder = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(folder, "stubs", "Gen2Board"))
-            folder = Path.GetDirectoryName(folder.TrimEnd("/"c))
-        Loop
-        Dim board = Path.Combine(folder, "stubs", "Gen2Board", "bin", "Debug", "net48", "Gen2Board.exe")
-        File.Delete("COM96")
-        Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,link=COM96,raw,echo=0 EXEC:""mono " & board & " COM96""") With {.UseShellExecute = False})
-        Dim main = Forms.frmJALNODEXMain
+        Dim socat = StartBoard("COM96")
         Dim f = Forms.frmDatalog
         Try
-            Dim deadline = Now.AddSeconds(15)
-            While Not File.Exists("COM96") And Now < deadline
-                Thread.Sleep(5)
-            End While
-            main.SerialPort1.PortName = "COM96"
-            main.SerialPort1.Open()
-            DataLogInProgress = False
-            DefrostLogInProgress = False
-            rxstate = RX_ENGINE.RX_IDLE
-            Timerstate = T_STATE.TIMER_WAIT_POLLTIME
-            RXTimeout = 250
-            head = 0
-            tail = 0
-            main.GraphRefreshTimer.Enabled = True
+            Main.SerialPort1.PortName = "COM96"
+            Main.SerialPort1.Open()
+            Main.GraphRefreshTimer.Enabled = True
             PushComd("RL", "RL")
-            main.Timer1.Enabled = True
-            While Not DataLogInProgress And Now < deadline
-                Application.DoEvents()
-                Thread.Sleep(5)
-            End While
-            Assert.False(main.GraphRefreshTimer.Enabled)
-            While DataLogInProgress And Now < deadline
-                Application.DoEvents()
-                Thread.Sleep(5)
-            End While
+            Main.Timer1.Enabled = True
+            WaitFor(Function() DataLogInProgress)
+            Assert.False(Main.GraphRefreshTimer.Enabled)
+            WaitFor(Function() Not DataLogInProgress)
 
             Assert.False(DataLogInProgress)
             Assert.Equal(3, f.DatalogListBox1.Items.Count)
@@ -153,14 +110,10 @@ Public Class MissingFormsTests
                          "385.0" & vbTab & "44.0" & vbTab & "120.0" & vbTab & "52.0", f.DatalogListBox1.Items(0))
             Assert.Equal("3", f.NumberOfLogsLoaded.Text)
             Assert.NotEqual("Timer Ticks: 0", f.Timer1TicksCountStatusLabel.Text)
-            Assert.True(main.Timer1.Enabled)
-            Assert.True(main.GraphRefreshTimer.Enabled)
+            Assert.True(Main.Timer1.Enabled)
+            Assert.True(Main.GraphRefreshTimer.Enabled)
         Finally
-            main.Timer1.Enabled = False
-            main.GraphRefreshTimer.Enabled = False
-            main.SerialPort1.Close()
-            socat.Kill()
-            File.Delete("COM96")
+            Unplug(socat, "COM96")
         End Try
     End Sub
 

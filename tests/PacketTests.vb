@@ -1,39 +1,8 @@
 Imports System.IO
-Imports System.Threading
 
 ' The serial packet layer (Gen2_Packet_System_Functions) and the reply engine of frmJALNODEXMain.
 Public Class PacketTests
-
-    Private Shared Function MainForm() As frmJALNODEXMain
-        Return Global.ALLETO.My.MyProject.Forms.frmJALNODEXMain
-    End Function
-
-    Private Shared Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal pump As Boolean = False) As Boolean
-        Dim deadline As DateTime = Now.AddSeconds(15)
-        Do Until condition()
-            If Now > deadline Then Return False
-            If pump Then Application.DoEvents()
-            Thread.Sleep(5)
-        Loop
-        Return True
-    End Function
-
-    Private Shared Function StartSocat(ByVal args As String, ByVal ParamArray links() As String) As Process
-        For Each link In links
-            File.Delete(link)
-        Next
-        Dim socat = Process.Start(New ProcessStartInfo("socat", args) With {.UseShellExecute = False})
-        Assert.True(WaitFor(Function() links.All(Function(l) File.Exists(l))), "socat made no " & String.Join(", ", links))
-        Return socat
-    End Function
-
-    Private Shared Function BoardExe() As String
-        Dim folder = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(folder, "stubs", "Gen2Board"))
-            folder = Path.GetDirectoryName(folder.TrimEnd("/"c))
-        Loop
-        Return Path.Combine(folder, "stubs", "Gen2Board", "bin", "Debug", "net48", "Gen2Board.exe")
-    End Function
+    Inherits CleanTest
 
     ' Puts one framed reply into inpacket: two length bytes that count themselves, then the payload.
     Private Shared Sub LoadPacket(ByVal payload As IEnumerable(Of Byte))
@@ -74,19 +43,13 @@ Public Class PacketTests
 
     <Fact>
     Public Sub SendBoolean_and_SendFloat_name_the_object_by_index()
-        head = 0
-        tail = 0
-        MainForm().ObjectsRead.Text = "110"
+        Main.ObjectsRead.Text = "110"
         obj(39).devName = "Hot_Tank(HTS)"
         SendBoolean("OS", "Hot_Tank(HTS)", True)
         SendBoolean("OP", "RV_1", False)
         SendFloat("OT", "EEV1_POS", "12.5")
         SendFloat("OP", "NO_SUCH_POINT", 1.0)
-        Dim sent As New List(Of String)
-        While PopComd()
-            sent.Add(SetPropertyComd)
-        End While
-        Assert.Equal({"OS 39 1", "OP 19 0", "OT 70 12.5"}, sent)
+        Assert.Equal({"OS 39 1", "OP 19 0", "OT 70 12.5"}, Queued())
     End Sub
 
     <Fact>
@@ -143,24 +106,15 @@ Public Class PacketTests
     ' The form's SerialPort1 on one end of a pseudo-terminal pair; the test writes the board's bytes to the other end.
     Private Shared Sub WithPortPair(ByVal test As Action(Of FileStream))
         Dim socat = StartSocat("pty,link=COM98,raw,echo=0 pty,link=PEER98,raw,echo=0", "COM98", "PEER98")
-        Dim sp = MainForm().SerialPort1
+        Dim sp = Main.SerialPort1
         Try
-            MainForm().Timer1.Enabled = False
-            DataLogInProgress = False
-            DefrostLogInProgress = False
-            rxstate = RX_ENGINE.RX_IDLE
-            inpacketlen = 0
-            sizeofpacket = 0
             sp.PortName = "COM98"
             sp.Open()
             Using peer As New FileStream("PEER98", FileMode.Open, FileAccess.ReadWrite, FileShare.ReadWrite, 1)
                 test(peer)
             End Using
         Finally
-            sp.Close()
-            socat.Kill()
-            File.Delete("COM98")
-            File.Delete("PEER98")
+            Unplug(socat, "COM98", "PEER98")
         End Try
     End Sub
 
@@ -198,34 +152,20 @@ Public Class PacketTests
     ' the status strip, the system timers and the objects.
     <Fact>
     Public Sub Polling_reads_clock_timers_and_objects_from_the_board()
-        Dim socat = StartSocat("pty,link=COM97,raw,echo=0 EXEC:""mono " & BoardExe() & " COM97""", "COM97")
-        Dim f = MainForm()
+        Dim socat = StartBoard("COM97")
+        Dim f = Main
         Try
             f.SerialPort1.PortName = "COM97"
             f.SerialPort1.Open()
-            DataLogInProgress = False
-            DefrostLogInProgress = False
-            rxstate = RX_ENGINE.RX_IDLE
-            Timerstate = T_STATE.TIMER_WAIT_POLLTIME
-            inpacketlen = 0
-            RXTimeout = 250
-            head = 0
-            tail = 0
-            HoldPoll = False
             PollTimer = 1
             f.ObjectsRead.Text = "110"
             f.BoardDateAndTime.Text = ""
-            sizeoftimers = 0
-            obj(84).IntValue = 0
             f.Timer1.Enabled = True
-            Assert.True(WaitFor(Function() obj(84).IntValue = 2 And sizeoftimers = 49 And f.BoardDateAndTime.Text <> "", True))
+            Assert.True(WaitFor(Function() obj(84).IntValue = 2 And sizeoftimers = 49 And f.BoardDateAndTime.Text <> ""))
             Assert.Contains("GEN2 Date and Time: " & Now.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture), f.BoardDateAndTime.Text)
             Assert.Equal(109, CInt(objindex))
         Finally
-            f.Timer1.Enabled = False
-            f.SerialPort1.Close()
-            socat.Kill()
-            File.Delete("COM97")
+            Unplug(socat, "COM97")
         End Try
     End Sub
 

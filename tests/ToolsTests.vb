@@ -1,74 +1,15 @@
 Imports System.ComponentModel
-Imports System.IO
-Imports System.Reflection
-Imports System.Threading
 
 ' J92-J115: Indoor Fan, PWM Channels, Parameters, MODBUS (Generic, Wattnode), Objects, Pool Room Control, Self Test,
 ' Set Air AUX and ICR Sampling windows, through their own handlers, timers and UpdateForm.
 Public Class ToolsTests
-    Implements IDisposable
-
-    Private Shared ReadOnly Forms As ALLETO.My.MyProject.MyForms = Global.ALLETO.My.MyProject.Forms
-    Private ReadOnly objs As BAC_OBJECT() = CType(obj.Clone(), BAC_OBJECT())
-    Private ReadOnly parms As UShort() = CType(eepromparameters.Clone(), UShort())
-
-    ' Each test starts from an empty object table, zero parameters and an empty command queue.
-    Public Sub New()
-        Array.Clear(obj, 0, obj.Length)
-        Array.Clear(eepromparameters, 0, eepromparameters.Length)
-        Queued()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        objs.CopyTo(obj, 0)
-        parms.CopyTo(eepromparameters, 0)
-        Queued()
-    End Sub
-
-    ' Raises an event the way the user's action does (OnClick toggles a CheckBox before Click).
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, Optional ByVal e As EventArgs = Nothing)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {If(e, EventArgs.Empty)})
-    End Sub
+    Inherits CleanTest
 
     ' The window's Load as Show raises it (Show itself is left out: Mono raises Load twice for a form that joins its
     ' MDI parent in Load).
     Private Shared Sub Load(ByVal f As Form)
         Raise(f, "OnLoad")
     End Sub
-
-    Private Shared Sub Choose(ByVal box As ComboBox, ByVal index As Integer)
-        box.SelectedIndex = index
-        Raise(box, "OnSelectionChangeCommitted")
-    End Sub
-
-    Private Shared Sub MouseUp(ByVal spinner As Control)
-        Raise(spinner, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
-    End Sub
-
-    ' Commands queued before the first box of Answer was answered (timers of windows other tests left open may add
-    ' theirs while a box waits, so Answer takes them off the queue there).
-    Private Shared beforeBox As List(Of String)
-
-    ' Runs action and answers each message box it shows with the given button (Mono's box is a MessageBoxForm);
-    ' returns the last box's title, Nothing when none was shown. What is pending is handled first (so it ends no
-    ' box early) and the queue emptied.
-    Private Shared Function Answer(ByVal result As DialogResult, ByVal action As Action) As String
-        Dim title As String = Nothing
-        Application.DoEvents()
-        Queued()
-        Using t As New System.Windows.Forms.Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(o) o.GetType().Name = "MessageBoxForm").ToList()
-                                       If title Is Nothing Then beforeBox = Queued()
-                                       title = box.Text
-                                       box.DialogResult = result
-                                   Next
-                               End Sub
-            t.Start()
-            action()
-        End Using
-        Return title
-    End Function
 
     '---------------------------------------------------------------- frmIndoorFan
 
@@ -168,8 +109,9 @@ Public Class ToolsTests
     ' parameters change.
     <Fact>
     Public Sub J96_raw_parameter_rows_after_Yes()
-        Dim f As frmParameters = Nothing
-        Assert.Equal("System Parameters", Answer(DialogResult.Yes, Sub() f = New frmParameters()))
+        Answer("Yes")
+        Dim f As New frmParameters()
+        Assert.Equal({"System Parameters"}, Answered)
         Using f
             eepromparameters(0) = 20 : eepromparameters(210) = 7
             sizeofparameters = 212
@@ -182,8 +124,8 @@ Public Class ToolsTests
 
     <Fact>
     Public Sub Parameters_window_closes_when_the_warning_is_not_accepted()
-        Dim f As frmParameters = Nothing
-        Answer(DialogResult.No, Sub() f = New frmParameters())
+        Answer("No")
+        Dim f As New frmParameters()
         Load(f)
         Assert.True(f.IsDisposed)
         Assert.Equal(0, f.ParameterList.Rows.Count)
@@ -192,13 +134,16 @@ Public Class ToolsTests
 
     <Fact>
     Public Sub J97_J98_editing_a_value_writes_that_row_then_reads_all()
-        Dim f As frmParameters = Nothing
-        Answer(DialogResult.Yes, Sub() f = New frmParameters())
-        Using f
+        Answer("Yes")
+        Using f As New frmParameters()
             Load(f)
             f.ParameterList.Item(1, 28).Value = "90"
-            Assert.Equal("System Parameters", Answer(DialogResult.OK, Sub() Raise(f.ParameterList, "OnCellEndEdit", New DataGridViewCellEventArgs(1, 28))))
-            Assert.Equal({"WP 28 90", "RP"}, beforeBox.Take(2))
+            Queued()
+            Answer("OK")
+            Raise(f.ParameterList, "OnCellEndEdit", New DataGridViewCellEventArgs(1, 28))
+            Assert.Equal({"System Parameters"}, Answered)
+            Assert.Equal({"WP 28 90", "RP"}, BeforeBox.Take(2))
+            Assert.Equal(BeforeBox, Queued())
             Raise(f.SYNCParameters, "OnClick")
             Assert.Equal({"RP"}, Queued())
         End Using
@@ -225,11 +170,8 @@ Public Class ToolsTests
     ' (board.txt) come back through LoadModbusRegisters into the three lists.
     <Fact>
     Public Sub J100_Read_Registers_lists_the_boards_registers()
-        File.Delete("COM61")
-        Dim socat = Process.Start(New ProcessStartInfo("socat", "pty,link=COM61,raw,echo=0 EXEC:""mono " & BoardExe() & " COM61""") With {.UseShellExecute = False})
-        Dim main = Forms.frmJALNODEXMain
+        Dim socat = StartBoard("COM61")
         Try
-            Assert.True(WaitFor(Function() File.Exists("COM61")))
             Dim f = Forms.frmModbusGeneric
             Load(f)
             Queued()
@@ -240,11 +182,9 @@ Public Class ToolsTests
             Raise(f.ReadButton, "OnClick")
             Raise(f.UpdateValuesTimer, "OnTick")
             Assert.Equal("WM 3 7 1208 13", f.CommandBox.Text)
-            main.SerialPort1.PortName = "COM61"
-            main.SerialPort1.Open()
-            DataLogInProgress = False : DefrostLogInProgress = False : HoldPoll = False : ModbusRegistersReady = False
-            rxstate = RX_ENGINE.RX_IDLE : Timerstate = T_STATE.TIMER_WAIT_POLLTIME : inpacketlen = 0 : RXTimeout = 250
-            main.Timer1.Enabled = True
+            Main.SerialPort1.PortName = "COM61"
+            Main.SerialPort1.Open()
+            Main.Timer1.Enabled = True
             Assert.True(WaitFor(Function()
                                     f.UpdateForm()
                                     Return f.SingleUnsigned.Items.Count = 13
@@ -254,14 +194,7 @@ Public Class ToolsTests
             Assert.Equal(7, f.DoubleData.Items.Count)
             Assert.Equal(4200L * 65536, CLng(f.DoubleData.Items(0)))
         Finally
-            main.Timer1.Enabled = False
-            main.SerialPort1.Close()
-            Forms.frmModbusGeneric.Close()
-            socat.Kill()
-            socat.WaitForExit()
-            File.Delete("COM61")
-            File.Delete("COM61.usbid")
-            Queued()
+            Unplug(socat, "COM61")
         End Try
     End Sub
 
@@ -330,7 +263,7 @@ Public Class ToolsTests
 
     <Fact>
     Public Sub J104_object_table_shows_name_type_value_and_status_flags()
-        Forms.frmJALNODEXMain.ObjectsRead.Text = "110"
+        Main.ObjectsRead.Text = "110"
         obj(1).objType = BACNET_OBJECT_TYPE.OBJECT_BINARY_INPUT : obj(1).BoolValue = True
         obj(56).SingleValue = 21.46F
         obj(84).objType = BACNET_OBJECT_TYPE.OBJECT_INTEGER_VALUE : obj(84).IntValue = 2
@@ -374,7 +307,9 @@ Public Class ToolsTests
         Using f As New frmPoolRoomControl()
             Load(f)
             Queued()
-            Assert.Equal("Set BAPISTAT4 Defaults", Answer(DialogResult.Yes, Sub() Raise(f.ConfigureBAPISTAT4, "OnClick")))
+            Answer("Yes")
+            Raise(f.ConfigureBAPISTAT4, "OnClick")
+            Assert.Equal({"Set BAPISTAT4 Defaults"}, Answered)
             Assert.False(f.Enabled)
             For tick = 0 To 7
                 Raise(f.ConfigTimer, "OnTick")
@@ -391,7 +326,8 @@ Public Class ToolsTests
         Using f As New frmPoolRoomControl()
             Load(f)
             Queued()
-            Answer(DialogResult.Yes, Sub() Raise(f.SetDefaultsButton, "OnClick"))
+            Answer("Yes")
+            Raise(f.SetDefaultsButton, "OnClick")
             For tick = 0 To 2
                 Raise(f.DefaultsTimer, "OnTick")
             Next
@@ -425,9 +361,11 @@ Public Class ToolsTests
             f.A_RoomTemp.Checked = False
             Queued()
             f.RoomTemp.Text = "95"
-            Assert.NotNull(Answer(DialogResult.OK, Sub() Raise(f.RoomTemp, "OnValidating", New CancelEventArgs())))
-            Assert.Equal("OS 107 1", beforeBox.First())
-            Assert.Empty(Queued())
+            Answer("OK")
+            Raise(f.RoomTemp, "OnValidating", New CancelEventArgs())
+            Assert.NotEmpty(Answered)
+            Assert.Equal("OS 107 1", BeforeBox.First())
+            Assert.Equal(BeforeBox, Queued())
             Assert.Equal("0", f.RoomTemp.Text)
         End Using
     End Sub
@@ -471,7 +409,7 @@ Public Class ToolsTests
 
     ' Results in: obj(102) bit 13 (testing) and 14 (done), obj(103) tests run, obj(100) bit n = row n failed.
     Private Shared Sub SelfTestResults()
-        Forms.frmJALNODEXMain.ObjectsRead.Text = "110"
+        Main.ObjectsRead.Text = "110"
         obj(102).IntValue = (1 << 13) Or (1 << 14)
         obj(103).IntValue = 36
         obj(100).IntValue = 1 << 1
@@ -572,23 +510,4 @@ Public Class ToolsTests
         Assert.True(f.IsDisposed)
     End Sub
 
-    '----------------------------------------------------------------
-
-    Private Shared Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
-        Dim deadline As DateTime = Now.AddSeconds(15)
-        Do Until condition()
-            If Now > deadline Then Return False
-            Application.DoEvents()
-            Thread.Sleep(5)
-        Loop
-        Return True
-    End Function
-
-    Private Shared Function BoardExe() As String
-        Dim folder = AppDomain.CurrentDomain.BaseDirectory
-        Do Until Directory.Exists(Path.Combine(folder, "stubs", "Gen2Board"))
-            folder = Path.GetDirectoryName(folder.TrimEnd("/"c))
-        Loop
-        Return Path.Combine(folder, "stubs", "Gen2Board", "bin", "Debug", "net48", "Gen2Board.exe")
-    End Function
 End Class
