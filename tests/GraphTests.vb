@@ -1,18 +1,17 @@
-Imports System.Linq
-Imports System.Reflection
-
 ' Graph windows J22-J27, J30-J35, J43-J49: each UpdateForm appends the current object values to its
 ' series (the value the board sent, through the form's own labels and units); CLEAR empties them.
 Public Class GraphTests
+    Inherits CleanTest
 
-    ' Fahrenheit/PSIG, model 0, no sensor faults, mode 0: the state the tests below start from.
-    Public Sub New()
-        eepromparameters(0) = 0
-        eepromparameters(6) = 0
-        eepromparameters(9) = 0
-        obj(82).IntValue = 0
-        obj(84).IntValue = 0
-    End Sub
+    ' One refresh of a new window of the graph type form with the current values: the last point of each named
+    ' series of its chart.
+    Private Shared Function Plot(ByVal form As Type, ByVal chart As String, ByVal ParamArray series() As String) As Double()
+        Using f = CType(Activator.CreateInstance(form), Form)
+            CObj(f).UpdateForm()
+            Dim c As Object = f.Controls.Find(chart, True)(0)
+            Return series.Select(Function(name) CDbl(c.Series(name).Points(c.Series(name).Points.Count - 1).YValues(0))).ToArray()
+        End Using
+    End Function
 
     <Fact>
     Public Sub J22_ControlSignalsPlotsY1()
@@ -75,42 +74,27 @@ Public Class GraphTests
     Public Sub J27_VaporLinesPlotsBothLines()
         obj(37).SingleValue = 55.5
         obj(38).SingleValue = 48.5
-        Using f As New frmGraphVaporLines
-            f.UpdateForm()
-            Assert.Equal(55.5, f.Chart1.Series("Vapor Line 1").Points.Last().YValues(0))
-            Assert.Equal(48.5, f.Chart1.Series("Vapor Line 2").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({55.5, 48.5}, Plot(GetType(frmGraphVaporLines), "Chart1", "Vapor Line 1", "Vapor Line 2"))
     End Sub
 
     <Fact>
     Public Sub J30_IndoorFanPlotsSpeedAndRpm()
         obj(83).SingleValue = 60.5
         obj(55).SingleValue = 1200
-        Using f As New frmGraphIndoorFan
-            f.UpdateForm()
-            Assert.Equal(60.5, f.Chart1.Series("Fan Speed").Points.Last().YValues(0))
-            Assert.Equal(1200.0, f.Chart1.Series("RPM").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({60.5, 1200.0}, Plot(GetType(frmGraphIndoorFan), "Chart1", "Fan Speed", "RPM"))
     End Sub
 
     <Fact>
     Public Sub J31_OutdoorFanPlotsSpeedAndSuctionPressure()
         obj(63).SingleValue = 70.5
         obj(51).SingleValue = 80.5              ' mode 0 plots suction pressure
-        Using f As New frmGraphOutdoorFan
-            f.UpdateForm()
-            Assert.Equal(70.5, f.Chart1.Series("Fan Speed").Points.Last().YValues(0))
-            Assert.Equal(80.5, f.Chart1.Series("Refrigerant Pressure").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({70.5, 80.5}, Plot(GetType(frmGraphOutdoorFan), "Chart1", "Fan Speed", "Refrigerant Pressure"))
     End Sub
 
     <Fact>
     Public Sub J32_OutdoorTempPlotsTemperature()
         obj(39).SingleValue = 45.5
-        Using f As New frmGraphOutdoorTemp
-            f.UpdateForm()
-            Assert.Equal(45.5, f.Chart1.Series("Outdoor Temperature").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({45.5}, Plot(GetType(frmGraphOutdoorTemp), "Chart1", "Outdoor Temperature"))
     End Sub
 
     <Fact>
@@ -137,22 +121,14 @@ Public Class GraphTests
     Public Sub J34_PoolRoomPlotsTemperatureAndHumidity()
         obj(107).SingleValue = 82.5
         obj(108).SingleValue = 55.5
-        Using f As New frmGraphPoolRoomTemperatureHumidity
-            f.UpdateForm()
-            Assert.Equal(82.5, f.Chart1.Series("Pool Room Temperature").Points.Last().YValues(0))
-            Assert.Equal(55.5, f.Chart1.Series("Pool Room Humidity").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({82.5, 55.5}, Plot(GetType(frmGraphPoolRoomTemperatureHumidity), "Chart1", "Pool Room Temperature", "Pool Room Humidity"))
     End Sub
 
     <Fact>
     Public Sub J35_DischargeVsHotTankPlotsBoth()
         obj(42).SingleValue = 120.5
         obj(52).SingleValue = 250
-        Using f As New frmGraphDischargeVsHotTank
-            f.UpdateForm()
-            Assert.Equal(120.5, f.Chart1.Series("Hot Tank").Points.Last().YValues(0))
-            Assert.Equal(250.0, f.Chart1.Series("Discharge Pressure").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({120.5, 250.0}, Plot(GetType(frmGraphDischargeVsHotTank), "Chart1", "Hot Tank", "Discharge Pressure"))
     End Sub
 
     <Theory>
@@ -163,34 +139,21 @@ Public Class GraphTests
     <InlineData(GetType(frmGraphPWM4), 66, "PWM4")>
     Public Sub J43toJ47_PwmGraphsPlotTheirChannel(ByVal form As Type, ByVal index As Integer, ByVal series As String)
         obj(index).SingleValue = 37.5
-        Using f As Form = CType(Activator.CreateInstance(form), Form)
-            Dim window As Object = f
-            window.UpdateForm()
-            Dim chart As Object = f.Controls("Chart1")
-            Dim points As Object = chart.Series(series).Points
-            Assert.Equal(37.5, points(points.Count - 1).YValues(0))
-        End Using
+        Assert.Equal({37.5}, Plot(form, "Chart1", series))
     End Sub
 
     <Fact>
     Public Sub J48_InputPowerPlotsWattnodeValues()
-        Dim wattnode = Global.ALLETO.My.MyProject.Forms.frmModbusWattnode
+        Dim wattnode = Forms.frmModbusWattnode
         wattnode.InputPower.Text = "1500"
         wattnode.Voltage.Text = "240"
-        Using f As New frmGraphInputPower
-            f.UpdateForm()
-            Assert.Equal(1500.0, f.Chart1.Series("Input Power").Points.Last().YValues(0))
-            Assert.Equal(240.0, f.Chart1.Series("Line Voltage").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({1500.0, 240.0}, Plot(GetType(frmGraphInputPower), "Chart1", "Input Power", "Line Voltage"))
     End Sub
 
     <Fact>
     Public Sub J49_BACnetTimeoutPlotsTimer43()
         SysTimers(43) = 75
-        Using f As New frmGraphBACnetTimeout
-            f.UpdateForm()
-            Assert.Equal(75.0, f.Chart1.Series("BACnet Timeout").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({75.0}, Plot(GetType(frmGraphBACnetTimeout), "Chart1", "BACnet Timeout"))
     End Sub
 
     <Fact>
@@ -199,8 +162,7 @@ Public Class GraphTests
             f.UpdateForm()
             f.UpdateForm()
             obj(83).SingleValue = 33.5
-            ' The button's Click, as a mouse click raises it (PerformClick needs a shown MDI parent).
-            GetType(Button).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f.ClearButton, {EventArgs.Empty})
+            Raise(f.ClearButton, "OnClick")             ' as a mouse click does (PerformClick needs a shown MDI parent)
             Assert.Equal(1, f.Chart1.Series("Fan Speed").Points.Count)
             Assert.Equal(1, f.Chart1.Series("RPM").Points.Count)
             Assert.Equal(33.5, f.Chart1.Series("Fan Speed").Points.Last().YValues(0))

@@ -1,62 +1,26 @@
 Imports System.ComponentModel
-Imports System.Reflection
 
 ' J120-J127 (Stage Stats, System Timers, Water Lines, Commercial W Operation, Jumpers) through each window's own
 ' code, and the graph windows (J22-J49) as the main window's Graphs menu opens them and its refresh fills them.
 Public Class MiscWindowsTests
-    Implements IDisposable
+    Inherits CleanTest
 
-    Private Shared ReadOnly Forms As ALLETO.My.MyProject.MyForms = Global.ALLETO.My.MyProject.Forms
-
-    ' Fahrenheit/PSIG, no sensor faults or alarms, all four water line sensors fitted, an empty queue.
+    ' All four water line sensors fitted.
     Public Sub New()
-        eepromparameters(6) = 0
         eepromparameters(9) = &HF0
-        obj(OBJECT_INDEX_E.TS_FAULTS).IntValue = 0
-        obj(OBJECT_INDEX_E.PERM_ALARMS1).IntValue = 0
-        SkipSave = False
-        head = 0
-        tail = 0
-    End Sub
-
-    ' Hidden again after each test: under Mono a window that sets its MdiParent in Load while the main window is
-    ' shown can be disposed again right after it opens, which other classes' tests that reopen windows would meet.
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Forms.frmJALNODEXMain.Hide()
     End Sub
 
     ' The main window shown, as the windows' buttons and menu items need; the window itself shown as the menu does.
-    Private Shared Function Shown(Of T As Form)(ByVal f As T) As T
-        Forms.frmJALNODEXMain.Show()
-        f.Show()
-        Application.DoEvents()
-        Queued()
-        Return f
-    End Function
-
-    ' Raises a control's event the way the user's click, double-click or leaving a box does.
-    Private Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-    End Sub
-
-    ' Answers the message boxes shown meanwhile, which would wait for a user: the first named button a box offers.
-    ' While a box waits, other windows' delayed read-backs may queue an RP of their own.
-    Private Shared Function Answering(ByVal ParamArray buttons() As String) As Timer
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               For Each box In Application.OpenForms.OfType(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                   box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) buttons.Contains(b.Text))?.PerformClick()
-                               Next
-                           End Sub
-        t.Start()
-        Return t
+    Private Shared Function ShownInMain(Of T As Form)(ByVal f As T) As T
+        Main.Show()
+        Return Shown(f)
     End Function
 
     ' J120: opening reads the parameters; the view shows starts, run hours and their ratio.
     <Fact>
     Public Sub J120_StageStats_reads_the_parameters_and_shows_starts_per_run_hour()
-        Dim f = Shown(Forms.frmStageStats)
-        Raise(f, "OnLoad", EventArgs.Empty)
+        Dim f = ShownInMain(Forms.frmStageStats)
+        Raise(f, "OnLoad")
         Assert.Equal({"RP"}, Queued())
         eepromparameters(100) = 250
         eepromparameters(99) = 10
@@ -75,20 +39,18 @@ Public Class MiscWindowsTests
     ' J121: Yes zeroes stage 1's starts and run hours, then the parameters are read back.
     <Fact>
     Public Sub J121_Reset_stage_1_stats_writes_0_to_starts_and_hours_and_reads_back()
-        Dim f = Shown(Forms.frmStageStats)
-        Using Answering("Yes", "OK")
-            f.ResetStage1Button.PerformClick()
-        End Using
+        Dim f = ShownInMain(Forms.frmStageStats)
+        Answer("Yes", "OK")
+        f.ResetStage1Button.PerformClick()
         Dim sent = Queued()
         Assert.Equal({"WP 100 0", "WP 99 0", "RP"}, sent.Skip(sent.IndexOf("WP 100 0")).Take(3))
     End Sub
 
     <Fact>
     Public Sub Answering_No_leaves_the_stage_2_stats_and_only_reads_back()
-        Dim f = Shown(Forms.frmStageStats)
-        Using Answering("No", "OK")
-            f.ResetStage2Button.PerformClick()
-        End Using
+        Dim f = ShownInMain(Forms.frmStageStats)
+        Answer("No", "OK")
+        f.ResetStage2Button.PerformClick()
         Dim sent = Queued()
         Assert.DoesNotContain(sent, Function(c) c.StartsWith("WP"))
         Assert.Contains("RP", sent)
@@ -108,7 +70,7 @@ Public Class MiscWindowsTests
     ' J122: row i shows timer i of the RT reply, in minutes, or in hours for the run times and count reductions.
     <Fact>
     Public Sub J122_SystemTimers_shows_each_timer_of_the_RT_reply_in_its_row()
-        Dim f = Shown(Forms.frmSystemTimers)
+        Dim f = ShownInMain(Forms.frmSystemTimers)
         ReadTimers(Enumerable.Range(0, 49).Select(Function(i) If(i = 2, 3725, i)))
         f.UpdateForm()
         Assert.Equal("Wait to Defrost", f.TimersList(0, 10).Value)
@@ -119,7 +81,7 @@ Public Class MiscWindowsTests
 
     <Fact>
     Public Sub SystemTimers_shows_no_more_timers_than_its_49_rows()
-        Dim f = Shown(Forms.frmSystemTimers)
+        Dim f = ShownInMain(Forms.frmSystemTimers)
         ReadTimers(Enumerable.Range(100, 50))
         f.UpdateForm()
         Assert.Equal(49, sizeoftimers)
@@ -129,7 +91,7 @@ Public Class MiscWindowsTests
     ' J123: a double-click expires the row's own timer (10 s, Hold Valves 35 s); rows without a case send nothing.
     <Fact>
     Public Sub J123_Double_click_on_a_timer_row_queues_WT_for_that_timer()
-        Dim f = Shown(Forms.frmSystemTimers)
+        Dim f = ShownInMain(Forms.frmSystemTimers)
         For row = 0 To 48
             f.TimersList.CurrentCell = f.TimersList(0, row)
             Raise(f.TimersList, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, row))
@@ -141,7 +103,7 @@ Public Class MiscWindowsTests
     ' J124: the four temperatures and each loop's difference; a sensor not fitted shows NC and no difference.
     <Fact>
     Public Sub J124_WaterLines_shows_the_temperatures_and_deltas()
-        Dim f = Shown(Forms.frmWater_Lines)
+        Dim f = ShownInMain(Forms.frmWater_Lines)
         obj(43).SingleValue = 50
         obj(44).SingleValue = 44
         obj(41).SingleValue = 110
@@ -157,25 +119,24 @@ Public Class MiscWindowsTests
     ' J125: Man takes the sensor out of service and the typed °C value goes to the board in °F.
     <Fact>
     Public Sub J125_Manual_outdoor_IN_temperature_is_sent_in_F()
-        Dim f = Shown(Forms.frmWater_Lines)
+        Dim f = ShownInMain(Forms.frmWater_Lines)
         eepromparameters(6) = 1 << 9                ' metric
         f.A_O_IN.Checked = True
-        Raise(f.A_O_IN, "OnClick", EventArgs.Empty)
+        Raise(f.A_O_IN, "OnClick")
         f.O_IN.Text = "20"
         Raise(f.O_IN, "OnValidating", New CancelEventArgs)
         Assert.Equal({"OS 43 1", "OP 43 68"}, Queued())
-        Raise(f.A_O_IN, "OnClick", EventArgs.Empty)
+        Raise(f.A_O_IN, "OnClick")
         Assert.Equal({"OS 43 0"}, Queued())
     End Sub
 
     <Fact>
     Public Sub Water_line_entries_out_of_range_or_in_Auto_send_nothing()
-        Dim f = Shown(Forms.frmWater_Lines)
+        Dim f = ShownInMain(Forms.frmWater_Lines)
         f.A_I_OUT.Checked = False
         f.I_OUT.Text = "301"
-        Using Answering("OK")
-            Raise(f.I_OUT, "OnValidating", New CancelEventArgs)
-        End Using
+        Answer("OK")
+        Raise(f.I_OUT, "OnValidating", New CancelEventArgs)
         f.A_I_OUT.Checked = True
         f.I_OUT.Text = "120"
         Raise(f.I_OUT, "OnValidating", New CancelEventArgs)
@@ -284,8 +245,6 @@ Public Class MiscWindowsTests
             CType(w.Controls.Find("ClearButton", True)(0), Button).PerformClick()
         Next
         Assert.Equal(names, names.Where(Function(n, i) Points(windows(i)).All(Function(count) count <= 1)))
-        Forms.frmModbusWattnode.AutoRefresh.SelectedIndex = 0       ' the power graph turned on its polling
-        Queued()
     End Sub
 
 End Class
