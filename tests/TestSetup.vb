@@ -20,21 +20,21 @@ Module TestSetup
         End Get
     End Property
 
-    ' Starts a test as the program starts: every window but the main window closed as the user closes it, so that the
-    ' test meets fresh windows and no timer of an earlier test's window queues anything; the main window hidden with
-    ' its timers stopped; the board's tables and the flags tests change as at start-up; the reply engine idle and the
-    ' command queue empty.
+    ' Starts a test as the program starts: every window but the main window closed as the user closes it, with its
+    ' timers stopped first (some windows keep them running once closed), so that the test meets fresh windows and no
+    ' timer of an earlier test's window queues anything; the main window hidden with its timers stopped; the board's
+    ' tables and the flags tests change as at start-up; the reply engine idle and the command queue empty.
     Sub StartClean()
         answering?.Dispose()
-        For Each f In Forms.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance).Select(Function(x) TryCast(x.GetValue(Forms), Form)).ToList()
-            If f Is Nothing OrElse f.IsDisposed OrElse TypeOf f Is frmJALNODEXMain Then Continue For
-            Shut(f)
-            f.Dispose()                         ' a window never shown has no window to close
+        For pass = 1 To 3                       ' closing one window may open another (SendReadParameters does)
+            For Each f In OpenWindows()
+                StopTimers(f)
+                Shut(f)
+                f.Dispose()                     ' a window never shown has no window to close
+            Next
         Next
         Main.Hide()
-        For Each t In GetType(frmJALNODEXMain).GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Select(Function(x) x.GetValue(Main)).OfType(Of System.Windows.Forms.Timer)()
-            t.Enabled = False
-        Next
+        StopTimers(Main)
         Main.ManualOverrideButton.Checked = False
         Main.ObjectsRead.Text = "0"
         Main.JALNODEXMainAlarmsList.Items.Clear()
@@ -60,6 +60,18 @@ Module TestSetup
         RXTimeout = 250
         head = 0
         tail = 0
+    End Sub
+
+    ' The windows other than the main window that exist (shown or not).
+    Private Function OpenWindows() As List(Of Form)
+        Return Forms.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance).Select(Function(x) TryCast(x.GetValue(Forms), Form)).
+            Where(Function(f) f IsNot Nothing AndAlso Not f.IsDisposed AndAlso TypeOf f IsNot frmJALNODEXMain).ToList()
+    End Function
+
+    Private Sub StopTimers(ByVal f As Form)
+        For Each t In f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Select(Function(x) x.GetValue(f)).OfType(Of System.Windows.Forms.Timer)()
+            t.Enabled = False
+        Next
     End Sub
 
     ' A board of the given model whose parameters are held.
@@ -193,6 +205,14 @@ Module TestSetup
     ' itself in COMn.usbid.
     Function StartBoard(ByVal port As String) As Process
         Return StartSocat("pty,link=" & port & ",raw,echo=0 EXEC:""mono " & BoardExe() & " " & port & """", port, port & ".usbid")
+    End Function
+
+    ' The board stand-in behind port, with the main window's port opened on it (polling not started).
+    Function PlugIn(ByVal port As String) As Process
+        Dim socat = StartBoard(port)
+        Main.SerialPort1.PortName = port
+        Main.SerialPort1.Open()
+        Return socat
     End Function
 
     ' Polling stopped, the main window's port closed and socat ended; its ports (and what a board left beside them)
