@@ -11,6 +11,13 @@ Public Class ConfigurationTests
         Return Shown(Forms.frmConfiguration)
     End Function
 
+    ' The page opened, then the board's parameters read into it.
+    Private Shared Function OpenRead() As frmConfiguration
+        Dim f = OpenConfiguration()
+        ReadParameters(f)
+        Return f
+    End Function
+
     ' The parameters of a two-stage W-WH Commercial board as RP reads them, shown by the page.
     Private Shared Sub ReadParameters(f As frmConfiguration)
         BoardParameters()
@@ -60,8 +67,7 @@ Public Class ConfigurationTests
 
     <Fact>
     Public Sub Loading_the_controls_sends_nothing_to_the_board()
-        Dim f = OpenConfiguration()
-        ReadParameters(f)
+        Dim f = OpenRead()
         Application.DoEvents()
         Assert.Empty(Queued())
         Assert.False(f.DelayChangeReadParametersTimer.Enabled)
@@ -81,8 +87,7 @@ Public Class ConfigurationTests
 
     <Fact>
     Public Sub J52_Choosing_a_size_writes_its_index_and_size_defaults()
-        Dim f = OpenConfiguration()
-        ReadParameters(f)
+        Dim f = OpenRead()
         Choose(f.ModelSizeDropBox, "100")
         Dim sent = Queued()
         Assert.Equal("WP 1 13", sent.First())
@@ -91,24 +96,21 @@ Public Class ConfigurationTests
 
     <Fact>
     Public Sub J53_Choosing_a_function_writes_parameter_2_and_the_bit_words()
-        Dim f = OpenConfiguration()
-        ReadParameters(f)
+        Dim f = OpenRead()
         Choose(f.ModelFunctionDropBox, "HW")
         Assert.Equal({"WP 2 1", "WP 30 0", "WP 6 4096", "WP 9 0", "WP 8 1", "RP"}, Queued().ToArray())
     End Sub
 
     <Fact>
     Public Sub J54_Choosing_hydronic_priority_sets_bit_0_of_parameter_6()
-        Dim f = OpenConfiguration()
-        ReadParameters(f)
+        Dim f = OpenRead()
         Choose(f.AirHydPriorityDropBox, "Hydronic")
         Assert.Equal({"WP 6 4097", "RP"}, Queued().ToArray())
     End Sub
 
     <Fact>
     Public Sub J55_An_alarm_enable_button_toggles_its_bit()
-        Dim f = OpenConfiguration()
-        ReadParameters(f)
+        Dim f = OpenRead()
         Raise(f.PM2EnableButton, "OnClick")
         Assert.Equal({"WP 8 3", "RP"}, Queued().ToArray())
     End Sub
@@ -135,8 +137,7 @@ Public Class ConfigurationTests
 
     <Fact>
     Public Sub J57_Stage_1_enable_toggles_bit_8_and_sets_bit_10()
-        Dim f = OpenConfiguration()
-        ReadParameters(f)
+        Dim f = OpenRead()
         eepromparameters(7) = 0
         Raise(f.Stage1EnableChkBox, "OnClick")
         Assert.Equal({"WP 7 256", "WP 7 1280", "RP"}, Queued().ToArray())

@@ -59,10 +59,7 @@ Public Class GraphTests
         eepromparameters(156) = 500             ' full EEV steps, the divisor of the reference %
         obj(70).SingleValue = 42.5
         obj(71).SingleValue = 35.5
-        Using f As New frmGraphEEV
-            f.UpdateForm()
-            Assert.Equal(42.5, f.EEV1Chart.Series("EEV1 Position").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({42.5}, Plot(GetType(frmGraphEEV), "EEV1Chart", "EEV1 Position"))
         Using f As New frmGraphEEV2
             f.EEV2PositionChkBox.Checked = True
             f.UpdateForm()
@@ -104,17 +101,8 @@ Public Class GraphTests
         obj(42).SingleValue = 60.5
         obj(43).SingleValue = 40.5
         obj(44).SingleValue = 45.5
-        Using f As New frmGraphWaterLinesID
-            f.UpdateForm()
-            Assert.Equal(50.5, f.IndoorChart.Series("Indoor IN").Points.Last().YValues(0))
-            Assert.Equal(60.5, f.IndoorChart.Series("Indoor OUT").Points.Last().YValues(0))
-            Assert.Equal(10.0, f.IndoorChart.Series("Indoor Delta T").Points.Last().YValues(0))
-        End Using
-        Using f As New frmGraphWaterLinesOD
-            f.UpdateForm()
-            Assert.Equal(40.5, f.OutdoorChart.Series("Outdoor IN").Points.Last().YValues(0))
-            Assert.Equal(5.0, f.OutdoorChart.Series("Outdoor Delta T").Points.Last().YValues(0))
-        End Using
+        Assert.Equal({50.5, 60.5, 10.0}, Plot(GetType(frmGraphWaterLinesID), "IndoorChart", "Indoor IN", "Indoor OUT", "Indoor Delta T"))
+        Assert.Equal({40.5, 5.0}, Plot(GetType(frmGraphWaterLinesOD), "OutdoorChart", "Outdoor IN", "Outdoor Delta T"))
     End Sub
 
     <Fact>

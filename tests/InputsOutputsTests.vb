@@ -186,11 +186,9 @@ Public Class InputsOutputsTests
     ' the table with °C added, then gives polling back.
     <Fact>
     Public Sub J83_Load_downloads_the_defrost_log_from_the_board()
-        Dim socat = StartBoard("COM94")
+        Dim socat = PlugIn("COM94")
         Dim f = Forms.frmDefrostHistory
         Try
-            Main.SerialPort1.PortName = "COM94"
-            Main.SerialPort1.Open()
             PollTimer = 15
             Raise(f.RefreshButton, "OnClick")
             Main.Timer1.Enabled = True

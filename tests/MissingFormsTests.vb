@@ -92,11 +92,9 @@ Public Class MissingFormsTests
     ' "L:" mark, counts them and hands the port back to polling and graph refresh.
     <Fact>
     Public Sub Datalog_download_lists_the_boards_records_and_ends()
-        Dim socat = StartBoard("COM96")
+        Dim socat = PlugIn("COM96")
         Dim f = Forms.frmDatalog
         Try
-            Main.SerialPort1.PortName = "COM96"
-            Main.SerialPort1.Open()
             Main.GraphRefreshTimer.Enabled = True
             PushComd("RL", "RL")
             Main.Timer1.Enabled = True

@@ -152,11 +152,9 @@ Public Class PacketTests
     ' the status strip, the system timers and the objects.
     <Fact>
     Public Sub Polling_reads_clock_timers_and_objects_from_the_board()
-        Dim socat = StartBoard("COM97")
+        Dim socat = PlugIn("COM97")
         Dim f = Main
         Try
-            f.SerialPort1.PortName = "COM97"
-            f.SerialPort1.Open()
             PollTimer = 1
             f.ObjectsRead.Text = "110"
             f.BoardDateAndTime.Text = ""

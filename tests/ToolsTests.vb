@@ -170,7 +170,7 @@ Public Class ToolsTests
     ' (board.txt) come back through LoadModbusRegisters into the three lists.
     <Fact>
     Public Sub J100_Read_Registers_lists_the_boards_registers()
-        Dim socat = StartBoard("COM61")
+        Dim socat = PlugIn("COM61")
         Try
             Dim f = Forms.frmModbusGeneric
             Load(f)
@@ -182,8 +182,6 @@ Public Class ToolsTests
             Raise(f.ReadButton, "OnClick")
             Raise(f.UpdateValuesTimer, "OnTick")
             Assert.Equal("WM 3 7 1208 13", f.CommandBox.Text)
-            Main.SerialPort1.PortName = "COM61"
-            Main.SerialPort1.Open()
             Main.Timer1.Enabled = True
             Assert.True(WaitFor(Function()
                                     f.UpdateForm()
