@@ -43,7 +43,7 @@ Public Class MiscWindowsTests
         Answer("Yes", "OK")
         f.ResetStage1Button.PerformClick()
         Dim sent = Queued()
-        Assert.Equal({"WP 100 0", "WP 99 0", "RP"}, sent.Skip(sent.IndexOf("WP 100 0")).Take(3))
+        Assert.Equal({"WP 100 0", "WP 99 0", "RP"}, sent)
     End Sub
 
     <Fact>
