@@ -13,6 +13,7 @@ Partial Public Class frmJALNODEXMain
 
     Private Sub MdiChildAdded(sender As Object, e As ControlEventArgs)
         Dim child As Control = e.Control
+        PassUpDownMouseUp(child)
         Dim windows As New List(Of IntPtr)
         If child.IsHandleCreated Then windows.Add(child.Handle)
         AddHandler child.HandleCreated, Sub() windows.Add(child.Handle)
