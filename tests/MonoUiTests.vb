@@ -44,6 +44,7 @@ Public Class MonoUiTests
             Dim afterY1 = f.DelayChangeReadParametersTimer.Enabled
             SavedBoard.Raise(f.DelayChangeReadParametersTimer, "OnTick")
             Dim sent = Queued()
+            SavedBoard.Raise(f.DelaySendReadParametersTimer, "OnTick")   ' the read-back enables the window again, so it closes
             SavedBoard.Shut(f)
             Assert.True(afterW2)
             Assert.True(afterY1)
