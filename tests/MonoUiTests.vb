@@ -3,8 +3,7 @@ Imports System.Reflection
 ' What a user's mouse does to the windows under Mono, delivered as the window system delivers it: button messages
 ' posted to the control's window and handled by the program's message loop.
 Public Class MonoUiTests
-
-    Private Shared ReadOnly Forms As ALLETO.My.MyProject.MyForms = Global.ALLETO.My.MyProject.Forms
+    Inherits CleanTest
 
     ' Posts a window message to the control's window, as the window system does with the user's mouse and keys.
     Private Shared Sub Post(ByVal target As Control, ByVal message As Integer, ByVal wParam As Integer, ByVal x As Integer, ByVal y As Integer)
@@ -32,41 +31,36 @@ Public Class MonoUiTests
     ' W2 starts the write from its Click, the others from MouseUp; the write sends what the arrows set.
     <Fact>
     Public Sub Clicking_a_spinners_arrow_starts_the_delayed_write()
-        Using board As New SavedBoard(1)
-            SavedBoard.Raise(Forms.frmJALNODEXMain.IndoorFanToolStripMenuItem, "OnClick")
-            Dim f = Forms.frmIndoorFan
-            f.FHS_W2.Value = 600
-            f.FHS_Y1_HEAT.Value = 400
-            ClickArrow(f.FHS_W2, True)
-            Dim afterW2 = f.DelayChangeReadParametersTimer.Enabled
-            f.DelayChangeReadParametersTimer.Enabled = False
-            ClickArrow(f.FHS_Y1_HEAT, False)
-            Dim afterY1 = f.DelayChangeReadParametersTimer.Enabled
-            SavedBoard.Raise(f.DelayChangeReadParametersTimer, "OnTick")
-            Dim sent = Queued()
-            SavedBoard.Raise(f.DelaySendReadParametersTimer, "OnTick")   ' the read-back enables the window again, so it closes
-            SavedBoard.Shut(f)
-            Assert.True(afterW2)
-            Assert.True(afterY1)
-            Assert.Contains("WP 75 350", sent)
-            Assert.Contains("WP 77 650", sent)
-        End Using
+        Board(1)
+        Raise(Main.IndoorFanToolStripMenuItem, "OnClick")
+        Dim f = Forms.frmIndoorFan
+        f.FHS_W2.Value = 600
+        f.FHS_Y1_HEAT.Value = 400
+        ClickArrow(f.FHS_W2, True)
+        Dim afterW2 = f.DelayChangeReadParametersTimer.Enabled
+        f.DelayChangeReadParametersTimer.Enabled = False
+        ClickArrow(f.FHS_Y1_HEAT, False)
+        Dim afterY1 = f.DelayChangeReadParametersTimer.Enabled
+        Raise(f.DelayChangeReadParametersTimer, "OnTick")
+        Dim sent = Queued()
+        Assert.True(afterW2)
+        Assert.True(afterY1)
+        Assert.Contains("WP 75 350", sent)
+        Assert.Contains("WP 77 650", sent)
     End Sub
 
     ' J95 under Mono: Enter in a manual channel's box sends the typed value (the window's KeyPress calls Validate).
     <Fact>
     Public Sub Enter_in_a_box_sends_its_value()
-        Using board As New SavedBoard(20)
-            SavedBoard.Raise(Forms.frmJALNODEXMain.PWMChannelsToolStripMenuItem, "OnClick")
-            Dim f = Forms.frmPWMChannels
-            f.A_PWM_3.Checked = False
-            Click(f.PWM_3, 5, 5)
-            f.PWM_3.Text = "55.5"
-            Post(f.PWM_3, &H102, 13, 0, 0)                  ' WM_CHAR Enter
-            Application.DoEvents()
-            Dim sent = Queued()
-            SavedBoard.Shut(f)
-            Assert.Contains("OP 65 55.5", sent)
-        End Using
+        Board(20)
+        Raise(Main.PWMChannelsToolStripMenuItem, "OnClick")
+        Dim f = Forms.frmPWMChannels
+        f.A_PWM_3.Checked = False
+        Click(f.PWM_3, 5, 5)
+        f.PWM_3.Text = "55.5"
+        Post(f.PWM_3, &H102, 13, 0, 0)                  ' WM_CHAR Enter
+        Application.DoEvents()
+        Dim sent = Queued()
+        Assert.Contains("OP 65 55.5", sent)
     End Sub
 End Class
