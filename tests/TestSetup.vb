@@ -29,6 +29,7 @@ Module TestSetup
         For pass = 1 To 3                       ' closing one window may open another (SendReadParameters does)
             For Each f In OpenWindows()
                 StopTimers(f)
+                f.Enabled = True                ' Mono leaves a disabled window open on Close
                 Shut(f)
                 f.Dispose()                     ' a window never shown has no window to close
             Next
