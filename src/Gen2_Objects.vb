@@ -1107,7 +1107,7 @@ Module Gen2_Objects
 
     ' change parameter value
     Public ModbusQty As Int16
-    Public Function ChangeParameterValue(ByVal index As UInt16, ByVal newvalue As Int16) As String
+    Public Function ChangeParameterValue(ByVal index As UInt16, ByVal newvalue As Integer) As String
         HoldPoll = True
         Dim compose As String
         ' Trim runs after " S" is appended, so it removes the leading space Str gives a

@@ -437,7 +437,7 @@ Partial Public Class frmAlarms
 
             'Change these based on the unit mode
             LowOOutLabel.Enabled = True                ' STANDARD ENABLE
-            LowIOutDisableLED.Visible = False
+            LowOOutDisableLED.Visible = False
 
             ' LOW OUTSIDE AIR TEMP PROTECTION
             HighOOutLabel.Enabled = True

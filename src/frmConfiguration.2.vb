@@ -64,6 +64,13 @@ Partial Class frmConfiguration
         LedO_OUT_Enabled.Image = If(CheckBitParameter(9, 7), GrnOn16.Image, GrnOff16.Image)
 
         MACAddress.Text = eepromparameters(127)
+        ' Parameter 126 is the firmware version times 100, as in the main window's title. The
+        ' cut-outs are shown as stored, in the PSIG their unit labels give.
+        FirmwareVersion.Text = "Firmware V" & FormatNumber(eepromparameters(126) / 100, 2)
+        LPSCutoutHeat.Text = eepromparameters(LPC1_CONTACT)
+        LPSCutoutCool.Text = eepromparameters(LPC2_CONTACT)
+        HPSCutoutHeat.Text = eepromparameters(HPC1_CONTACT)
+        HPSCutoutCool.Text = eepromparameters(HPC2_CONTACT)
         InstanceNo.Text = CInt(eepromparameters(130)) * 65536 + eepromparameters(129)
         ' The serial boxes are filled on the first pass after Load only, so that a later read
         ' (every write on this page makes one) does not overwrite a serial being typed. Parameter

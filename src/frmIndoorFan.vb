@@ -378,21 +378,6 @@ Public Class frmIndoorFan
             FHS_E.Visible = True
             FHS_E_LPS.Visible = True
         End If
-        FHS_G.Text = Val(eepromparameters(74))
-        FHS_Y1_HEAT.Text = Val(eepromparameters(75))
-        FHS_Y2_HEAT.Text = Val(eepromparameters(76))
-        FHS_W2.Text = Val(eepromparameters(77))
-        FHS_Y1_COOL.Text = Val(eepromparameters(78))
-        FHS_Y2_COOL.Text = Val(eepromparameters(79))
-        FHS_AR.Text = Val(eepromparameters(80))
-        ' 0.4719474 converts CFM to L/s. The fixed emergency pairs below follow it: 1200 CFM gives
-        ' 566 L/s and 2000 CFM gives 944 L/s.
-        FHS_G_LPS.Text = Format(Val(FHS_G.Text * 0.4719474), 0)
-        FHS_Y1_HEAT_LPS.Text = Format(Val(FHS_Y1_HEAT.Text * 0.4719474), 0)
-        FHS_Y2_HEAT_LPS.Text = Format(Val(FHS_Y2_HEAT.Text * 0.4719474), 0)
-        FHS_W2_LPS.Text = Format(Val(FHS_W2.Text * 0.4719474), 0)
-        FHS_Y1_COOL_LPS.Text = Format(Val(FHS_Y1_COOL.Text * 0.4719474), 0)
-        FHS_Y2_COOL_LPS.Text = Format(Val(FHS_Y2_COOL.Text * 0.4719474), 0)
         ' Parameter 1 picks the allowed range for each stage and the fixed emergency airflow. Any
         ' other value leaves the designer limits (0..2500, AR 5..20) and the last emergency text
         ' in place.
@@ -488,6 +473,21 @@ Public Class frmIndoorFan
                 FHS_E.Text = 2000
                 FHS_E_LPS.Text = 944
         End Select
+        FHS_G.Text = Val(eepromparameters(74))
+        FHS_Y1_HEAT.Text = Val(eepromparameters(75))
+        FHS_Y2_HEAT.Text = Val(eepromparameters(76))
+        FHS_W2.Text = Val(eepromparameters(77))
+        FHS_Y1_COOL.Text = Val(eepromparameters(78))
+        FHS_Y2_COOL.Text = Val(eepromparameters(79))
+        FHS_AR.Text = Val(eepromparameters(80))
+        ' 0.4719474 converts CFM to L/s. The fixed emergency pairs below follow it: 1200 CFM gives
+        ' 566 L/s and 2000 CFM gives 944 L/s.
+        FHS_G_LPS.Text = Format(Val(FHS_G.Text * 0.4719474), 0)
+        FHS_Y1_HEAT_LPS.Text = Format(Val(FHS_Y1_HEAT.Text * 0.4719474), 0)
+        FHS_Y2_HEAT_LPS.Text = Format(Val(FHS_Y2_HEAT.Text * 0.4719474), 0)
+        FHS_W2_LPS.Text = Format(Val(FHS_W2.Text * 0.4719474), 0)
+        FHS_Y1_COOL_LPS.Text = Format(Val(FHS_Y1_COOL.Text * 0.4719474), 0)
+        FHS_Y2_COOL_LPS.Text = Format(Val(FHS_Y2_COOL.Text * 0.4719474), 0)
     End Sub
     Private Sub DelayChangeReadParameters()
         ' Disabling and re-enabling restarts the countdown, so repeated clicks within 3 s send

@@ -60,6 +60,10 @@ Partial Public Class frmJALNODEXMain
     Private Sub CloseSerialPortTimer_Tick(sender As System.Object, e As System.EventArgs) Handles CloseSerialPortTimer.Tick
         ' The timer is disabled before closing, so the port is closed once per start of the timer.
         CloseSerialPortTimer.Enabled = False
+        ' What is still queued, such as the Z of Leave_Manual_Mode, is written before the port closes.
+        While SerialPort1.IsOpen AndAlso PopComd()
+            SerialPort1.Write(SetPropertyComd & vbCr)
+        End While
         SerialPort1.Close()
 
     End Sub

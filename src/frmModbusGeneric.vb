@@ -166,7 +166,7 @@ Public Class frmModbusGeneric
                 DoubleData.Items.Add("No Data")
             Else
                 If ModbusQty > 1 Then
-                    For x = 0 To ModbusQty - 1 Step 2
+                    For x = 0 To ModbusQty - 2 Step 2
                         Hi = ModbusData(x)
                         Lo = ModbusData(x + 1)
                         ' The first register of each pair is the high word, so Hi = 1 and Lo = 2

@@ -16,6 +16,7 @@ Public Class AlarmsTests
         SysTimers(LOW_PRESS_LIMIT1_CNT_TMR) = 3725
         SysTimers(SHORT_CYCLE_TMR1) = 0
         Main.JALNODEXMainAlarmsList.Items.Add("LPS1 ALARM")
+        eepromparameters(EE_UNIT_MODE) = AC2_MODE           ' a mode with the outdoor limits
         f.UpdateForm()
         Assert.Equal("3", f.LPS1_Count.Text)
         Assert.Equal("OF  5", f.LPSMaxCount.Text)
@@ -23,6 +24,10 @@ Public Class AlarmsTests
         Assert.Equal("1:02:05", f.LP1_Count_Timer.Text)
         Assert.Equal("0:00", f.SC_Timer1.Text)
         Assert.Contains("LPS1 ALARM", f.AlarmsList.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+        Main.Show()                                         ' the LED is visible only on a window shown
+        f.AlarmsTabControl.SelectedTab = f.LimitsTab
+        Assert.True(f.LowOOutLED.Visible)
+        Assert.False(f.LowOOutDisableLED.Visible)           ' it would cover LowOOutLED
     End Sub
 
     <Fact>

@@ -34,6 +34,9 @@ Public Class ConfigurationTests
         eepromparameters(11) = 2
         eepromparameters(82) = 10324
         eepromparameters(83) = 40000
+        eepromparameters(126) = 207
+        eepromparameters(LPC1_CONTACT) = 30 : eepromparameters(LPC2_CONTACT) = 40
+        eepromparameters(HPC1_CONTACT) = 400 : eepromparameters(HPC2_CONTACT) = 450
         eepromparameters(127) = 25
         eepromparameters(129) = 34464
         eepromparameters(130) = 1
@@ -63,6 +66,8 @@ Public Class ConfigurationTests
         Assert.Equal({"40000", "03", "24"}, {f.Ser_Num.Text, f.Ser_MM.Text, f.Ser_YY.Text})
         Assert.Equal("25", f.MACAddress.Text)
         Assert.Equal("100000", f.InstanceNo.Text)
+        Assert.Equal({"Firmware V2.07", "30", "40", "400", "450"},
+                     {f.FirmwareVersion.Text, f.LPSCutoutHeat.Text, f.LPSCutoutCool.Text, f.HPSCutoutHeat.Text, f.HPSCutoutCool.Text})
     End Sub
 
     <Fact>

@@ -72,7 +72,11 @@ Public Class InputsOutputsTests
             Raise(f.AI1_Offset, "OnValidating", New CancelEventArgs())
             f.AI0_Offset.Text = "1.25"
             Raise(f.AI0_Offset, "OnValidating", New CancelEventArgs())
-            Assert.Equal({"WP 111 250", "RP", "WP 112 125", "RP", "WP 109 100", "RP"}, Queued())
+            f.AI2_Mult.Text = "400"                         ' past what an Int16 holds
+            Raise(f.AI2_Mult, "OnValidating", New CancelEventArgs())
+            f.AI2_Offset.Text = "-600"
+            Raise(f.AI2_Offset, "OnValidating", New CancelEventArgs())
+            Assert.Equal({"WP 111 250", "RP", "WP 112 125", "RP", "WP 109 100", "RP", "WP 114 40000", "RP", "WP 115 -60000", "RP"}, Queued())
         End Using
     End Sub
 

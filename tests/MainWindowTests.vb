@@ -78,6 +78,7 @@ Public Class MainWindowTests
         Try
             Main.SerialPort1.PortName = "COM62"
             Main.SerialPort1.Open()
+            Dim peer As New FileStream("PEER62", FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
             Main.ConnectButton.Text = "Disconnect"
             Main.Timer1.Enabled = True
             sizeofparameters = 212
@@ -85,8 +86,11 @@ Public Class MainWindowTests
             Assert.Equal("Connect", Main.ConnectButton.Text)
             Assert.False(Main.Timer1.Enabled)
             Assert.Equal(0, CInt(sizeofparameters))
-            Assert.Equal({"Z"}, Queued())
             Assert.True(WaitFor(Function() Not Main.SerialPort1.IsOpen))
+            Dim sent(1) As Byte                                 ' the queued Z went out before the port closed
+            Assert.True(peer.ReadAsync(sent, 0, 2).Wait(5000))
+            Assert.Equal("Z" & vbCr, Text.Encoding.ASCII.GetString(sent))
+            peer.Dispose()
         Finally
             Unplug(socat, "COM62", "PEER62")
         End Try

@@ -24,6 +24,7 @@ Public Class ToolsTests
             f.UpdateForm()
             Assert.Equal({"600", "283", "378", "2000"}, {f.CFM.Text, f.LPS.Text, f.FHS_G_LPS.Text, f.FHS_E.Text})
             Assert.Equal({700D, 1000D}, {f.FHS_G.Minimum, f.FHS_G.Maximum})
+            Assert.Equal("800", f.FHS_G.Text)              ' the board's value, not the size minimum
         End Using
     End Sub
 
@@ -189,7 +190,7 @@ Public Class ToolsTests
                                 End Function))
             Dim unsigned = f.SingleUnsigned.Items.Cast(Of Object).Select(Function(v) CLng(v)).ToArray()
             Assert.Equal({4200L, 2400L, 600L}, {unsigned(0), unsigned(9), unsigned(12)})
-            Assert.Equal(7, f.DoubleData.Items.Count)
+            Assert.Equal(6, f.DoubleData.Items.Count)       ' complete pairs only
             Assert.Equal(4200L * 65536, CLng(f.DoubleData.Items(0)))
         Finally
             Unplug(socat, "COM61")
