@@ -1,10 +1,19 @@
-' Stand-in for the Windows Forms clean-up of a closed window inside the main window, compiled into the program on
+' Stand-in for how Windows Forms opens and closes a window inside the main window, compiled into the program on
 ' non-Windows builds only.
-' Why: every child window sets MdiParent in its own Load, when its window already exists; Mono then re-creates the
-' window and leaves a window registered to the form. Once the form is closed, X events for that window (paint, mouse
-' move) reach the disposed form, which throws ObjectDisposedException and ends the program (closing any window,
-' Windows > Close All, File > Open). Windows leaves nothing behind, so here each window a child had is destroyed when
-' the child is disposed, if it is still registered to it.
+' Why: every child window sets MdiParent in its own Load. Mono raises Load while it creates the window, and setting
+' MdiParent there re-creates it: (1) inside that, Load is raised a second time, whose end the first Load then runs
+' again, so what Load set up is done twice or undone (rows cleared, RN/RU sent twice); (2) the first creation then
+' ends by setting the window's handle to none although the re-created window stands, so the next use of the handle
+' makes a third window, into which only the visible controls move (a row shown later stays hidden in the second).
+' Windows raises Load once and keeps one window. Here the main window, as such a child is added while its Load runs,
+' drops its Load handlers, and at the child's next layout gives it back the re-created window.
+' (3) After Close events still reach the child: X events (paint, mouse move) for a window left registered to it, and
+' the window manager's LocationChanged when Load closes the window (frmParameters on No), which throw and end the
+' program. Windows sends nothing to a closed window, so here each window still registered to a disposed child is
+' destroyed and taken out of the window table, and the child's event handlers are dropped.
+Imports System.ComponentModel
+Imports System.Reflection
+
 Partial Public Class frmJALNODEXMain
 
     Private Sub WatchMdiChildren(sender As Object, e As ControlEventArgs) Handles Me.ControlAdded
@@ -14,19 +23,58 @@ Partial Public Class frmJALNODEXMain
     Private Sub MdiChildAdded(sender As Object, e As ControlEventArgs)
         Dim child As Control = e.Control
         PassUpDownMouseUp(child)
-        Dim windows As New List(Of IntPtr)
-        If child.IsHandleCreated Then windows.Add(child.Handle)
-        AddHandler child.HandleCreated, Sub() windows.Add(child.Handle)
-        AddHandler child.Disposed, Sub()
-                                       For Each window In windows
-                                           If Control.FromHandle(window) Is child Then
-                                               Dim leftover As New NativeWindow()
-                                               leftover.AssignHandle(window)
-                                               leftover.DestroyHandle()
-                                               leftover.ReleaseHandle()
-                                           End If
-                                       Next
-                                   End Sub
+        If child.Created Then
+            EventsOf(child)(GetType(Form).GetField("LoadEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)) = Nothing
+            AddHandler child.Layout, Sub() KeepWindow(child)
+        End If
+        AddHandler child.Disposed, Sub() Forget(child)
+    End Sub
+
+    Private Shared Function EventsOf(ByVal c As Component) As EventHandlerList
+        Return CType(GetType(Component).GetProperty("Events", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(c), EventHandlerList)
+    End Function
+
+    ' Mono's table of windows, by handle, each naming the control its messages go to.
+    Private Shared ReadOnly WindowTable As Hashtable = CType(GetType(NativeWindow).GetField("window_collection", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), Hashtable)
+
+    Private Shared Function WindowsOf(ByVal child As Control) As List(Of IntPtr)
+        SyncLock WindowTable
+            Return WindowTable.Keys.Cast(Of IntPtr)().Where(Function(w) Control.FromHandle(w) Is child).ToList()
+        End SyncLock
+    End Function
+
+    Private Shared Sub KeepWindow(ByVal child As Control)
+        If child.IsHandleCreated OrElse child.IsDisposed Then Return
+        Dim windows = WindowsOf(child)
+        If windows.Count = 0 Then Return
+        CType(GetType(Control).GetField("window", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(child), NativeWindow).AssignHandle(windows(0))
+        ' The controls' windows of the first creation, already given up, were moved into this window: destroyed here.
+        Dim x11 = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+        Dim hwnd = GetType(Control).Assembly.GetType("System.Windows.Forms.Hwnd")
+        Dim field = Function(name As String) hwnd.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic)
+        Dim display = x11.GetField("DisplayHandle", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim window = hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {windows(0)})
+        Dim all = CType(hwnd.GetField("windows", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), Hashtable)
+        Dim given As List(Of Object)
+        SyncLock all
+            given = all.Values.Cast(Of Object)().Distinct().Where(Function(h) field("parent").GetValue(h) Is window AndAlso CBool(field("zombie").GetValue(h))).ToList()
+        End SyncLock
+        For Each h In given
+            x11.GetMethod("XDestroyWindow", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {display, field("whole_window").GetValue(h)})
+        Next
+    End Sub
+
+    Private Shared Sub Forget(ByVal child As Control)
+        For Each window In WindowsOf(child)
+            Dim leftover As New NativeWindow()
+            leftover.AssignHandle(window)
+            leftover.DestroyHandle()
+            leftover.ReleaseHandle()
+            SyncLock WindowTable
+                WindowTable.Remove(window)
+            End SyncLock
+        Next
+        EventsOf(child).Dispose()
     End Sub
 
 End Class

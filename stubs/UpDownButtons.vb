@@ -1,9 +1,11 @@
-' Stand-in for the Windows Forms up/down buttons of a NumericUpDown passing their mouse button release on to the
-' NumericUpDown, compiled into the program on non-Windows builds only.
+' Stand-in for two ways of the Windows Forms NumericUpDown, compiled into the program on non-Windows builds only.
 ' Why: on Windows, releasing the mouse on a spinner's arrows raises the spinner's Click (left button, still over the
 ' arrows) and MouseUp, and the windows start their delayed parameter write from these. Mono's arrows keep the
-' release to themselves, so only a click into the spinner's text started the write. Here the main window, as each
-' child window is added, lets the arrows of each of its spinners pass the release on as Windows does.
+' release to themselves, so only a click into the spinner's text started the write. And on Windows a spinner whose
+' Text the program sets takes that number as its Value; Mono keeps the old Value once its own last text update left
+' the text as it was, so the arrows stepped from the old Value and the write sent that. Here the main window, as
+' each child window is added, lets the arrows of each of its spinners pass the release on as Windows does, and has
+' a spinner whose text changes to a number other than its Value take it as typed, which Mono then validates.
 Imports System.Reflection
 
 Partial Public Class frmJALNODEXMain
@@ -14,10 +16,19 @@ Partial Public Class frmJALNODEXMain
                 For Each arrows In c.Controls.Cast(Of Control)().Where(Function(x) Not TypeOf x Is TextBox)
                     Dim watcher As New UpDownArrowsWindow(c, arrows)
                 Next
+                AddHandler c.TextChanged, AddressOf TakeTypedValue
             Else
                 PassUpDownMouseUp(c)
             End If
         Next
+    End Sub
+
+    Private Shared Sub TakeTypedValue(ByVal sender As Object, ByVal e As EventArgs)
+        Dim spinner = DirectCast(sender, NumericUpDown)
+        Dim typed As Decimal
+        If Decimal.TryParse(spinner.Text, typed) AndAlso typed <> spinner.Value Then
+            GetType(UpDownBase).GetProperty("UserEdit", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(spinner, True)
+        End If
     End Sub
 
     ' A second window on the arrows' handle: Mono hands each message to the arrows first, then to this.

@@ -19,9 +19,10 @@ Public Class MiscWindowsTests
     ' J120: opening reads the parameters; the view shows starts, run hours and their ratio.
     <Fact>
     Public Sub J120_StageStats_reads_the_parameters_and_shows_starts_per_run_hour()
-        Dim f = ShownInMain(Forms.frmStageStats)
-        Raise(f, "OnLoad")
-        Assert.Equal({"RP"}, Queued())
+        Main.Show()
+        Raise(Main.StageStatsToolStripMenuItem, "OnClick")
+        Assert.Equal({"RP"}, Queued())                      ' once: Load runs once
+        Dim f = Forms.frmStageStats
         eepromparameters(100) = 250
         eepromparameters(99) = 10
         f.UpdateForm()

@@ -7,11 +7,15 @@ Public Class MonoUiTests
 
     ' Posts a window message to the control's window, as the window system does with the user's mouse and keys.
     Private Shared Sub Post(ByVal target As Control, ByVal message As Integer, ByVal wParam As Integer, ByVal x As Integer, ByVal y As Integer)
-        Dim winforms = GetType(Control).Assembly
-        Dim msg = winforms.GetType("System.Windows.Forms.Msg")
-        winforms.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic, Nothing,
-                                                                   {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing) _
-            .Invoke(Nothing, {target.Handle, [Enum].ToObject(msg, message), New IntPtr(wParam), New IntPtr(y << 16 Or x)})
+        Post(target.Handle, message, wParam, x, y)
+    End Sub
+
+    Private Shared ReadOnly XplatUI As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI")
+
+    Private Shared Sub Post(ByVal window As IntPtr, ByVal message As Integer, ByVal wParam As Integer, ByVal x As Integer, ByVal y As Integer)
+        Dim msg = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+        XplatUI.GetMethod("PostMessage", BindingFlags.Static Or BindingFlags.NonPublic, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing) _
+            .Invoke(Nothing, {window, [Enum].ToObject(msg, message), New IntPtr(wParam), New IntPtr(y << 16 Or x)})
     End Sub
 
     ' A left click (WM_LBUTTONDOWN, WM_LBUTTONUP) at the point, handled by the program's message loop.
@@ -62,5 +66,75 @@ Public Class MonoUiTests
         Application.DoEvents()
         Dim sent = Queued()
         Assert.Contains("OP 65 55.5", sent)
+    End Sub
+    ' J96 under Mono: No to the warning closes the window from its Load, while the menu's Show still runs.
+    <Fact>
+    Public Sub Declining_the_parameters_warning_opens_no_window()
+        Main.Show()
+        Answer("No", "No")                              ' the menu's next line asks again, from a new window
+        Raise(Main.ParametersToolStripMenuItem, "OnClick")
+        Application.DoEvents()
+        Assert.Empty(Main.MdiChildren)
+    End Sub
+
+    ' J96 under Mono: Load runs once, so the window opens with the values LoadNames' rows were filled with.
+    <Fact>
+    Public Sub Parameters_open_with_their_values()
+        Board(20)
+        ParameterChanged += 1US
+        Main.Show()
+        Answer("Yes")
+        Raise(Main.ParametersToolStripMenuItem, "OnClick")
+        Assert.Equal("20", CStr(Forms.frmParameters.ParameterList.Item(1, 0).Value))
+    End Sub
+
+    ' J25 under Mono: a row unticked when the window opens is drawn in the window once it is ticked.
+    <Fact>
+    Public Sub A_row_ticked_later_is_in_the_graph_window()
+        Main.Show()
+        Raise(Main.OutputSignalsGraphToolStripMenuItem, "OnClick")
+        Application.DoEvents()
+        Dim f = Forms.frmGraphOutputSignals
+        Raise(f.chkL1toSH, "OnClick")
+        f.UpdateForm()
+        Dim inside = CType(XplatUI.GetMethod("GetParent", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {f.L1Chart.Handle, False}), IntPtr)
+        Assert.True(f.L1Chart.Visible)
+        Assert.Equal(f.Handle, inside)
+    End Sub
+
+    ' J112 under Mono: a spinner loaded through Text steps from that value.
+    <Fact>
+    Public Sub A_spinner_loaded_through_its_text_steps_from_it()
+        eepromparameters(24) = 10 : eepromparameters(25) = 20
+        ParameterChanged += 1US
+        Main.Show()
+        Raise(Main.SetAuxiliaryDelaysToolStripMenuItem, "OnClick")
+        Application.DoEvents()
+        Dim f = Forms.frmSetAirAUX
+        ClickArrow(f.AUX2TimedOn, True)
+        Raise(f.DelayChangeReadParametersTimer, "OnTick")
+        Assert.Equal({"WP 24 10", "WP 25 21", "RP"}, Queued())
+    End Sub
+
+    ' Under Mono: a closed window gets none of the mouse moves still queued for the windows it had, which ended the
+    ' program.
+    <Fact>
+    Public Sub A_closed_window_gets_no_mouse_moves()
+        Dim thrown As New List(Of Exception)
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) thrown.Add(e.Exception)
+        AddHandler Application.ThreadException, record
+        Main.Show()
+        Answer("Yes")
+        Raise(Main.ParametersToolStripMenuItem, "OnClick")
+        Dim f = Forms.frmParameters
+        Dim table = CType(GetType(NativeWindow).GetField("window_collection", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), Hashtable)
+        Dim windows = table.Keys.Cast(Of IntPtr)().Where(Function(w) Control.FromHandle(w) Is f).ToList()
+        For Each window In windows
+            Post(window, &H200, 0, 5, 5)                ' WM_MOUSEMOVE, handled once the window is closed
+        Next
+        f.Close()
+        Application.DoEvents()
+        RemoveHandler Application.ThreadException, record
+        Assert.Empty(thrown)
     End Sub
 End Class

@@ -175,7 +175,8 @@ Public Class EEVParameterTests
     Public Sub J90_opens_as_a_child_window_with_the_board_data()
         Dim f = Open()
         Assert.Same(Main, f.MdiParent)
-        Assert.Equal({"2.5", "30", "10", "15"}, {f.EEV1_P.Text, f.EEV1_I.Text, f.SH_Setpoint_Heat.Text, f.EEVStartPosHeat.Text})
+        ' 250 is shown as 2.5, which the spinner, with no decimal places, takes as its value and shows as 3.
+        Assert.Equal({"3", "30", "10", "15"}, {f.EEV1_P.Text, f.EEV1_I.Text, f.SH_Setpoint_Heat.Text, f.EEVStartPosHeat.Text})
         Assert.Equal({"225", "45.0"}, {f.EEV1_Position.Text, f.EEV1_PositionPCT.Text})
         Assert.Equal("Show EEV Data", f.chkShowHide.Text)
         Raise(f.chkShowHide, "OnClick")
@@ -196,7 +197,7 @@ Public Class EEVParameterTests
         Raise(f.DelaySendReadParametersTimer, "OnTick")
         Dim read = Queued()
         Dim enabled = f.Enabled
-        Assert.Equal({"WP 132 2", "WP 133 35", "WP 134 0"}, sent.Take(3))
+        Assert.Equal({"WP 132 3", "WP 133 35", "WP 134 0"}, sent.Take(3))
         Assert.Contains("WP 4 10", sent)
         Assert.Contains("WP 93 150", sent)
         Assert.Equal(30, sent.Count)
