@@ -6,6 +6,8 @@
 ' the text as it was, so the arrows stepped from the old Value and the write sent that. Here the main window, as
 ' each child window is added, lets the arrows of each of its spinners pass the release on as Windows does, and has
 ' a spinner whose text changes to a number other than its Value take it as typed, which Mono then validates.
+' Mono also lays the spinner's text box out under the arrows, where a right-aligned number is hidden: here the text
+' box is laid out after the arrows, beside them, as on Windows.
 Imports System.Reflection
 
 Partial Public Class frmJALNODEXMain
@@ -17,6 +19,7 @@ Partial Public Class frmJALNODEXMain
                     Dim watcher As New UpDownArrowsWindow(c, arrows)
                 Next
                 AddHandler c.TextChanged, AddressOf TakeTypedValue
+                c.Controls.SetChildIndex(c.Controls.OfType(Of TextBox)().First(), 0)     ' laid out after the arrows
             Else
                 PassUpDownMouseUp(c)
             End If

@@ -102,7 +102,7 @@ Public Class MonoUiTests
         Assert.Equal(f.Handle, inside)
     End Sub
 
-    ' J112 under Mono: a spinner loaded through Text steps from that value.
+    ' J112 under Mono: a spinner loaded through Text shows it beside its arrows and steps from it.
     <Fact>
     Public Sub A_spinner_loaded_through_its_text_steps_from_it()
         eepromparameters(24) = 10 : eepromparameters(25) = 20
@@ -111,6 +111,8 @@ Public Class MonoUiTests
         Raise(Main.SetAuxiliaryDelaysToolStripMenuItem, "OnClick")
         Application.DoEvents()
         Dim f = Forms.frmSetAirAUX
+        Dim boxes = f.AUX2TimedOn.Controls.Cast(Of Control)()
+        Assert.True(boxes.OfType(Of TextBox)().Single().Right <= boxes.First(Function(c) Not TypeOf c Is TextBox).Left)
         ClickArrow(f.AUX2TimedOn, True)
         Raise(f.DelayChangeReadParametersTimer, "OnTick")
         Assert.Equal({"WP 24 10", "WP 25 21", "RP"}, Queued())
