@@ -59,8 +59,9 @@ Partial Public Class frmJALNODEXMain
         SyncLock all
             given = all.Values.Cast(Of Object)().Distinct().Where(Function(h) field("parent").GetValue(h) Is window AndAlso CBool(field("zombie").GetValue(h))).ToList()
         End SyncLock
+        Dim destroy = x11.GetMethod("XDestroyWindow", BindingFlags.Static Or BindingFlags.NonPublic)
         For Each h In given
-            x11.GetMethod("XDestroyWindow", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {display, field("whole_window").GetValue(h)})
+            destroy.Invoke(Nothing, {display, field("whole_window").GetValue(h)})
         Next
     End Sub
 

@@ -67,6 +67,7 @@ Public Class MonoUiTests
         Dim sent = Queued()
         Assert.Contains("OP 65 55.5", sent)
     End Sub
+
     ' J96 under Mono: No to the warning closes the window from its Load, while the menu's Show still runs.
     <Fact>
     Public Sub Declining_the_parameters_warning_opens_no_window()
