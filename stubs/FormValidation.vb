@@ -5,6 +5,10 @@
 ' and on each container above it up to the window (those whose CausesValidation is set), stopping where Validating
 ' is cancelled, and returns whether none was. Form.Validate cannot be overridden, so each of these windows gets its
 ' own Validate (hiding the form's) that does the same.
+' Closing a window: Mono's close runs ValidateChildren, which raises Validating on every box of the window, so each
+' box's handler wrote its value to the board, and the focused box a second time as the closed window left the main
+' window. Windows validates only that same chain of the focused box, once, so the windows with such handlers get a
+' ValidateChildren that does only that and then leaves the window without a focused box.
 Imports System.ComponentModel
 Imports System.Reflection
 
@@ -22,11 +26,20 @@ Module FormValidation
         End While
         Return True
     End Function
+
+    Friend Function ValidateOnClose(ByVal form As ContainerControl) As Boolean
+        ValidateOnClose = ValidateActiveControl(form)
+        GetType(ContainerControl).GetField("active_control", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(form, Nothing)
+    End Function
 End Module
 
 Partial Class frmAnalogInputs
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
+    End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
     End Function
 End Class
 
@@ -40,17 +53,29 @@ Partial Class frmConfiguration
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
     End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
+    End Function
 End Class
 
 Partial Class frmIndoorFan
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
     End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
+    End Function
 End Class
 
 Partial Class frmModbusGeneric
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
+    End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
     End Function
 End Class
 
@@ -64,11 +89,19 @@ Partial Class frmPWMChannels
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
     End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
+    End Function
 End Class
 
 Partial Class frmPoolRoomControl
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
+    End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
     End Function
 End Class
 
@@ -76,11 +109,19 @@ Partial Class frmSeries_ComW
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
     End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
+    End Function
 End Class
 
 Partial Class frmSeries_Residential
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
+    End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
     End Function
 End Class
 
@@ -88,10 +129,18 @@ Partial Class frmSetpointControl
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
     End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
+    End Function
 End Class
 
 Partial Class frmWater_Lines
     Public Shadows Function Validate() As Boolean
         Return ValidateActiveControl(Me)
+    End Function
+
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateOnClose(Me)
     End Function
 End Class

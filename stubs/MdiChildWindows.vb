@@ -11,6 +11,10 @@
 ' the window manager's LocationChanged when Load closes the window (frmParameters on No), which throw and end the
 ' program. Windows sends nothing to a closed window, so here each window still registered to a disposed child is
 ' destroyed and taken out of the window table, and the child's event handlers are dropped.
+' (4) When the program sets a maximised child's size (frmGraphOutputSignals at each refresh), Mono sizes its window and
+' maximises it again, then takes the first size arriving from the X server for a resize by the user
+' (WM_SYSCOMMAND SC_SIZE), which closes the main menu's open list. A child has no window manager's frame; the user
+' moves and sizes it with the mouse, whose click closes the menus anyway. So a child gets no SC_SIZE or SC_MOVE.
 Imports System.ComponentModel
 Imports System.Reflection
 
@@ -23,12 +27,31 @@ Partial Public Class frmJALNODEXMain
     Private Sub MdiChildAdded(sender As Object, e As ControlEventArgs)
         Dim child As Control = e.Control
         PassUpDownMouseUp(child)
+        child.WindowTarget = New NoSizeMoveCommand(child.WindowTarget)
         If child.Created Then
             EventsOf(child)(GetType(Form).GetField("LoadEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)) = Nothing
             AddHandler child.Layout, Sub() KeepWindow(child)
         End If
         AddHandler child.Disposed, Sub() Forget(child)
     End Sub
+
+    Private Class NoSizeMoveCommand
+        Implements IWindowTarget
+        Private ReadOnly target As IWindowTarget
+
+        Sub New(ByVal target As IWindowTarget)
+            Me.target = target
+        End Sub
+
+        Public Sub OnHandleChange(ByVal newHandle As IntPtr) Implements IWindowTarget.OnHandleChange
+            target.OnHandleChange(newHandle)
+        End Sub
+
+        Public Sub OnMessage(ByRef m As Message) Implements IWindowTarget.OnMessage
+            If m.Msg = &H112 AndAlso (m.WParam.ToInt32() = &HF000 OrElse m.WParam.ToInt32() = &HF010) Then Return      ' WM_SYSCOMMAND SC_SIZE, SC_MOVE
+            target.OnMessage(m)
+        End Sub
+    End Class
 
     Private Shared Function EventsOf(ByVal c As Component) As EventHandlerList
         Return CType(GetType(Component).GetProperty("Events", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(c), EventHandlerList)

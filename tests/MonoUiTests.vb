@@ -140,4 +140,35 @@ Public Class MonoUiTests
         RemoveHandler Application.ThreadException, record
         Assert.Empty(thrown)
     End Sub
+
+    ' J105 under Mono: closing a window validates its focused box only, so only that box's point is written.
+    <Fact>
+    Public Sub Closing_a_window_sends_only_its_focused_box()
+        Board(20)
+        Main.Show()
+        Raise(Main.PoolRoomControlToolStripMenuItem, "OnClick")
+        Dim f = Forms.frmPoolRoomControl
+        f.RoomTemp.Focus()
+        Queued()
+        f.Close()
+        Assert.Equal({"OS 107 1"}, Queued())
+    End Sub
+
+    ' J25 under Mono: the refresh of a maximised Output Signals graph leaves the main menu's open list open.
+    <Fact>
+    Public Sub A_maximised_graph_refreshing_leaves_the_menu_open()
+        Main.Show()
+        Raise(Main.OutputSignalsGraphToolStripMenuItem, "OnClick")
+        Dim f = Forms.frmGraphOutputSignals
+        f.WindowState = FormWindowState.Maximized
+        Application.DoEvents()
+        Dim graphs = Main.GraphsToolStripMenuItem
+        Post(Main.MenuStrip, &H200, 0, graphs.Bounds.X + 5, graphs.Bounds.Y + 5)
+        Click(Main.MenuStrip, graphs.Bounds.X + 5, graphs.Bounds.Y + 5)
+        Dim opened = graphs.DropDown.Visible
+        f.UpdateForm()
+        Application.DoEvents()
+        Assert.True(opened)
+        Assert.True(graphs.DropDown.Visible)
+    End Sub
 End Class
