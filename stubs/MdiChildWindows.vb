@@ -15,6 +15,10 @@
 ' maximises it again, then takes the first size arriving from the X server for a resize by the user
 ' (WM_SYSCOMMAND SC_SIZE), which closes the main menu's open list. A child has no window manager's frame; the user
 ' moves and sizes it with the mouse, whose click closes the menus anyway. So a child gets no SC_SIZE or SC_MOVE.
+' (5) A child opened while another is maximised is maximised as it is added: Mono then waits for a show message that
+' its re-created window never gets (the program hung or the window stayed blank), and uses the window's handle before
+' the next layout, so the third window is made there. Windows opens it maximised with all its controls. Here the wait
+' is not begun, and at the next layout the controls left in the re-created window move into the third, which stays.
 Imports System.ComponentModel
 Imports System.Reflection
 
@@ -31,6 +35,7 @@ Partial Public Class frmJALNODEXMain
         If child.Created Then
             EventsOf(child)(GetType(Form).GetField("LoadEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)) = Nothing
             AddHandler child.Layout, Sub() KeepWindow(child)
+            GetType(Form).GetField("waiting_showwindow", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(child, False)
         End If
         AddHandler child.Disposed, Sub() Forget(child)
     End Sub
@@ -67,25 +72,48 @@ Partial Public Class frmJALNODEXMain
     End Function
 
     Private Shared Sub KeepWindow(ByVal child As Control)
-        If child.IsHandleCreated OrElse child.IsDisposed Then Return
+        If child.IsDisposed Then Return
         Dim windows = WindowsOf(child)
+        If child.IsHandleCreated Then
+            ' Opened maximised, the child's window was used before this layout, so Mono made a third one and moved only
+            ' the visible controls into it: the others move there too, and the re-created window goes.
+            Dim setParent = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SetParent", BindingFlags.Static Or BindingFlags.NonPublic)
+            For Each leftover In windows.Where(Function(w) w <> child.Handle)
+                For Each c In child.Controls.Cast(Of Control)().Where(Function(x) x.IsHandleCreated).Reverse()     ' bottom first, keeping their order
+                    setParent.Invoke(Nothing, {c.Handle, child.Handle})
+                Next
+                XDestroy(HwndType.GetMethod("ObjectFromHandle").Invoke(Nothing, {leftover}))
+                SyncLock WindowTable
+                    WindowTable.Remove(leftover)
+                End SyncLock
+            Next
+            Return
+        End If
         If windows.Count = 0 Then Return
         CType(GetType(Control).GetField("window", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(child), NativeWindow).AssignHandle(windows(0))
         ' The controls' windows of the first creation, already given up, were moved into this window: destroyed here.
-        Dim x11 = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
-        Dim hwnd = GetType(Control).Assembly.GetType("System.Windows.Forms.Hwnd")
-        Dim field = Function(name As String) hwnd.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic)
-        Dim display = x11.GetField("DisplayHandle", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        Dim window = hwnd.GetMethod("ObjectFromHandle").Invoke(Nothing, {windows(0)})
-        Dim all = CType(hwnd.GetField("windows", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), Hashtable)
+        Dim window = HwndType.GetMethod("ObjectFromHandle").Invoke(Nothing, {windows(0)})
+        Dim all = CType(HwndType.GetField("windows", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), Hashtable)
         Dim given As List(Of Object)
         SyncLock all
-            given = all.Values.Cast(Of Object)().Distinct().Where(Function(h) field("parent").GetValue(h) Is window AndAlso CBool(field("zombie").GetValue(h))).ToList()
+            given = all.Values.Cast(Of Object)().Distinct().Where(Function(h) HwndField("parent").GetValue(h) Is window AndAlso CBool(HwndField("zombie").GetValue(h))).ToList()
         End SyncLock
-        Dim destroy = x11.GetMethod("XDestroyWindow", BindingFlags.Static Or BindingFlags.NonPublic)
         For Each h In given
-            destroy.Invoke(Nothing, {display, field("whole_window").GetValue(h)})
+            XDestroy(h)
         Next
+    End Sub
+
+    Private Shared ReadOnly HwndType As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.Hwnd")
+
+    Private Shared Function HwndField(ByVal name As String) As FieldInfo
+        Return HwndType.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic)
+    End Function
+
+    ' Destroys the X window of one of Mono's window records, and nothing else.
+    Private Shared Sub XDestroy(ByVal h As Object)
+        Dim x11 = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+        Dim display = x11.GetField("DisplayHandle", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        x11.GetMethod("XDestroyWindow", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {display, HwndField("whole_window").GetValue(h)})
     End Sub
 
     Private Shared Sub Forget(ByVal child As Control)

@@ -171,4 +171,21 @@ Public Class MonoUiTests
         Assert.True(opened)
         Assert.True(graphs.DropDown.Visible)
     End Sub
+
+    ' J27 under Mono: a graph opened while another is maximised opens maximised, with all its controls in its one window.
+    <Fact>
+    Public Sub A_window_opened_over_a_maximised_one_holds_its_controls()
+        Main.Show()
+        Raise(Main.BACnetTimeoutGraphToolStripMenuItem, "OnClick")
+        Forms.frmGraphBACnetTimeout.WindowState = FormWindowState.Maximized
+        Application.DoEvents()
+        Raise(Main.VaporLineTemperatureGraphToolStripMenuItem, "OnClick")
+        Application.DoEvents()
+        Dim f = Forms.frmGraphVaporLines
+        Dim getParent = XplatUI.GetMethod("GetParent", BindingFlags.Static Or BindingFlags.NonPublic)
+        Dim outside = f.Controls.Cast(Of Control)().Where(Function(c) c.IsHandleCreated AndAlso CType(getParent.Invoke(Nothing, {c.Handle, False}), IntPtr) <> f.Handle)
+        Assert.Equal(FormWindowState.Maximized, f.WindowState)
+        Assert.True(f.EEV1VaporLineChkBox.IsHandleCreated)
+        Assert.Empty(outside.Select(Function(c) c.Name))
+    End Sub
 End Class
