@@ -34,7 +34,9 @@ Partial Public Class frmJALNODEXMain
         child.WindowTarget = New NoSizeMoveCommand(child.WindowTarget)
         If child.Created Then
             EventsOf(child)(GetType(Form).GetField("LoadEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)) = Nothing
-            AddHandler child.Layout, Sub() KeepWindow(child)
+            Dim keep As LayoutEventHandler = Nothing
+            keep = Sub(s, ev) If KeepWindow(child) Then RemoveHandler child.Layout, keep
+            AddHandler child.Layout, keep
             GetType(Form).GetField("waiting_showwindow", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(child, False)
         End If
         AddHandler child.Disposed, Sub() Forget(child)
@@ -71,25 +73,28 @@ Partial Public Class frmJALNODEXMain
         End SyncLock
     End Function
 
-    Private Shared Sub KeepWindow(ByVal child As Control)
-        If child.IsDisposed Then Return
+    ' Whether the child's window is settled, so that its later layouts need nothing of this.
+    Private Shared Function KeepWindow(ByVal child As Control) As Boolean
+        If child.IsDisposed Then Return True
         Dim windows = WindowsOf(child)
         If child.IsHandleCreated Then
             ' Opened maximised, the child's window was used before this layout, so Mono made a third one and moved only
             ' the visible controls into it: the others move there too, and the re-created window goes.
+            Dim leftovers = windows.Where(Function(w) w <> child.Handle).ToList()
+            If leftovers.Count = 0 Then Return False
             Dim setParent = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("SetParent", BindingFlags.Static Or BindingFlags.NonPublic)
-            For Each leftover In windows.Where(Function(w) w <> child.Handle)
-                For Each c In child.Controls.Cast(Of Control)().Where(Function(x) x.IsHandleCreated).Reverse()     ' bottom first, keeping their order
-                    setParent.Invoke(Nothing, {c.Handle, child.Handle})
-                Next
+            For Each c In child.Controls.Cast(Of Control)().Where(Function(x) x.IsHandleCreated).Reverse()     ' bottom first, keeping their order
+                setParent.Invoke(Nothing, {c.Handle, child.Handle})
+            Next
+            For Each leftover In leftovers
                 XDestroy(HwndType.GetMethod("ObjectFromHandle").Invoke(Nothing, {leftover}))
                 SyncLock WindowTable
                     WindowTable.Remove(leftover)
                 End SyncLock
             Next
-            Return
+            Return True
         End If
-        If windows.Count = 0 Then Return
+        If windows.Count = 0 Then Return False
         CType(GetType(Control).GetField("window", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(child), NativeWindow).AssignHandle(windows(0))
         ' The controls' windows of the first creation, already given up, were moved into this window: destroyed here.
         Dim window = HwndType.GetMethod("ObjectFromHandle").Invoke(Nothing, {windows(0)})
@@ -101,7 +106,8 @@ Partial Public Class frmJALNODEXMain
         For Each h In given
             XDestroy(h)
         Next
-    End Sub
+        Return True
+    End Function
 
     Private Shared ReadOnly HwndType As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.Hwnd")
 
@@ -109,11 +115,13 @@ Partial Public Class frmJALNODEXMain
         Return HwndType.GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic)
     End Function
 
+    Private Shared ReadOnly X11 As Type = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
+    Private Shared ReadOnly XDestroyWindow As MethodInfo = X11.GetMethod("XDestroyWindow", BindingFlags.Static Or BindingFlags.NonPublic)
+
     ' Destroys the X window of one of Mono's window records, and nothing else.
     Private Shared Sub XDestroy(ByVal h As Object)
-        Dim x11 = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUIX11")
-        Dim display = x11.GetField("DisplayHandle", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
-        x11.GetMethod("XDestroyWindow", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {display, HwndField("whole_window").GetValue(h)})
+        Dim display = X11.GetField("DisplayHandle", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        XDestroyWindow.Invoke(Nothing, {display, HwndField("whole_window").GetValue(h)})
     End Sub
 
     Private Shared Sub Forget(ByVal child As Control)

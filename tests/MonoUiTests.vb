@@ -18,6 +18,11 @@ Public Class MonoUiTests
             .Invoke(Nothing, {window, [Enum].ToObject(msg, message), New IntPtr(wParam), New IntPtr(y << 16 Or x)})
     End Sub
 
+    ' The window that the control's window lies in.
+    Private Shared Function WindowHolding(ByVal c As Control) As IntPtr
+        Return CType(XplatUI.GetMethod("GetParent", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {c.Handle, False}), IntPtr)
+    End Function
+
     ' A left click (WM_LBUTTONDOWN, WM_LBUTTONUP) at the point, handled by the program's message loop.
     Private Shared Sub Click(ByVal target As Control, ByVal x As Integer, ByVal y As Integer)
         Post(target, &H201, 1, x, y)
@@ -98,7 +103,7 @@ Public Class MonoUiTests
         Dim f = Forms.frmGraphOutputSignals
         Raise(f.chkL1toSH, "OnClick")
         f.UpdateForm()
-        Dim inside = CType(XplatUI.GetMethod("GetParent", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, {f.L1Chart.Handle, False}), IntPtr)
+        Dim inside = WindowHolding(f.L1Chart)
         Assert.True(f.L1Chart.Visible)
         Assert.Equal(f.Handle, inside)
     End Sub
@@ -182,8 +187,7 @@ Public Class MonoUiTests
         Raise(Main.VaporLineTemperatureGraphToolStripMenuItem, "OnClick")
         Application.DoEvents()
         Dim f = Forms.frmGraphVaporLines
-        Dim getParent = XplatUI.GetMethod("GetParent", BindingFlags.Static Or BindingFlags.NonPublic)
-        Dim outside = f.Controls.Cast(Of Control)().Where(Function(c) c.IsHandleCreated AndAlso CType(getParent.Invoke(Nothing, {c.Handle, False}), IntPtr) <> f.Handle)
+        Dim outside = f.Controls.Cast(Of Control)().Where(Function(c) c.IsHandleCreated AndAlso WindowHolding(c) <> f.Handle)
         Assert.Equal(FormWindowState.Maximized, f.WindowState)
         Assert.True(f.EEV1VaporLineChkBox.IsHandleCreated)
         Assert.Empty(outside.Select(Function(c) c.Name))
