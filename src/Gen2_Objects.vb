@@ -805,9 +805,9 @@ Module Gen2_Objects
         ' same for both
         Select Case eepromparameters(PARAMETERS_INDEX_E.ADD_OUTDOOR_FLUID_MIX)
             ' Only multiples of 5 from 5 to 50 produce text; 0 or any other value gives an empty
-            ' string. Most texts end in a space so they can be joined to the next word.
+            ' string. Each text ends in a space so it can be joined to the next word.
             Case 5
-                OD_Mix = "5%"
+                OD_Mix = "5% "
             Case 10
                 OD_Mix = "10% "
             Case 15
@@ -889,8 +889,8 @@ Module Gen2_Objects
         Else
             ival = uval
         End If
-        ' The result is always in hundredths: 1234 gives 12.34 and 65436 gives -1.0.
-        Return ival / 100.0
+        ' The result is ival divided by div: with div 100, 1234 gives 12.34 and 65436 gives -1.0.
+        Return ival / div
     End Function
 
     '*****************************************
