@@ -308,7 +308,7 @@ Partial Public Class frmAlarms
             Stage2HighLabel.Text = "HEATING"
             Stage2HighLabel.ForeColor = Color.Red
 
-        ElseIf CheckPermAlarmEvent(PERMANENT_ALARM_E.EV20_S2_HPSCool) = True Then
+        ElseIf CheckAlarmEvent(PERMANENT_ALARM_E.EV20_S2_HPSCool) = True Then
             Stage2HighLabel.Text = "COOLING"
             Stage2HighLabel.ForeColor = Color.Blue
         Else
@@ -425,6 +425,7 @@ Partial Public Class frmAlarms
 
             IndoorGroup.Visible = True
             OutdoorGroup.Visible = True
+            WC_Group.Visible = False
             AT_Too_Hot_Group.Location = New System.Drawing.Point(6, 6)
             ' TEST THE UNIT MODE AND GO FROM THERE
 
@@ -673,6 +674,9 @@ Partial Public Class frmAlarms
 
             ' Condensate is enabled in modes 0, 1 and 3 and for DOAS and pool heater models. VRF
             ' models show it disabled with its lamps, and every other model hides it completely.
+            CondensateLabel.Visible = True
+            LedCondensate.Visible = True
+            LedCondensatePermanent.Visible = True
             If (eepromparameters(EE_UNIT_MODE) = 0) Or (eepromparameters(EE_UNIT_MODE) = 3) _
             Or (eepromparameters(EE_UNIT_MODE) = 1) Or (Unit_Model = DOAS_MODEL) _
                 Or (Unit_Model = POOL_HEATER) Then
