@@ -197,7 +197,7 @@ Public Class frmAnalogInputs
             End If
             ' The multiplier is stored in hundredths: 2.5 is sent as 250, the forced 1 as 100, and
             ' the 500 limit as 50000. UpdateForm shows it back as the stored value ÷ 100 ("2.50").
-            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_MULT, Val(AI0_Mult.Text * 100))
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_MULT, Val(AI0_Mult.Text) * 100)
             SendReadParameters()
         End If
     End Sub
@@ -207,9 +207,9 @@ Public Class frmAnalogInputs
         If Val(AI0_Offset.Text) > 500 Then
             MsgBox("Multiplier out of Range(500 max)")
         Else
-            ' AI0's offset is rounded to a whole number before scaling. So 1.25 is sent as 100,
-            ' and 2.5 as 200 (rounding to even). AI1 to AI5 keep the fraction.
-            Dim temp101 As Int16 = CType(Val(AI0_Offset.Text), Int16)
+            ' As for AI1 to AI5, the offset is sent in hundredths with the fraction kept: 1.25 is
+            ' sent as 125.
+            Dim temp101 As Double = Val(AI0_Offset.Text)
 
             temp101 = temp101 * 100
             ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_OFFSET, temp101)
@@ -259,7 +259,7 @@ Public Class frmAnalogInputs
                 MsgBox("Multiplier must not be 0, changing value to 1")
                 AI1_Mult.Text = "1"
             End If
-            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_MULT, Val(AI1_Mult.Text * 100))
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_1_MULT, Val(AI1_Mult.Text) * 100)
             SendReadParameters()
         End If
     End Sub
@@ -313,7 +313,7 @@ Public Class frmAnalogInputs
                 MsgBox("Multiplier must not be 0, changing value to 1")
                 AI2_Mult.Text = "1"
             End If
-            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, Val(AI2_Mult.Text * 100))
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_2_MULT, Val(AI2_Mult.Text) * 100)
             SendReadParameters()
         End If
     End Sub
@@ -365,7 +365,7 @@ Public Class frmAnalogInputs
                 MsgBox("Multiplier must not be 0, changing value to 1")
                 AI3_Mult.Text = "1"
             End If
-            Call ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_3_MULT, Val(AI3_Mult.Text * 100))
+            Call ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_3_MULT, Val(AI3_Mult.Text) * 100)
             SendReadParameters()
         End If
     End Sub
@@ -426,7 +426,7 @@ Public Class frmAnalogInputs
                 MsgBox("Multiplier must not be 0, changing value to 1")
                 AI4_Mult.Text = "1"
             End If
-            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_MULT, Val(AI4_Mult.Text * 100))
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_4_MULT, Val(AI4_Mult.Text) * 100)
             SendReadParameters()
         End If
     End Sub
@@ -486,7 +486,7 @@ Public Class frmAnalogInputs
                 AI5_Mult.Text = "1"
             End If
 
-            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_MULT, Val(AI5_Mult.Text * 100))
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_5_MULT, Val(AI5_Mult.Text) * 100)
             SendReadParameters()
         End If
     End Sub

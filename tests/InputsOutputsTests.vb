@@ -76,7 +76,7 @@ Public Class InputsOutputsTests
             Raise(f.AI2_Mult, "OnValidating", New CancelEventArgs())
             f.AI2_Offset.Text = "-600"
             Raise(f.AI2_Offset, "OnValidating", New CancelEventArgs())
-            Assert.Equal({"WP 111 250", "RP", "WP 112 125", "RP", "WP 109 100", "RP", "WP 114 40000", "RP", "WP 115 -60000", "RP"}, Queued())
+            Assert.Equal({"WP 111 250", "RP", "WP 112 125", "RP", "WP 109 125", "RP", "WP 114 40000", "RP", "WP 115 -60000", "RP"}, Queued())
         End Using
     End Sub
 
