@@ -305,16 +305,14 @@ Public Class frmCalibration
 
 
     Function CalUIntToSingle(ByVal CalValue As UInt16) As Int16
-        Dim TempCalValue As Int16
         Dim SignedCalValue As Int16
         Dim SingleCalValue As Single
 
 
-        ' Raw offsets above 100 are read as negative 16-bit values, so 65531 becomes 65536 - 65531
-        ' = 5, returned as -5. Values of 0 to 100 pass through as they are.
-        If CalValue > 100 Then
-            TempCalValue = 65536 - CalValue
-            SignedCalValue = TempCalValue * -1
+        ' Raw offsets above 32767 are read as negative 16-bit values, so 65531 becomes 65531 - 65536
+        ' = -5. Values of 0 to 32767 pass through as they are.
+        If CalValue > 32767 Then
+            SignedCalValue = CInt(CalValue) - 65536
             SingleCalValue = SignedCalValue
         Else
             SignedCalValue = CalValue
