@@ -21,9 +21,9 @@ Partial Public Class frmConfiguration
         ChangeParameterValue(43, 10)
         ChangeParameterValue(49, 10)
 
-        frmAlarms.Close()
         frmAlarms.ResetStage1Button.PerformClick()
         frmAlarms.ResetStage2Button.PerformClick()
+        frmAlarms.Close()
 
         frmSeries_Residential.Close()
         frmSeries_ComW.Close()
