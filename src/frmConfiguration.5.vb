@@ -254,9 +254,9 @@ Partial Public Class frmConfiguration
         ' controller now holds.
         SendReadParameters()
 
-        frmAlarms.Close()
         frmAlarms.ResetStage1Button.PerformClick()
         frmAlarms.ResetStage2Button.PerformClick()
+        frmAlarms.Close()
 
     End Sub
 
