@@ -48,7 +48,7 @@ Partial Public Class frmConfiguration
             l_ui16_temp_ui16 = ClearBitParameter(6, 1)
             Gen2_Objects.ChangeParameterValue(6, l_ui16_temp_ui16)
             'Clear Tank 2 Enable
-            SetBitParameter(9, 9)
+            ClearBitParameter(9, 9)
 
             'Clear Tank 2 Sensor Fault Enable
             ClearBitParameter(9, 8)
@@ -397,7 +397,7 @@ Partial Public Class frmConfiguration
             If InstanceNo.Text < 1 Then
                 InstanceNo.Text = 1
             ElseIf InstanceNo.Text > 983039 Then
-                InstanceNo.Text = 24
+                InstanceNo.Text = 983039
             End If
 
             ' The clamped text is converted to Int32 before being split into two 16-bit words.
