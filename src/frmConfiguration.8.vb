@@ -561,7 +561,7 @@ Partial Public Class frmConfiguration
                 If (eepromparameters(2) = 4) Then
                     LPSIgnoreOnStartHeat.Maximum = 90
                 Else
-                    LPSIgnoreOnStartCool.Maximum = 45
+                    LPSIgnoreOnStartHeat.Maximum = 45
                 End If
                 LPSIgnoreOnStartCool.Maximum = 90
 
