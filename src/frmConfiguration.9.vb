@@ -17,37 +17,41 @@ Partial Public Class frmConfiguration
     ''' CShort on each box's text throws if the text is empty or outside the Int16 range.
     ''' </summary>
     Private Sub DelayChangeReadParametersTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles DelayChangeReadParametersTimer.Tick
-        ChangeParameterValue(203, CShort(DischargeControl.Text))
-        ChangeParameterValue(34, CShort(ShortCycleDelay.Text))
-        ChangeParameterValue(52, CShort(HeatCoolDelay.Text))
-        ChangeParameterValue(57, CShort(LPS_SCDelayHeat.Text))
-        ChangeParameterValue(66, CShort(HPS_SCDelayHeat.Text))
-        ChangeParameterValue(58, CShort(LPS_SCDelayCool.Text))
-        ChangeParameterValue(67, CShort(HPS_SCDelayCool.Text))
-        ChangeParameterValue(35, CShort(ODFLO_SCDelay.Text))
-        ChangeParameterValue(39, CShort(IDFLO_SCDelay.Text))
-        ChangeParameterValue(46, CShort(CM_SCDelay.Text))
-        ChangeParameterValue(47, CShort(CMMaxCount.Text))
-        ChangeParameterValue(48, CShort(CMCountReduceTime.Text))
-        ChangeParameterValue(49, CShort(CS_SCDelay.Text))
-        ChangeParameterValue(50, CShort(CSMaxCount.Text))
-        ChangeParameterValue(51, CShort(CSCountReduceTime.Text))
-        ChangeParameterValue(43, CShort(PM_SCDelay.Text))
-        ChangeParameterValue(44, CShort(PMMaxCount.Text))
-        ChangeParameterValue(45, CShort(PMCountReduceTime.Text))
-        ChangeParameterValue(59, CShort(LPSMaxCount.Text))
-        ChangeParameterValue(60, CShort(LPSCountReduceTime.Text))
-        ChangeParameterValue(68, CShort(HPSMaxCount.Text))
-        ChangeParameterValue(69, CShort(HPSCountReduceTime.Text))
-        ChangeParameterValue(36, CShort(ODFLOMaxCount.Text))
-        ChangeParameterValue(37, CShort(ODFLOCountReduceTime.Text))
-        ChangeParameterValue(40, CShort(IDFLOMaxCount.Text))
-        ChangeParameterValue(41, CShort(IDFLOCountReduceTime.Text))
-        ChangeParameterValue(61, CShort(LPSIgnoreOnStartHeat.Text))
-        ChangeParameterValue(62, CShort(LPSIgnoreOnStartCool.Text))
-        ChangeParameterValue(38, CShort(ODFLOIgnoreOnStart.Text))
-        ChangeParameterValue(42, CShort(IDFLOIgnoreOnStart.Text))
-        ChangeParameterValue(53, CShort(WV_Delay.Text))
+        Try
+            ChangeParameterValue(203, CShort(DischargeControl.Text))
+            ChangeParameterValue(34, CShort(ShortCycleDelay.Text))
+            ChangeParameterValue(52, CShort(HeatCoolDelay.Text))
+            ChangeParameterValue(57, CShort(LPS_SCDelayHeat.Text))
+            ChangeParameterValue(66, CShort(HPS_SCDelayHeat.Text))
+            ChangeParameterValue(58, CShort(LPS_SCDelayCool.Text))
+            ChangeParameterValue(67, CShort(HPS_SCDelayCool.Text))
+            ChangeParameterValue(35, CShort(ODFLO_SCDelay.Text))
+            ChangeParameterValue(39, CShort(IDFLO_SCDelay.Text))
+            ChangeParameterValue(46, CShort(CM_SCDelay.Text))
+            ChangeParameterValue(47, CShort(CMMaxCount.Text))
+            ChangeParameterValue(48, CShort(CMCountReduceTime.Text))
+            ChangeParameterValue(49, CShort(CS_SCDelay.Text))
+            ChangeParameterValue(50, CShort(CSMaxCount.Text))
+            ChangeParameterValue(51, CShort(CSCountReduceTime.Text))
+            ChangeParameterValue(43, CShort(PM_SCDelay.Text))
+            ChangeParameterValue(44, CShort(PMMaxCount.Text))
+            ChangeParameterValue(45, CShort(PMCountReduceTime.Text))
+            ChangeParameterValue(59, CShort(LPSMaxCount.Text))
+            ChangeParameterValue(60, CShort(LPSCountReduceTime.Text))
+            ChangeParameterValue(68, CShort(HPSMaxCount.Text))
+            ChangeParameterValue(69, CShort(HPSCountReduceTime.Text))
+            ChangeParameterValue(36, CShort(ODFLOMaxCount.Text))
+            ChangeParameterValue(37, CShort(ODFLOCountReduceTime.Text))
+            ChangeParameterValue(40, CShort(IDFLOMaxCount.Text))
+            ChangeParameterValue(41, CShort(IDFLOCountReduceTime.Text))
+            ChangeParameterValue(61, CShort(LPSIgnoreOnStartHeat.Text))
+            ChangeParameterValue(62, CShort(LPSIgnoreOnStartCool.Text))
+            ChangeParameterValue(38, CShort(ODFLOIgnoreOnStart.Text))
+            ChangeParameterValue(42, CShort(IDFLOIgnoreOnStart.Text))
+            ChangeParameterValue(53, CShort(WV_Delay.Text))
+        Catch ex As InvalidCastException
+        Catch ex As OverflowException
+        End Try
 
         ' The timer is one-shot. It is disabled after the writes so they are not repeated every 3
         ' seconds.
@@ -196,7 +200,7 @@ Partial Public Class frmConfiguration
             V3 = 0
         End If
 
-        If (IsNumeric(Ser_Num.Text)) Then
+        If (IsNumeric(Ser_MM.Text)) Then
             ' A month outside 1 to 12 is replaced with 0 before the date is built.
             If (CDbl(Ser_MM.Text) > 12 Or CDbl(Ser_MM.Text) <= 0) Then Ser_MM.Text = CStr(0)
             ' The date is the digit 1 followed by the month and year text. For example, "03" and
