@@ -192,7 +192,8 @@ Public Class frmDefrostHistory
         Next
 
         If NumberOfRecords.Text = 0 Then
-            DefrostTable(1, 0).Value = "NO DATA"
+            DefrostTable.Rows.Add()
+            DefrostTable(1, rowno).Value = "NO DATA"
         End If
         ExportButton.Enabled = True
     End Sub
@@ -213,11 +214,12 @@ Public Class frmDefrostHistory
             datastr = Mid(datastr, 3)
             DefrostListBox1.Items.Add(datastr)
             NumberOfRecords.Text = Val(NumberOfRecords.Text) + 1
+            timeout = 0
             DefrostTimer1.Enabled = True
 
         Else
-            ' This count is not reset when a line arrives, so the log ends on the eleventh quiet
-            ' tick in total since it began, not the eleventh in a row.
+            ' This count is reset when a line arrives, so the log ends on the eleventh quiet
+            ' tick in a row.
             timeout = timeout + 1
             If timeout > 10 Then
                 ' TIMEOUT AFTER 10 TICKS WITHOUT DATA
