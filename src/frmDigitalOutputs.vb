@@ -289,15 +289,19 @@ Public Class frmDigitalOutputs
     ''' </summary>
     Public Sub UpdateForm()
 
-        ' Bits 4 and 5 of parameter 6 disable the stage controls. This method never sets Enabled
-        ' back to True, so a later call with the bit clear leaves them disabled.
+        ' Bits 4 and 5 of parameter 6 disable the stage controls. A later call with the bit clear
+        ' enables the stage toggle again; the Auto box is left to the manual override.
         If CheckBitParameter(6, 4) = True Then
             A_Stage1.Enabled = False
             Stage1.Enabled = False
+        Else
+            Stage1.Enabled = True
         End If
         If CheckBitParameter(6, 5) = True Then
             A_Stage2.Enabled = False
             Stage2.Enabled = False
+        Else
+            Stage2.Enabled = True
         End If
 
         If IsOutOfService(17) Then
@@ -536,11 +540,12 @@ Public Class frmDigitalOutputs
             L4.Text = "L4(NOT HYD AUX)"
             L4.ForeColor = Color.DarkOrange
         Else
-            ' This branch resets the text only. DO2 and L4 keep whatever ForeColor an earlier call
-            ' gave them.
+            ' This branch resets the text and returns DO2 and L4 to their default ForeColor.
             DO1.Text = "DO_1"
             DO2.Text = "DO_2"
+            DO2.ResetForeColor()
             L4.Text = "L4"
+            L4.ResetForeColor()
         End If
 
         If IsOutOfService(33) Then
@@ -571,12 +576,13 @@ Public Class frmDigitalOutputs
             A_DO3.Text = "Auto"
         End If
         ' Unit_Model 0, 1, 2 or 3 labels DO3 as auxiliary only. As with DO2, the fallback branch
-        ' changes only the text.
+        ' returns DO3 to its default ForeColor.
         If Unit_Model = 0 Or Unit_Model = 3 Or Unit_Model = 1 Or Unit_Model = 2 Then
             DO3.Text = "DO_3 (AUX ONLY)"
             DO3.ForeColor = Color.DarkOrange
         Else
             DO3.Text = "DO_3"
+            DO3.ResetForeColor()
         End If
         If obj(34).BoolValue = True Then
             DO3.Checked = True
