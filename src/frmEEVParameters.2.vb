@@ -204,8 +204,6 @@ Partial Public Class frmEEVParameters
                     EEV2Group.ForeColor = Color.Black
                 End If
 
-                EEV1Group.ForeColor = Color.Black
-                EEV2Group.ForeColor = Color.Black
                 HeatingLabel.ForeColor = Color.Red
                 HeatingLabel.Text = "HEATING"
                 CoolingLabel.ForeColor = Color.Blue
