@@ -7,55 +7,58 @@ Partial Public Class frmEEVParameters
     ''' </summary>
     Private Sub DelayChangeReadParametersTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DelayChangeReadParametersTimer.Tick
 
-        ChangeParameterValue(132, EEV1_P.Text)
-        ChangeParameterValue(133, EEV1_I.Text)
-        ChangeParameterValue(134, EEV1_D.Text)
-
-        ' Within a group the parameter numbers do not follow the box order, e.g. P_pos is 171 but
-        ' D_pos is 169. Match by number, not by position in the list.
-        ChangeParameterValue(171, EEV1_P_pos.Text)
-        ChangeParameterValue(170, EEV1_Pexp_pos.Text)
-        ChangeParameterValue(169, EEV1_D_pos.Text)
-
-        ChangeParameterValue(172, EEV1_P_neg.Text)
-        ChangeParameterValue(173, EEV1_Pexp_neg.Text)
-        ChangeParameterValue(174, EEV1_D_neg.Text)
-
-        ChangeParameterValue(135, EEV2_P.Text)
-        ChangeParameterValue(136, EEV2_I.Text)
-        ChangeParameterValue(137, EEV2_D.Text)
-
-        ChangeParameterValue(166, EEV2_P_pos.Text)
-        ChangeParameterValue(165, EEV2_Pexp_pos.Text)
-        ChangeParameterValue(164, EEV2_D_pos.Text)
-
-        ChangeParameterValue(177, EEV2_P_neg.Text)
-        ChangeParameterValue(178, EEV2_Pexp_neg.Text)
-        ChangeParameterValue(179, EEV2_D_neg.Text)
-
-
-        ChangeParameterValue(4, SH_Setpoint_Heat.Text)
-        ChangeParameterValue(5, SH_Setpoint_Cool.Text)
-
-        ChangeParameterValue(89, CompDelayHeat.Text)
-        ChangeParameterValue(91, EEVStartDelayHeat.Text)
-        ' Multiplying the Text string converts it to a number, so an empty box throws instead of
-        ' sending. The board gets ten times the shown value, e.g. 25 goes out as 250. The same
-        ' applies to the other start and valve positions below.
-        ChangeParameterValue(93, EEVStartPosHeat.Text * 10)
-        ChangeParameterValue(95, EEVS2BoostHeat.Text * 10)
-
-        ChangeParameterValue(90, CompDelayCool.Text)
-        ChangeParameterValue(92, EEVStartDelayCool.Text)
-        ChangeParameterValue(94, EEVStartPosCool.Text * 10)
-        ChangeParameterValue(96, EEVS2BoostCool.Text * 10)
-
-        ChangeParameterValue(98, EEVMinPosition.Text * 10)
-        ChangeParameterValue(97, EEVShutdownPosition.Text * 10)
-
-        ' Switched off after the writes so that this tick only runs once.
+        ' Switched off before the writes so that this tick only runs once.
         DelayChangeReadParametersTimer.Enabled = False
-        DelaySendReadParameters()
+        Try
+            ChangeParameterValue(132, EEV1_P.Text)
+            ChangeParameterValue(133, EEV1_I.Text)
+            ChangeParameterValue(134, EEV1_D.Text)
+
+            ' Within a group the parameter numbers do not follow the box order, e.g. P_pos is 171 but
+            ' D_pos is 169. Match by number, not by position in the list.
+            ChangeParameterValue(171, EEV1_P_pos.Text)
+            ChangeParameterValue(170, EEV1_Pexp_pos.Text)
+            ChangeParameterValue(169, EEV1_D_pos.Text)
+
+            ChangeParameterValue(172, EEV1_P_neg.Text)
+            ChangeParameterValue(173, EEV1_Pexp_neg.Text)
+            ChangeParameterValue(174, EEV1_D_neg.Text)
+
+            ChangeParameterValue(135, EEV2_P.Text)
+            ChangeParameterValue(136, EEV2_I.Text)
+            ChangeParameterValue(137, EEV2_D.Text)
+
+            ChangeParameterValue(166, EEV2_P_pos.Text)
+            ChangeParameterValue(165, EEV2_Pexp_pos.Text)
+            ChangeParameterValue(164, EEV2_D_pos.Text)
+
+            ChangeParameterValue(177, EEV2_P_neg.Text)
+            ChangeParameterValue(178, EEV2_Pexp_neg.Text)
+            ChangeParameterValue(179, EEV2_D_neg.Text)
+
+
+            ChangeParameterValue(4, SH_Setpoint_Heat.Text)
+            ChangeParameterValue(5, SH_Setpoint_Cool.Text)
+
+            ChangeParameterValue(89, CompDelayHeat.Text)
+            ChangeParameterValue(91, EEVStartDelayHeat.Text)
+            ' Multiplying the Text string converts it to a number, so an empty box throws instead of
+            ' sending. The board gets ten times the shown value, e.g. 25 goes out as 250. The same
+            ' applies to the other start and valve positions below.
+            ChangeParameterValue(93, EEVStartPosHeat.Text * 10)
+            ChangeParameterValue(95, EEVS2BoostHeat.Text * 10)
+
+            ChangeParameterValue(90, CompDelayCool.Text)
+            ChangeParameterValue(92, EEVStartDelayCool.Text)
+            ChangeParameterValue(94, EEVStartPosCool.Text * 10)
+            ChangeParameterValue(96, EEVS2BoostCool.Text * 10)
+
+            ChangeParameterValue(98, EEVMinPosition.Text * 10)
+            ChangeParameterValue(97, EEVShutdownPosition.Text * 10)
+
+        Finally
+            DelaySendReadParameters()
+        End Try
 
     End Sub
 
