@@ -420,7 +420,7 @@ Public Class frmGraphControlSignals
 
         ' O Chart 
         If chkO.Checked = True Then
-            ELabel.Visible = True
+            OLabel.Visible = True
             O_ON_OFF.Visible = True
             OALabel.Visible = True
             OA_ON_OFF.Visible = True
@@ -443,7 +443,7 @@ Public Class frmGraphControlSignals
             OChart.Series("O").Points.AddY(OSignal)
             OChart.Visible = True
         Else
-            ELabel.Visible = False
+            OLabel.Visible = False
             O_ON_OFF.Visible = False
             OALabel.Visible = False
             OA_ON_OFF.Visible = False
