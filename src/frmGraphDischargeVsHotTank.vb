@@ -74,10 +74,11 @@ Public Class frmGraphDischargeVsHotTank
         If ((HotTank.Text > 300) Or (HotTank.Text < -100)) Then
             HotTank.Text = "NC"
         End If
-        Chart1.Series("Discharge Pressure").Points.AddY(Discharge.Text)
+        Chart1.Series("Discharge Pressure").Points.AddY(Val(Discharge.Text))
         If ((eepromparameters(0) = 20 And CheckBitParameter(6, 12))) Then
             Discharge2.Visible = True
             UnitsLabel3.Visible = True
+            Chart1.Series("Discharge Pressure 2").Enabled = True
             Chart1.Series("Discharge Pressure 2").Points.AddY(Val(Discharge2.Text))
         Else
             Discharge2.Visible = False
