@@ -127,16 +127,21 @@ Public Class frmGraphEEV
 
                 If IsInUse(71) Then
                     If CheckBitParameter(6, 9) Then
-                        EEV2_SHerror.Text = FormatNumber((obj(37).setpoint - obj(85).SingleValue) * 5 / 9, 1)
+                        EEV2_SHerror.Text = FormatNumber((obj(38).setpoint - obj(85).SingleValue) * 5 / 9, 1)
                     Else
-                        EEV2_SHerror.Text = FormatNumber(obj(37).setpoint - obj(85).SingleValue, 1)
+                        EEV2_SHerror.Text = FormatNumber(obj(38).setpoint - obj(85).SingleValue, 1)
                     End If
                     EEV1_SHerror.Text = "-------- "
                 End If
 
             Case Else
-                EEV1_SHerror.Text = FormatNumber(obj(37).setpoint - obj(85).SingleValue, 1)
-                EEV2_SHerror.Text = FormatNumber(obj(38).setpoint - obj(85).SingleValue, 1)
+                If CheckBitParameter(6, 9) Then
+                    EEV1_SHerror.Text = FormatNumber((obj(37).setpoint - obj(85).SingleValue) * 5 / 9, 1)
+                    EEV2_SHerror.Text = FormatNumber((obj(38).setpoint - obj(85).SingleValue) * 5 / 9, 1)
+                Else
+                    EEV1_SHerror.Text = FormatNumber(obj(37).setpoint - obj(85).SingleValue, 1)
+                    EEV2_SHerror.Text = FormatNumber(obj(38).setpoint - obj(85).SingleValue, 1)
+                End If
                 EEV2_SHerrorTab1.Visible = False
                 EEV2_SHerrorLabelTab1.Visible = False
 
