@@ -79,9 +79,9 @@ Public Class frmGraphEEV2
                     End If
                     If IsInUse(eev2_ref_logb1) Then
                         If CheckBitParameter(Temp_Parameters, F_or_C) Then
-                            EEV2_SHerror.Text = FormatNumber(((obj(eev_sh_setpoint).setpoint - obj(eev_avg_sh).SingleValue) * 5 / 9), 1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                            EEV2_SHerror.Text = FormatNumber(((obj(eev2_setpoint).setpoint - obj(eev_avg_sh).SingleValue) * 5 / 9), 1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
                         Else
-                            EEV2_SHerror.Text = FormatNumber((obj(eev_sh_setpoint).setpoint - obj(eev_avg_sh).SingleValue), 1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
+                            EEV2_SHerror.Text = FormatNumber((obj(eev2_setpoint).setpoint - obj(eev_avg_sh).SingleValue), 1, TriState.UseDefault, TriState.UseDefault, TriState.UseDefault)
                         End If
                         EEV1_SHerror.Text = "-------- "
                     End If
@@ -132,7 +132,7 @@ Public Class frmGraphEEV2
 
         If EEV2_SHerrorChkBox.Checked = True Then
             SHerrorChart.Series("EEV2 SH Error (P)").Enabled = True
-            SHerrorChart.Series("EEV2 SH Error (P)").Points.AddY(EEV2_SHerror.Text)
+            If IsNumeric(EEV2_SHerror.Text) Then SHerrorChart.Series("EEV2 SH Error (P)").Points.AddY(EEV2_SHerror.Text)
         Else
             SHerrorChart.Series("EEV2 SH Error (P)").Enabled = False
         End If
