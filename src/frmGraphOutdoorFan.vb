@@ -59,7 +59,7 @@ Public Class frmGraphOutdoorFan
             ' Only obj(84) codes 0, 2, 8, 9, 11 and 17 plot suction. Any other code plots
             ' discharge.
             PressureLabel.Text = "Suction Pressure"
-            Pressure.Text = FormatNumber(Val(Suction1.Text), 1)
+            Pressure.Text = FormatNumber(If(Suction1.Text = "", 0, CDbl(Suction1.Text)), 1)
             Pressure.ForeColor = System.Drawing.Color.Blue
             Chart1.Series("Refrigerant Pressure").LegendText = "Suction Pressure"
             Chart1.Series("Refrigerant Pressure").Points.AddY(Pressure.Text)
