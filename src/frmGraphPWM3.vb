@@ -8,11 +8,10 @@ Public Class frmGraphPWM3
         StartedTimeDateStamp.Text = "Started: " + FormatDateTime(Now, DateFormat.GeneralDate)
 
 
-        ' This runs after UpdateForm, so its label text shows until the next UpdateForm call
-        ' resets it.
+        ' This runs after UpdateForm and sets the same label text that UpdateForm sets.
         Select Case eepromparameters(0)
-            Case 8, 17, 18, 19, 20, 21
-                PWM3Label.Text = "OV2(%)"
+            Case 8, 9, 15, 17, 18, 19, 20, 21
+                PWM3Label.Text = "OV2"
             Case Else
                 PWM3Label.Text = "PWM3"
         End Select
