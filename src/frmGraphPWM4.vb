@@ -8,11 +8,10 @@ Public Class frmGraphPWM4
 
         StartedTimeDateStamp.Text = "Started: " & FormatDateTime(Now, DateFormat.GeneralDate)
 
-        ' The label set here lasts only until the next UpdateForm call, which resets it from a
-        ' different list of device types.
+        ' The label set here uses the same list of device types and text as UpdateForm.
         Select Case (eepromparameters(0))
-            Case Is = 1, 2, 8, 17 To 21
-                PWM4Label.Text = "IV2(%)"
+            Case Is = 8, 9, 15, 17, 18, 19, 20, 21
+                PWM4Label.Text = "IV2"
             Case Else
                 PWM4Label.Text = "PWM4"
         End Select
