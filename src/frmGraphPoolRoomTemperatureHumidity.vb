@@ -38,9 +38,18 @@ Public Class frmGraphPoolRoomTemperatureHumidity
         PoolRoomHumidity.Text = FormatNumber(obj(108).SingleValue, 1)
         ' Plots the rounded value as displayed, in whichever unit is selected. Each call adds one
         ' point per series, and the points stay until Clear removes them.
-        Chart1.Series("Pool Room Temperature").Points.AddY(Val(PoolRoomTemp.Text))
-        Chart1.Series("Pool Room Humidity").Points.AddY(Val(PoolRoomHumidity.Text))
+        Chart1.Series("Pool Room Temperature").Points.AddY(ParseShown(PoolRoomTemp.Text))
+        Chart1.Series("Pool Room Humidity").Points.AddY(ParseShown(PoolRoomHumidity.Text))
     End Sub
+
+    ''' <summary>
+    ''' reads a displayed number using the current regional settings
+    ''' </summary>
+    Private Function ParseShown(ByVal s As String) As Double
+        Dim d As Double
+        If Double.TryParse(s, d) Then Return d
+        Return Val(s)
+    End Function
 
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         While (Chart1.Series("Pool Room Temperature").Points.Count <> 0)
