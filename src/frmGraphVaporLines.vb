@@ -39,7 +39,7 @@ Public Class frmGraphVaporLines
             UnitsLabel4.Text = "°F"
         End If
 
-        ' "NC" replaces the reading, so Val gives 0 and a disconnected sensor plots as 0 rather
+        ' "NC" replaces the reading, so it parses as 0 and a disconnected sensor plots as 0 rather
         ' than leaving a gap.
         If CheckTSFault(TS_FAULTS_E.TS1_FAULT) = True Then EEV1VaporLine.Text = "NC"
         If CheckTSFault(TS_FAULTS_E.TS2_FAULT) = True Then EEV2VaporLine.Text = "NC"
@@ -48,7 +48,7 @@ Public Class frmGraphVaporLines
             Me.Chart1.Series("Vapor Line 1").Enabled = True
             ' The point is taken from the displayed text, so it is in the shown units and rounded
             ' to one decimal.
-            Me.Chart1.Series("Vapor Line 1").Points.AddY(Val(EEV1VaporLine.Text))
+            Me.Chart1.Series("Vapor Line 1").Points.AddY(ParseReading(EEV1VaporLine.Text))
 
         Else
             Me.Chart1.Series("Vapor Line 1").Enabled = False
@@ -57,7 +57,7 @@ Public Class frmGraphVaporLines
 
         If EEV2VaporLineChkBox.Checked = True Then
             Me.Chart1.Series("Vapor Line 2").Enabled = True
-            Me.Chart1.Series("Vapor Line 2").Points.AddY(Val(EEV2VaporLine.Text))
+            Me.Chart1.Series("Vapor Line 2").Points.AddY(ParseReading(EEV2VaporLine.Text))
         Else
             Me.Chart1.Series("Vapor Line 2").Enabled = False
         End If
@@ -155,4 +155,10 @@ Public Class frmGraphVaporLines
         EEV2VaporLine.Visible = True
         UnitsLabel4.Visible = True
     End Sub
+
+    Private Function ParseReading(ByVal text As String) As Double
+        Dim value As Double
+        If Double.TryParse(text, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, value) Then Return value
+        Return 0
+    End Function
 End Class
