@@ -140,15 +140,15 @@ Public Class frmGraphWaterLinesID
         ' of time is never recorded.
         If IndoorINchkbox.Checked = True Then
             IndoorChart.Series.Item("Indoor IN").Enabled = True
-            ' Val reads the label text, so the plotted value is the one-decimal figure on screen.
-            If IsNumeric(IndoorIN.Text) Then IndoorChart.Series.Item("Indoor IN").Points.AddY(Val(IndoorIN.Text))
+            ' CDbl reads the label text, so the plotted value is the one-decimal figure on screen.
+            If IsNumeric(IndoorIN.Text) Then IndoorChart.Series.Item("Indoor IN").Points.AddY(CDbl(IndoorIN.Text))
         Else
             IndoorChart.Series.Item("Indoor IN").Enabled = False
         End If
 
         If IndoorOUTchkbox.Checked = True Then
             IndoorChart.Series.Item("Indoor OUT").Enabled = True
-            If IsNumeric(IndoorOUT.Text) Then IndoorChart.Series.Item("Indoor OUT").Points.AddY(Val(IndoorOUT.Text))
+            If IsNumeric(IndoorOUT.Text) Then IndoorChart.Series.Item("Indoor OUT").Points.AddY(CDbl(IndoorOUT.Text))
         Else
             IndoorChart.Series.Item("Indoor OUT").Enabled = False
         End If
@@ -157,7 +157,7 @@ Public Class frmGraphWaterLinesID
             IndoorChart.Series.Item("Indoor Delta T").Enabled = True
             ' Points are added with no X value, so a sample skipped here shortens this series and
             ' does not leave a gap. The three series can then hold different point counts.
-            If (IsNumeric(IndoorIN.Text) And IsNumeric(IndoorOUT.Text)) Then IndoorChart.Series.Item("Indoor Delta T").Points.AddY(FormatNumber(Val(IndoorOUT.Text) - Val(IndoorIN.Text), 1))
+            If (IsNumeric(IndoorIN.Text) And IsNumeric(IndoorOUT.Text)) Then IndoorChart.Series.Item("Indoor Delta T").Points.AddY(CDbl(FormatNumber(CDbl(IndoorOUT.Text) - CDbl(IndoorIN.Text), 1)))
         Else
             IndoorChart.Series.Item("Indoor Delta T").Enabled = False
         End If
