@@ -150,20 +150,20 @@ Public Class frmGraphWaterLinesOD
             OutdoorChart.Series("Outdoor IN").Enabled = True
             ' An "NC" reading adds no point. An unchecked box only hides the series and keeps its
             ' points.
-            If IsNumeric(OutdoorIN.Text) Then OutdoorChart.Series("Outdoor IN").Points.AddY(Val(OutdoorIN.Text))
+            If IsNumeric(OutdoorIN.Text) Then OutdoorChart.Series("Outdoor IN").Points.AddY(CDbl(OutdoorIN.Text))
         Else : OutdoorChart.Series("Outdoor IN").Enabled = False
         End If
 
         If OutdoorOUTchkbox.Checked = True Then
             OutdoorChart.Series("Outdoor OUT").Enabled = True
-            If IsNumeric(OutdoorOUT.Text) Then OutdoorChart.Series("Outdoor OUT").Points.AddY(Val(OutdoorOUT.Text))
+            If IsNumeric(OutdoorOUT.Text) Then OutdoorChart.Series("Outdoor OUT").Points.AddY(CDbl(OutdoorOUT.Text))
         Else : OutdoorChart.Series("Outdoor OUT").Enabled = False
         End If
 
         If OutdoorDeltaTchkbox.Checked = True Then
             OutdoorChart.Series("Outdoor Delta T").Enabled = True
             ' A difference point is added only when both readings are numeric.
-            If IsNumeric(OutdoorIN.Text) And IsNumeric(OutdoorOUT.Text) Then OutdoorChart.Series("Outdoor Delta T").Points.AddY(FormatNumber(Val(OutdoorOUT.Text) - Val(OutdoorIN.Text), 1))
+            If IsNumeric(OutdoorIN.Text) And IsNumeric(OutdoorOUT.Text) Then OutdoorChart.Series("Outdoor Delta T").Points.AddY(CDbl(FormatNumber(CDbl(OutdoorOUT.Text) - CDbl(OutdoorIN.Text), 1)))
         Else : OutdoorChart.Series("Outdoor Delta T").Enabled = False
         End If
 
