@@ -45,16 +45,15 @@ Public Class frmIndoorFan
         ' The typed speed is clamped to 0..100 before sending, the range of FanProgressBar.
         If Val(IndoorFanSpeed.Text) > 100 Then
             IndoorFanSpeed.Text = 100
-        ElseIf Val(IndoorFanSpeed.Text < 0) Then
+        ElseIf Val(IndoorFanSpeed.Text) <= 0 Then
             IndoorFanSpeed.Text = 0
+        End If
+        If ((Val(IndoorFanSpeed.Text) <= 100) Or (Val(IndoorFanSpeed.Text) >= 0)) Then
+            Call SendFloat("OP", "ID_FAN_SPEED", IndoorFanSpeed.Text)
+            ' The sent speed is mirrored to frmSeries_Residential with one decimal.
+            frmSeries_Residential.IndoorFanSpeed.Text = FormatNumber(IndoorFanSpeed.Text, 1)
         Else
-            If ((Val(IndoorFanSpeed.Text) <= 100) Or (Val(IndoorFanSpeed.Text >= 0))) Then
-                Call SendFloat("OP", "ID_FAN_SPEED", IndoorFanSpeed.Text)
-                ' The sent speed is mirrored to frmSeries_Residential with one decimal.
-                frmSeries_Residential.IndoorFanSpeed.Text = FormatNumber(IndoorFanSpeed.Text, 1)
-            Else
-                Exit Sub
-            End If
+            Exit Sub
         End If
     End Sub
     Private Sub FHS_G_MouseUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles FHS_G.MouseUp
@@ -118,8 +117,8 @@ Public Class frmIndoorFan
         End If
         'Indoor Fan LED
         If obj(0).BoolValue = True Then
-            If obj(83).SingleValue = 0 Then FHS_GLed.Image = GrnOff16.Image Else FHS_GLed.Image = GrnOn16.Image
             FHS_GLed.Image = GrnOn16.Image
+            If obj(83).SingleValue = 0 Then FHS_GLed.Image = GrnOff16.Image Else FHS_GLed.Image = GrnOn16.Image
             FHS_Y1_HEATLed.Image = GrnOff16.Image
             FHS_Y2_HEATLed.Image = GrnOff16.Image
             FHS_W2Led.Image = AmberOff16.Image
@@ -211,7 +210,7 @@ Public Class frmIndoorFan
             FHS_W2Led.Image = AmberOff16.Image
         End If
         'RPM
-        FanProgressBar.Value = Val(IndoorFanSpeed.Text)
+        FanProgressBar.Value = Math.Min(Math.Max(Val(IndoorFanSpeed.Text), FanProgressBar.Minimum), FanProgressBar.Maximum)
         ' ProgressBar.Value throws outside Minimum..Maximum. The speed must stay within 0..100 and
         ' the tach within 0..1050, the designer maximum.
         IndoorRPMProgressBar.Value = IndoorFanTac.Text

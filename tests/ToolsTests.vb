@@ -44,7 +44,7 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
-    Public Sub Fan_speed_outside_0_to_100_is_clamped_in_the_box_and_not_sent()
+    Public Sub Fan_speed_outside_0_to_100_is_clamped_then_sent()
         Using f As New frmIndoorFan()
             f.A_FAN.Checked = False
             f.IndoorFanSpeed.Text = "150"
@@ -53,7 +53,7 @@ Public Class ToolsTests
             f.IndoorFanSpeed.Text = "-5"
             Raise(f.IndoorFanSpeed, "OnValidating", New CancelEventArgs())
             Assert.Equal("0", f.IndoorFanSpeed.Text)
-            Assert.Empty(Queued())
+            Assert.Equal({"OP 83 100", "OP 83 0"}, Queued())
         End Using
     End Sub
 
