@@ -178,7 +178,6 @@ Partial Public Class frmJALNODEXMain
 
             Case T_STATE.TIMER_RX
                 If rxstate = RX_ENGINE.RX_COMPLETE Then
-                    rxstate = RX_ENGINE.RX_IDLE
                     ' Every branch below must re-enable Timer1 and set a next state; a new case
                     ' that leaves either out stops all polling.
                     Timer1.Enabled = False
@@ -288,7 +287,7 @@ Partial Public Class frmJALNODEXMain
                                 BoardDateAndTime.Text = "    GEN2 Date and Time: "
                                 ' Starts at 2 to skip the length bytes; CR and LF are dropped so
                                 ' the text stays on one line.
-                                For index = 2 To sizeofpacket
+                                For index = 2 To sizeofpacket - 1
                                     If (inpacket(index) <> 13) And (inpacket(index) <> 10) Then BoardDateAndTime.Text = BoardDateAndTime.Text + Chr(inpacket(index))
                                 Next
                             End If
@@ -391,6 +390,9 @@ Partial Public Class frmJALNODEXMain
                             Timerstate = T_STATE.TIMER_WAIT_POLLTIME
                             Timer1.Enabled = True
                     End Select
+                    inpacketlen = 0
+                    sizeofpacket = 0
+                    rxstate = RX_ENGINE.RX_IDLE
                 End If
 
             Case T_STATE.TIMER_WAIT_POLLTIME
