@@ -211,6 +211,7 @@ Partial Public Class frmJALNODEXMain
         frmSeries_Residential.A_RV1.Enabled = False
         frmSeries_Residential.A_RV2.Enabled = False
         frmSeries_Residential.A_SOL1.Enabled = False
+        frmSeries_Residential.T_SOL1.Enabled = False
         frmSeries_Residential.A_PWM_1.Enabled = False
         frmSeries_Residential.A_FAN.Enabled = False
         frmSeries_Residential.A_LPS1.Enabled = False
