@@ -38,34 +38,41 @@ Partial Public Class frmJALNODEXMain
         Dim HPCom As UShort
         Dim DisplayCom As String
         Dim oReturn As ManagementObjectCollection
-        Dim oManagementObjectSearcher As New ManagementObjectSearcher("Select * from Win32_PnPEntity")
+        Using oManagementObjectSearcher As New ManagementObjectSearcher("Select * from Win32_PnPEntity")
 
-        Dim Item As ManagementObject
-        ' Get the properties of the associated devices with VID and PID information
-        oReturn = oManagementObjectSearcher.Get()
-        ' Find the Heat Pump Device and its corresponding Com Port
-        For Each Item In oReturn
-            ' Matches on the USB vendor and product part of the device ID. Any device carrying
-            ' that string is taken, and the first one with a COM name wins.
-            If CStr(Item.Properties("DeviceID").Value).Contains("VID_04D8&PID_000A") Then
-                ' The Name line is added before the DeviceID line, so a "COM" in the friendly name
-                ' is found first.
-                InfoString = InfoString & CStr(Item.Properties("Name").Value) & vbCrLf
-                InfoString = InfoString & CStr(Item.Properties("DeviceID").Value) & vbCrLf
-                ' InStr gives the 1-based position of the first "COM", or 0 when it is absent, so
-                ' HPCom doubles as the found flag.
-                HPCom = CUShort(InStr(InfoString, "COM"))
-                If HPCom Then
-                    ' Only the two characters after "COM" are read, so ports 1 to 99 come back
-                    ' whole. For example, "(COM7)" gives "7)", which Val turns into 7, and "COM12"
-                    ' gives "12".
-                    DisplayCom = Mid(InfoString, HPCom + 3, 2)
-                    ' The search stops at the first matching device that names a port. If a
-                    ' non-digit follows "COM", Val yields 0, the same as not found.
-                    Return CUShort(Val(DisplayCom))
-                End If
-            End If
-        Next
+            Dim Item As ManagementObject
+            ' Get the properties of the associated devices with VID and PID information
+            oReturn = oManagementObjectSearcher.Get()
+            Using oReturn
+                ' Find the Heat Pump Device and its corresponding Com Port
+                For Each Item In oReturn
+                    Try
+                        ' Matches on the USB vendor and product part of the device ID. Any device carrying
+                        ' that string is taken, and the first one with a COM name wins.
+                        If CStr(Item.Properties("DeviceID").Value).Contains("VID_04D8&PID_000A") Then
+                            ' The Name line is added before the DeviceID line, so a "COM" in the friendly name
+                            ' is found first.
+                            InfoString = InfoString & CStr(Item.Properties("Name").Value) & vbCrLf
+                            InfoString = InfoString & CStr(Item.Properties("DeviceID").Value) & vbCrLf
+                            ' InStr gives the 1-based position of the first "COM", or 0 when it is absent, so
+                            ' HPCom doubles as the found flag.
+                            HPCom = CUShort(InStr(InfoString, "COM"))
+                            If HPCom Then
+                                ' Only the two characters after "COM" are read, so ports 1 to 99 come back
+                                ' whole. For example, "(COM7)" gives "7)", which Val turns into 7, and "COM12"
+                                ' gives "12".
+                                DisplayCom = Mid(InfoString, HPCom + 3, 2)
+                                ' The search stops at the first matching device that names a port. If a
+                                ' non-digit follows "COM", Val yields 0, the same as not found.
+                                Return CUShort(Val(DisplayCom))
+                            End If
+                        End If
+                    Finally
+                        Item.Dispose()
+                    End Try
+                Next
+            End Using
+        End Using
         ' 0 means no matching device carried a COM port name.
         Return 0
     End Function

@@ -7,6 +7,7 @@ Imports System.IO
 Namespace Global.System.Management
 
     Public Class ManagementObjectSearcher
+        Implements IDisposable
 
         ' The program makes one query, "Select * from Win32_PnPEntity"; every answer is a serial device.
         Public Sub New(queryString As String)
@@ -23,10 +24,13 @@ Namespace Global.System.Management
             Return New ManagementObjectCollection(found)
         End Function
 
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+
     End Class
 
     Public Class ManagementObjectCollection
-        Implements IEnumerable
+        Implements IEnumerable, IDisposable
 
         Private ReadOnly items As List(Of ManagementObject)
 
@@ -38,15 +42,22 @@ Namespace Global.System.Management
             Return items.GetEnumerator()
         End Function
 
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+
     End Class
 
     Public Class ManagementObject
+        Implements IDisposable
 
         Public ReadOnly Property Properties As New Dictionary(Of String, PropertyData)
 
         Friend Sub New(deviceID As String, name As String)
             Properties.Add("DeviceID", New PropertyData(deviceID))
             Properties.Add("Name", New PropertyData(name))
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
 
     End Class
