@@ -693,6 +693,7 @@ Partial Public Class frmJALNODEXMain
             End If
         Else
             frmAlarms.TS1FaultLED.Image = GrnOn16.Image
+            FaultRecordedTS1 = False
         End If
 
 
@@ -709,6 +710,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.TS2FaultLED.Image = GrnOn16.Image
+                FaultRecordedTS2 = False
             End If
         Else
             frmAlarms.TS2FaultLabel.Enabled = False
@@ -726,6 +728,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.HTSFaultLED.Image = GrnOn16.Image
+                FaultRecordedHTS = False
             End If
         Else
             frmAlarms.HTSFaultLabel.Enabled = False
@@ -741,6 +744,7 @@ Partial Public Class frmJALNODEXMain
             End If
         Else
             frmAlarms.CTSFaultLED.Image = GrnOn16.Image
+            FaultRecordedCTS = False
         End If
 
 
@@ -754,6 +758,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.I_INFaultLED.Image = GrnOn16.Image
+                FaultRecordedI_IN = False
             End If
         Else
             frmAlarms.I_INFaultLabel.Enabled = False
@@ -771,6 +776,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.I_OUTFaultLED.Image = GrnOn16.Image
+                FaultRecordedI_OUT = False
             End If
         Else
             frmAlarms.I_OUTFaultLabel.Enabled = False
@@ -788,6 +794,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.O_INFaultLED.Image = GrnOn16.Image
+                FaultRecordedO_IN = False
             End If
         Else
             frmAlarms.O_INFaultLabel.Enabled = False
@@ -805,6 +812,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.O_OUTFaultLED.Image = GrnOn16.Image
+                FaultRecordedO_OUT = False
             End If
         Else
             frmAlarms.O_OUTFaultLabel.Enabled = False
@@ -822,6 +830,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.ColdTankFaultLED.Image = GrnOn16.Image
+                FaultRecordedCOLD_TANK = False
             End If
         Else
             frmAlarms.ColdTankFaultLabel.Enabled = False
@@ -839,6 +848,7 @@ Partial Public Class frmJALNODEXMain
                 End If
             Else
                 frmAlarms.HotTankFaultLED.Image = GrnOn16.Image
+                FaultRecordedHOT_TANK = False
             End If
         Else
             frmAlarms.HotTankFaultLabel.Enabled = False
