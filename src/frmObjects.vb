@@ -10,8 +10,8 @@ Public Class frmObjects
         ' not raise SelectionChangeCommitted.
         RefreshRate.SelectedIndex = 0
         ObjectsTable.Rows.Clear()
-        ' Rows are created only while first_load is True; later calls to LoadObjects overwrite the
-        ' cells of the rows that already exist.
+        ' Rows are created while first_load is True or when the count exceeds the existing rows;
+        ' later calls to LoadObjects overwrite the cells of the rows that already exist.
         first_load = True
         LoadObjects()
         first_load = False
@@ -38,7 +38,7 @@ Public Class frmObjects
         ' the order of Module2.obj.
         Dim al As Array = [Enum].GetValues(GetType(Gen2_Objects.OBJECT_INDEX_E))
         For actrow = 0 To lastindex
-            If first_load Then
+            If first_load OrElse actrow >= ObjectsTable.Rows.Count OrElse actrow = ObjectsTable.NewRowIndex Then
                 ObjectsTable.Rows.Add()
             End If
 
