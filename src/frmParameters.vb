@@ -356,7 +356,11 @@ Public Class frmParameters
         Dim dgvvalue As DataGridViewCell
         dgvvalue = ParameterList.Item(col, row)
         ' The cell value is converted to UInt16 on assignment. Non-numeric text or a number
-        ' outside 0 to 65535 throws here, and nothing is sent to the unit.
+        ' outside 0 to 65535 throws here, and nothing is sent to the unit. An empty cell sends
+        ' nothing either.
+        If dgvvalue.Value Is Nothing OrElse dgvvalue.Value.ToString() = "" Then
+            Exit Sub
+        End If
         value = dgvvalue.Value
         dgva = Nothing
 
