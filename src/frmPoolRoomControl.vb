@@ -167,25 +167,25 @@ Public Class frmPoolRoomControl
     Private Sub RoomTemp_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles RoomTemp.Validating
         Dim Send_Temp As Single
 
-        SendBoolean("OS", "ROOM_TEMP", True)
         If A_RoomTemp.Checked = True Then Exit Sub
+        SendBoolean("OS", "ROOM_TEMP", True)
         ' "NC" is what UpdateForm shows for readings above 300. Nothing is sent for it.
         If RoomTemp.Text = "NC" Then Exit Sub
-        If Val(RoomTemp.Text) > 90 Then
+        ' The board takes °F. 30 °C is sent as 86.
+        If (Not (SPUnitsButton.Checked)) Or CheckBitParameter(6, 9) Then
+            ' Convert From C to F
+            Send_Temp = CSng(Val(RoomTemp.Text) * 9 / 5 + 32)
+        Else
+            Send_Temp = CSng(Val(RoomTemp.Text))
+        End If
+        If Send_Temp > 90 Then
             MsgBox("Value out of Range(90 max)")
             ' LastRoomTempValue is captured by UpdateForm when the point is in manual.
             RoomTemp.Text = CStr(LastRoomTempValue)
-        ElseIf Val(RoomTemp.Text) < 60 Then
+        ElseIf Send_Temp < 60 Then
             MsgBox("Value out of Range(60 min)")
             RoomTemp.Text = CStr(LastRoomTempValue)
-        ElseIf Val(RoomTemp.Text) <= 90 Or Val(RoomTemp.Text) >= 60 Then
-            ' The board takes °F. 30 °C is sent as 86.
-            If (Not (SPUnitsButton.Checked)) Or CheckBitParameter(6, 9) Then
-                ' Convert From C to F
-                Send_Temp = CSng(CDbl(RoomTemp.Text) * 9 / 5 + 32)
-            Else
-                Send_Temp = CSng(RoomTemp.Text)
-            End If
+        ElseIf Send_Temp <= 90 Or Send_Temp >= 60 Then
             SendFloat("OP", "ROOM_TEMP", CStr(Send_Temp))
         Else
             RoomTemp.Text = CStr(LastRoomTempValue)
@@ -197,8 +197,8 @@ Public Class frmPoolRoomControl
     Private Sub RoomRH_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles RoomRH.Validating
         Dim Send_RH As Single
 
-        SendBoolean("OS", "ROOM_RH", True)
         If A_RoomRH.Checked = True Then Exit Sub
+        SendBoolean("OS", "ROOM_RH", True)
         If RoomRH.Text = "NC" Then Exit Sub
         If Val(RoomRH.Text) > 80 Then
             MsgBox("Value out of Range(80 max)")
@@ -307,7 +307,7 @@ Public Class frmPoolRoomControl
         ' Change Aux setpoint if greater than Room setpoint. Set Aux = Room Setpoint
         If RoomAuxSP > RoomSP Then
             RoomAuxSP = RoomSP
-            RoomTempAux_Setpoint.Text = CStr(RoomSP / 100)
+            RoomTempAux_Setpoint.Text = RoomTemp_Setpoint.Text
         End If
 
         ' Only the group whose MouseUp started this change is still enabled and flagged.
@@ -369,9 +369,7 @@ Public Class frmPoolRoomControl
     Private Sub DelayObjectUpdateTimer_Tick(sender As Object, e As System.EventArgs) Handles DelayObjectUpdateTimer.Tick
         DelayObjectUpdateTimer.Enabled = False
         DelayObjectUpdateFlag = False
-        ' A pending read delay is cancelled too. Its tick then never restores the form, which is
-        ' left to UpdateForm's once-per-change block.
-        DelaySendReadParametersTimer.Enabled() = False
+        ' A pending read delay is left to run, and its tick restores the form.
     End Sub
     Public Sub UpdateForm()
         ' Update label and Button colors according to data values.
@@ -430,7 +428,7 @@ Public Class frmPoolRoomControl
                 A_RoomTemp.Text = "Man"
                 RoomTemp.ReadOnly = False
                 ' Kept as the fallback text for out-of-range manual entries.
-                LastRoomTempValue = CDbl(RoomTemp.Text)
+                If IsNumeric(RoomTemp.Text) Then LastRoomTempValue = CDbl(RoomTemp.Text)
             Else
                 A_RoomTemp.Checked = True
                 A_RoomTemp.Image = BlueOn16.Image
@@ -444,7 +442,7 @@ Public Class frmPoolRoomControl
                 End If
             End If
             ' Readings above 300 are shown as NC. The Validating handlers then send nothing.
-            If CDbl(RoomTemp.Text) > 300 Then RoomTemp.Text = "NC" ' Fix for desync between display and control board 
+            If IsNumeric(RoomTemp.Text) AndAlso CDbl(RoomTemp.Text) > 300 Then RoomTemp.Text = "NC" ' Fix for desync between display and control board 
             If IsOutOfService(108) Then
                 A_RoomRH.Checked = False
                 A_RoomRH.Image = BlueOff16.Image

@@ -153,10 +153,13 @@ Public Class MonoUiTests
         Main.Show()
         Raise(Main.PoolRoomControlToolStripMenuItem, "OnClick")
         Dim f = Forms.frmPoolRoomControl
+        f.A_RoomTemp.Checked = False
+        f.A_RoomRH.Checked = False
+        f.RoomTemp.Text = "75"
         f.RoomTemp.Focus()
         Queued()
         f.Close()
-        Assert.Equal({"OS 107 1"}, Queued())
+        Assert.Equal({"OS 107 1", "OP 107 75"}, Queued())
     End Sub
 
     ' J25 under Mono: the refresh of a maximised Output Signals graph leaves the main menu's open list open.
