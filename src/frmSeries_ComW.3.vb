@@ -43,6 +43,7 @@ Partial Public Class frmSeries_ComW
     End Sub
 
     Private Sub T_RV1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_RV1.Click
+        If frmJALNODEXMain.ManualOverrideButton.Checked = False Then Exit Sub
         If A_RV1.Checked = True Then Exit Sub
         SendBoolean("OP", "RV_1", T_RV1.Checked)
     End Sub
@@ -57,6 +58,7 @@ Partial Public Class frmSeries_ComW
 
 
     Private Sub T_RV2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T_RV2.Click
+        If frmJALNODEXMain.ManualOverrideButton.Checked = False Then Exit Sub
         If A_RV2.Checked = True Then Exit Sub
         SendBoolean("OP", "RV_2", T_RV2.Checked)
     End Sub
