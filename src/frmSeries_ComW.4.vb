@@ -8,10 +8,10 @@ Partial Public Class frmSeries_ComW
     ''' </summary>
     Public Sub UpdateForm()
 
-        Dim temp1 As UShort
-        Dim temp2 As UShort
-        Dim suctiontemp1 As UShort
-        Dim suctiontemp2 As UShort
+        Dim temp1 As Integer
+        Dim temp2 As Integer
+        Dim suctiontemp1 As Integer
+        Dim suctiontemp2 As Integer
         Dim suctioncomptemp1 As Decimal
         Dim suctioncomptemp2 As Decimal
 
@@ -119,8 +119,8 @@ Partial Public Class frmSeries_ComW
 
 
         temp1 = obj(51).SingleValue
-        ' These UShort copies are rounded to whole numbers for the band tests below. A negative
-        ' reading or one above 65535 raises OverflowException at this conversion.
+        ' These Integer copies are rounded to whole numbers for the band tests below. A reading
+        ' outside the Integer range raises OverflowException at this conversion.
         temp2 = obj(53).SingleValue
         suctiontemp1 = obj(52).SingleValue
         suctiontemp2 = obj(54).SingleValue
@@ -337,6 +337,8 @@ Partial Public Class frmSeries_ComW
 
             Case 5                                                                      ' heating & cooling mode
 
+                OperatingModeLabel.Text = "Heating & Cooling"
+
                 ' also check for indoor loop too hot
                 If CheckBit(obj(77).IntValue, OFF_HIGH_I_OUT) Then
                     Stage1Group.Text = "S1-INDOOR LOOP TOO HOT"
@@ -346,7 +348,6 @@ Partial Public Class frmSeries_ComW
                     SystemModeGroup.ForeColor = Color.DarkRed
                 End If
 
-                OperatingModeLabel.Text = "Heating & Cooling"
                 OperatingModeLabel.ForeColor = Color.Purple
                 OperatingModeLED.Image = PurpleOn24.Image
 
@@ -1033,8 +1034,8 @@ Partial Public Class frmSeries_ComW
         'else manually enter by maunal temperature set point for vapor
         'Manual entry for S2 should only be used for SIMM Series Dual Stage units
 
-        If A_LINE_TEMP.Checked = True Then
-            ' Stage 2 vapour line follows A_LINE_TEMP, not A_LINE_TEMP2, and shows "NC" on a TS2
+        If A_LINE_TEMP2.Checked = True Then
+            ' Stage 2 vapour line follows A_LINE_TEMP2 and shows "NC" on a TS2
             ' fault.
             If CheckBitParameter(6, 9) = True Then
                 VaporLineTemp2.Text = FormatNumber((obj(38).SingleValue - 32) * 5 / 9, 1, , , )
