@@ -30,7 +30,7 @@ Partial Public Class frmSeries_ComW
                 ElseIf Val(LPS1.Text) <= 2000 Or Val(LPS1.Text) >= 0 Then
                     ' Divides by 6.89 (kPa per psi), then subtracts 14.7 (atmospheric psi). For
                     ' example, 700 gives 101.6 - 14.7 = 86.9, which UInt16 rounds to 87.
-                    Dim temp As UInt16 = (LPS1.Text / 6.89) - 14.7
+                    Dim temp As UInt16 = Math.Max(0.0, (Val(LPS1.Text) / 6.89) - 14.7)
                     SendFloat("OP", "LPS1", CStr(temp))
                 Else
                 End If
@@ -64,7 +64,7 @@ Partial Public Class frmSeries_ComW
                 ElseIf Val(HPS1.Text) <= 4200 Or Val(HPS1.Text) >= 0 Then
                     ' Same conversion as LPS1. For example, 2000 gives 290.3 - 14.7 = 275.6,
                     ' stored as 276.
-                    Dim temp As UInt16 = (HPS1.Text / 6.89) - 14.7
+                    Dim temp As UInt16 = Math.Max(0.0, (Val(HPS1.Text) / 6.89) - 14.7)
                     SendFloat("OP", "HPS1", CStr(temp))
                 Else
                 End If
@@ -94,7 +94,7 @@ Partial Public Class frmSeries_ComW
                 ElseIf Val(LPS2.Text) < 0 Then
                     MsgBox("Value out of Range(0 min)")
                 ElseIf Val(LPS2.Text) <= 2000 And Val(LPS2.Text) >= 0 Then
-                    Dim temp As UInt16 = (LPS2.Text / 6.89) - 14.7
+                    Dim temp As UInt16 = Math.Max(0.0, (Val(LPS2.Text) / 6.89) - 14.7)
                     SendFloat("OP", "LPS2", CStr(temp))
                 Else
                 End If
@@ -124,7 +124,7 @@ Partial Public Class frmSeries_ComW
                 ElseIf Val(HPS2.Text) < 0 Then
                     MsgBox("Value out of Range(0 min)")
                 ElseIf Val(HPS2.Text) <= 4200 And Val(HPS2.Text) >= 0 Then
-                    Dim temp As UInt16 = (HPS2.Text / 6.89) - 14.7
+                    Dim temp As UInt16 = Math.Max(0.0, (Val(HPS2.Text) / 6.89) - 14.7)
                     SendFloat("OP", "HPS2", CStr(temp))
                 Else
                 End If
@@ -157,7 +157,7 @@ Partial Public Class frmSeries_ComW
                 ' When the bit is set the entry is read as Celsius and sent as Fahrenheit, so 25
                 ' is sent as 77.
                 If CheckBitParameter(6, 9) Then
-                    Dim temp As Single = ((VaporLineTemp1.Text * 9 / 5) + 32)
+                    Dim temp As Single = ((Val(VaporLineTemp1.Text) * 9 / 5) + 32)
                     SendFloat("OP", "TS1", CStr(temp))
                 Else
                     SendFloat("OP", "TS1", VaporLineTemp1.Text)
@@ -179,7 +179,7 @@ Partial Public Class frmSeries_ComW
                 MsgBox("Value out of Range(-250 min)")
             ElseIf Val(VaporLineTemp2.Text) <= 250 And Val(VaporLineTemp2.Text) >= -250 Then
                 If CheckBitParameter(6, 9) Then
-                    Dim temp As Single = ((VaporLineTemp2.Text * 9 / 5) + 32)
+                    Dim temp As Single = ((Val(VaporLineTemp2.Text) * 9 / 5) + 32)
                     SendFloat("OP", "TS2", CStr(temp))
                 Else
                     SendFloat("OP", "TS2", VaporLineTemp2.Text)
@@ -243,6 +243,7 @@ Partial Public Class frmSeries_ComW
         ' Only Cancel aborts. Closing the box also returns Cancel.
         response = MsgBox(sMessage, style, sTitle)
         If response = MsgBoxResult.Cancel Then
+            Service1Button.Checked = False
             Exit Sub
         End If
         ' For these two models one confirmation puts both stages into service mode. Every other
@@ -276,6 +277,7 @@ Partial Public Class frmSeries_ComW
             SendBoolean("OP", "SYSTEM_Y2A", False)
             SendBoolean("OS", "SYSTEM_Y2A", True)
             ReadyForService1 = False
+            ReadyForService2 = False
         Else
             frmServicePopUp.ServiceMessage.Text = "Please wait, Stage1 entering service mode... "
             frmServicePopUp.Show()
@@ -306,6 +308,7 @@ Partial Public Class frmSeries_ComW
 
         response = MsgBox(sMessage, style, sTitle)
         If response = MsgBoxResult.Cancel Then
+            Service2Button.Checked = False
             Exit Sub
         End If
 
@@ -353,6 +356,7 @@ Partial Public Class frmSeries_ComW
     End Sub
     Private Sub DelayObjectUpdateTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles DelayObjectUpdateTimer.Tick
         DelayObjectUpdateFlag = False
+        DelayObjectUpdateTimer.Enabled = False
         ' Ending the object-update delay also cancels any delayed read still pending.
         DelaySendReadParametersTimer.Enabled = False
     End Sub
