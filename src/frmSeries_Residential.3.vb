@@ -13,7 +13,7 @@ Partial Public Class frmSeries_Residential
 
         If Not A_FAN.Checked Then
             If Val(IndoorFanSpeed.Text) > 100 Then IndoorFanSpeed.Text = 100
-            If Val(CDbl(IndoorFanSpeed.Text) < 0) <> 0 Then IndoorFanSpeed.Text = 0
+            If Val(IndoorFanSpeed.Text) <= 0 Then IndoorFanSpeed.Text = 0
 
             SendFloat("OP", "ID_FAN_SPEED", IndoorFanSpeed.Text)
 
@@ -94,7 +94,7 @@ Partial Public Class frmSeries_Residential
                     ' kPa to psig: divide by 6.89475729 kPa per psi, then subtract 14.7 psi
                     ' atmosphere. For example, 689.475729 kPa is 100 psi, minus 14.7 gives 85.3,
                     ' stored as 85.
-                    i = CType((LPS1.Text) / 6.89475729 - 14.7, UShort)
+                    i = CType(Math.Max(0.0, Val(LPS1.Text) / 6.89475729 - 14.7), UShort)
                     SendFloat("OP", "LPS1", i)
                     Exit Sub
                 End If
@@ -132,7 +132,7 @@ Partial Public Class frmSeries_Residential
                 ElseIf (Val(HPS1.Text) <= 4200) And (Val(HPS1.Text) >= 0) Then
                     ' Example: 4136.85 kPa / 6.89475729 = 600 psi, minus 14.7 gives 585.3, stored
                     ' as 585.
-                    i = CType(HPS1.Text / 6.89475729 - 14.7, UShort)
+                    i = CType(Math.Max(0.0, Val(HPS1.Text) / 6.89475729 - 14.7), UShort)
 
                     SendFloat("OP", "HPS1", CStr(i))
                     Exit Sub
