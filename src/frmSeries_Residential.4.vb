@@ -1502,12 +1502,11 @@ Partial Public Class frmSeries_Residential
         LPS1_Count.Text = obj(Module2.T_LPS1).Limit_cnt
         HPS1_Count.Text = obj(Module2.T_HPS1).Limit_cnt
 
-        ' CUShort rounds to the nearest whole value. It throws OverflowException for a negative
-        ' reading or one above 65535, which stops the rest of this method. These raw values, not
-        ' the displayed text, drive the color bands below, so the bands behave the same in kPa and
-        ' PSIG display.
-        Dim PressureLPS1 As UShort = CUShort(obj(Module2.T_LPS1).SingleValue)
-        Dim PressureHPS1 As UShort = CUShort(obj(Module2.T_HPS1).SingleValue)
+        ' CUShort rounds to the nearest whole value. Readings are first held within 0 to 65535,
+        ' so a negative reading counts as 0. These raw values, not the displayed text, drive the
+        ' color bands below, so the bands behave the same in kPa and PSIG display.
+        Dim PressureLPS1 As UShort = CUShort(Math.Min(Math.Max(obj(Module2.T_LPS1).SingleValue, 0), UShort.MaxValue))
+        Dim PressureHPS1 As UShort = CUShort(Math.Min(Math.Max(obj(Module2.T_HPS1).SingleValue, 0), UShort.MaxValue))
 
         Dim LPS1AlarmSetpoint As UShort
 
