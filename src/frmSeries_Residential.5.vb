@@ -36,6 +36,7 @@ Partial Public Class frmSeries_Residential
         ' Only Cancel aborts. With OkCancel, closing the dialog also returns Cancel, so only OK
         ' reaches the writes below.
         If Response = Response1 Then
+            Service1Button.Checked = False
             Exit Sub
         End If
 
@@ -131,6 +132,7 @@ Partial Public Class frmSeries_Residential
     End Sub
 
     Private Sub DelayObjectUpdateTimer_Tick(sender As System.Object, e As System.EventArgs) Handles DelayObjectUpdateTimer.Tick
+        DelayObjectUpdateTimer.Enabled = False
         DelayObjectUpdateFlag = False
         ' Besides clearing the flag, this cancels any delayed parameter read still pending.
         DelaySendReadParametersTimer.Enabled = False
