@@ -360,6 +360,7 @@ Partial Public Class frmSetpointControl
                 )
             ' Cancel leaves before parameter 7 is written and before any read-back is scheduled.
             If S1TopUpUserResponse = Microsoft.VisualBasic.MsgBoxResult.Cancel Then
+                S1TopUpButton.Checked = False
                 Exit Sub
             End If
             ParameterData = SetBitParameter(7, ParameterBit2.HA_S1_TOP_UP)
