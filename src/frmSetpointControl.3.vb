@@ -716,7 +716,7 @@ Partial Public Class frmSetpointControl
 
             ' Values above 300 in the displayed unit are shown as NC. This test also runs in
             ' manual mode, on the typed text.
-            If HotTank.Text > 300 Then
+            If IsNumeric(HotTank.Text) AndAlso HotTank.Text > 300 Then
                 HotTank.Text = ("NC")
             End If
 
@@ -1383,6 +1383,7 @@ Partial Public Class frmSetpointControl
             S1C_Setpoint.Minimum = ((CAL_VAL + 2 - 32) * 5 / 9)
 
             S1C_Delta.Maximum = ((14))
+            S1C_Delta.Minimum = ((3))
 
             S2C_Setpoint.Maximum = 27
             S2C_Setpoint.Minimum = ((CAL_VAL + 2 - 32) * 5 / 9)
