@@ -53,13 +53,21 @@ Public Class frmStageStats
         Compressor1RunHours.Text = eepromparameters(99)
         ' Average starts per hour, rounded to one decimal: 250 starts over 10 run hours shows
         ' 25.0.
-        Compressor1StartsHR.Text = FormatNumber(CDbl(Compressor1Starts.Text) / CDbl(Compressor1RunHours.Text), 1)
+        If CDbl(Compressor1RunHours.Text) = 0 Then
+            Compressor1StartsHR.Text = 0
+        Else
+            Compressor1StartsHR.Text = FormatNumber(CDbl(Compressor1Starts.Text) / CDbl(Compressor1RunHours.Text), 1)
+        End If
         ' Any ratio above 100 is shown as 0 rather than as the computed value.
         If Compressor1StartsHR.Text > 100 Then Compressor1StartsHR.Text = 0
 
         Compressor2Starts.Text = eepromparameters(102)
         Compressor2RunHours.Text = eepromparameters(101)
-        Compressor2StartsHR.Text = FormatNumber(CDbl(Compressor2Starts.Text) / CDbl(Compressor2RunHours.Text), 1)
+        If CDbl(Compressor2RunHours.Text) = 0 Then
+            Compressor2StartsHR.Text = 0
+        Else
+            Compressor2StartsHR.Text = FormatNumber(CDbl(Compressor2Starts.Text) / CDbl(Compressor2RunHours.Text), 1)
+        End If
         If Compressor2StartsHR.Text > 100 Then Compressor2StartsHR.Text = 0
 
         ' The counts refresh on every call, but visibility and size are only redone when
