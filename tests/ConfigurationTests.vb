@@ -141,6 +141,33 @@ Public Class ConfigurationTests
     End Sub
 
     <Fact>
+    Public Sub An_empty_delay_box_ends_the_writes_once_and_still_reads_back()
+        Dim f = OpenRead()
+        MouseUp(f.ShortCycleDelay)
+        f.ShortCycleDelay.Controls.OfType(Of TextBox)().First().Text = ""     ' the user empties the box
+        Raise(f.DelayChangeReadParametersTimer, "OnTick")
+        Assert.False(f.DelayChangeReadParametersTimer.Enabled)
+        Assert.True(f.DelaySendReadParametersTimer.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub One_tank_clears_the_tank_2_bits_of_parameter_9()
+        Dim f = OpenRead()
+        eepromparameters(9) = &H300US
+        Choose(f.NumberOfTanksDropBox, 0)
+        Assert.Contains("WP 9 0", Queued())
+    End Sub
+
+    <Fact>
+    Public Sub An_instance_number_over_983039_is_held_at_983039()
+        Dim f = OpenRead()
+        f.InstanceNo.Text = "999999"
+        Raise(f.InstanceNo, "OnValidating", New CancelEventArgs())
+        Assert.Equal("983039", f.InstanceNo.Text)
+        Assert.Equal({"WP 130 14", "WP 129 -1"}, Queued().Take(2))
+    End Sub
+
+    <Fact>
     Public Sub J57_Stage_1_enable_toggles_bit_8_and_sets_bit_10()
         Dim f = OpenRead()
         eepromparameters(7) = 0

@@ -76,7 +76,10 @@ Public Class InputsOutputsTests
             Raise(f.AI2_Mult, "OnValidating", New CancelEventArgs())
             f.AI2_Offset.Text = "-600"
             Raise(f.AI2_Offset, "OnValidating", New CancelEventArgs())
-            Assert.Equal({"WP 111 250", "RP", "WP 112 125", "RP", "WP 109 125", "RP", "WP 114 40000", "RP", "WP 115 -60000", "RP"}, Queued())
+            f.AI0_Offset.Text = "400"
+            Raise(f.AI0_Offset, "OnValidating", New CancelEventArgs())
+            Assert.Equal({"WP 111 250", "RP", "WP 112 125", "RP", "WP 109 125", "RP", "WP 114 40000", "RP", "WP 115 -60000", "RP",
+                          "WP 109 40000", "RP"}, Queued())
         End Using
     End Sub
 
@@ -130,14 +133,15 @@ Public Class InputsOutputsTests
     End Sub
 
     <Fact>
-    Public Sub Stored_offsets_over_100_are_shown_negative()
+    Public Sub Stored_offsets_are_read_as_signed_16_bit_words()
         Using f As New frmCalibration()
             eepromparameters(183) = 65533               ' -3
             eepromparameters(185) = 65521               ' -15 tenths
             eepromparameters(184) = 7
+            eepromparameters(189) = 105                 ' 10.5
             ParameterChanged += 1US
             f.UpdateForm()
-            Assert.Equal({"-3", "-1.5", "7"}, {f.LPS1Calibration.Text, f.VaporLineTemp1Calibration.Text, f.HPS1Calibration.Text})
+            Assert.Equal({"-3", "-1.5", "7", "10.5"}, {f.LPS1Calibration.Text, f.VaporLineTemp1Calibration.Text, f.HPS1Calibration.Text, f.HTSCalibration.Text})
         End Using
     End Sub
 

@@ -30,9 +30,13 @@ Public Class MiscWindowsTests
     End Sub
 
     <Fact>
-    Public Sub StageStats_shows_an_average_above_100_starts_per_hour_as_0()
+    Public Sub StageStats_shows_an_average_above_100_starts_per_hour_or_before_any_run_hour_as_0()
         eepromparameters(100) = 500
         eepromparameters(99) = 2
+        Forms.frmStageStats.UpdateForm()
+        Assert.Equal("0", Forms.frmStageStats.Compressor1StartsHR.Text)
+        eepromparameters(100) = 0
+        eepromparameters(99) = 0
         Forms.frmStageStats.UpdateForm()
         Assert.Equal("0", Forms.frmStageStats.Compressor1StartsHR.Text)
     End Sub

@@ -48,6 +48,17 @@ Public Class PanelTests
     End Sub
 
     <Fact>
+    Public Sub A_vacuum_reading_does_not_stop_the_refresh()
+        Panel(20)
+        Using f As New frmSeries_ComW()
+            RunningStages()
+            obj(51).SingleValue = -3
+            f.UpdateForm()
+            Assert.Equal("Hydronic Heating", f.OperatingModeLabel.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Model_18_shows_its_refrigerants_and_heats_stage_2_against_parameter_65()
         Panel(18)
         Using f As New frmSeries_ComW()

@@ -147,6 +147,11 @@ Public Class ToolsTests
             Assert.Equal(BeforeBox, Queued())
             Raise(f.SYNCParameters, "OnClick")
             Assert.Equal({"RP"}, Queued())
+            f.ParameterList.Item(1, 29).Value = Nothing     ' an edit left empty writes nothing
+            Answer("OK")
+            Raise(f.ParameterList, "OnCellEndEdit", New DataGridViewCellEventArgs(1, 29))
+            Assert.Empty(Queued())
+            Assert.Empty(Answered)
         End Using
     End Sub
 
@@ -282,6 +287,16 @@ Public Class ToolsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Objects_counted_after_the_window_opened_get_their_rows()
+        Using f As New frmObjects()
+            Load(f)                                         ' no objects read yet
+            Main.ObjectsRead.Text = "110"
+            Raise(f.LoadButton, "OnClick")
+            Assert.Equal("END_OF_OBJECTS", f.ObjectsTable.Item(1, 109).Value.ToString())
+        End Using
+    End Sub
+
     '---------------------------------------------------------------- frmPoolRoomControl
 
     ' 82.00 °F room setpoint and 2 °F delta, 55.00 % RH and 10 % delta (the thermostat's defaults).
@@ -342,6 +357,9 @@ Public Class ToolsTests
         Using f As New frmPoolRoomControl()
             Load(f)
             Queued()
+            Raise(f.RoomTemp, "OnValidating", New CancelEventArgs())    ' left in Auto: the points stay in service
+            Raise(f.RoomRH, "OnValidating", New CancelEventArgs())
+            Assert.Empty(Queued())
             Raise(f.A_RoomTemp, "OnClick")
             f.RoomTemp.Text = "75"
             Raise(f.RoomTemp, "OnValidating", New CancelEventArgs())
@@ -366,6 +384,37 @@ Public Class ToolsTests
             Assert.Equal("OS 107 1", BeforeBox.First())
             Assert.Equal(BeforeBox, Queued())
             Assert.Equal("0", f.RoomTemp.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_manual_room_temperature_in_C_is_checked_and_sent_in_F()
+        RoomDefaults()
+        Using f As New frmPoolRoomControl()
+            Load(f)
+            f.SPUnitsButton.Checked = False
+            f.A_RoomTemp.Checked = False
+            Queued()
+            f.RoomTemp.Text = "25"
+            Answer("OK")
+            Raise(f.RoomTemp, "OnValidating", New CancelEventArgs())
+            Assert.Empty(Answered)
+            Assert.Equal({"OS 107 1", "OP 107 77"}, Queued())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_read_back_pending_when_the_reading_hold_ends_still_restores_the_window()
+        RoomDefaults()
+        Using f As New frmPoolRoomControl()
+            Load(f)
+            Raise(f.RoomTemp, "OnKeyPress", New KeyPressEventArgs("7"c))
+            MouseUp(f.RoomTemp_Setpoint)
+            Raise(f.DelayChangeReadParametersTimer, "OnTick")
+            Raise(f.DelayObjectUpdateTimer, "OnTick")
+            Assert.True(f.DelaySendReadParametersTimer.Enabled)
+            Raise(f.DelaySendReadParametersTimer, "OnTick")
+            Assert.True(f.Enabled)
         End Using
     End Sub
 
