@@ -209,10 +209,7 @@ Public Class frmAnalogInputs
         Else
             ' As for AI1 to AI5, the offset is sent in hundredths with the fraction kept: 1.25 is
             ' sent as 125.
-            Dim temp101 As Double = Val(AI0_Offset.Text)
-
-            temp101 = temp101 * 100
-            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_OFFSET, temp101)
+            ChangeParameterValue(PARAMETERS_INDEX_E.ADD_AI_0_OFFSET, Val(AI0_Offset.Text) * 100)
             SendReadParameters()
         End If
     End Sub
