@@ -37,7 +37,7 @@ Public Class MainWindowTests
         End Try
     End Sub
 
-    ' Issue 7: a parameter written from a window is what the board returns on the next read.
+    ' A parameter written from a window is what the board returns on the next read.
     <Fact>
     Public Sub J5_J6_units_switched_on_the_main_window_are_what_SYNC_reads_back_from_the_board()
         Dim socat = StartBoard("COM61")

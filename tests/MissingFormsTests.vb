@@ -1,4 +1,4 @@
-' The windows the main form opens that the first commit lacked (issue 6): graphs, datalog, stage 2 delay, EEV test.
+' Windows the main form opens: graphs, datalog, stage 2 delay, EEV test.
 Public Class MissingFormsTests
     Inherits CleanTest
 

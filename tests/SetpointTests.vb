@@ -112,7 +112,7 @@ Public Class SetpointTests
         Assert.True(f.Enabled)
     End Sub
 
-    ' Issue 5: the metric write-back rule. Setpoints go back as °F (×9/5+32), deltas and the reset factor
+    ' The metric write-back rule: setpoints go back as °F (×9/5+32), deltas and the reset factor
     ' as °F differences (×9/5), the stage 3 delay in minutes; the untouched ones keep the board's value.
     <Fact>
     Public Sub Metric_setpoints_are_written_back_in_degrees_F()
