@@ -181,6 +181,14 @@ Module Module2
         Return CheckBit(obj(OBJECT_INDEX_E.PERM_ALARMS2).IntValue, ev - PERMANENT_ALARM_E.EV16_S2_Master)
     End Function
 
+    ' A number as a window shows it (FormatNumber, in the PC's regional settings); text that is
+    ' no such number is read as Val reads it, so "NC" gives 0.
+    Public Function ParseShown(ByVal s As String) As Double
+        Dim d As Double
+        If Double.TryParse(s, d) Then Return d
+        Return Val(s)
+    End Function
+
     '*********************************************
     ' Object indices by the names of the unit panels
     '*********************************************

@@ -42,15 +42,6 @@ Public Class frmGraphPoolRoomTemperatureHumidity
         Chart1.Series("Pool Room Humidity").Points.AddY(ParseShown(PoolRoomHumidity.Text))
     End Sub
 
-    ''' <summary>
-    ''' reads a displayed number using the current regional settings
-    ''' </summary>
-    Private Function ParseShown(ByVal s As String) As Double
-        Dim d As Double
-        If Double.TryParse(s, d) Then Return d
-        Return Val(s)
-    End Function
-
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         While (Chart1.Series("Pool Room Temperature").Points.Count <> 0)
             Chart1.Series("Pool Room Temperature").Points.RemoveAt(0)

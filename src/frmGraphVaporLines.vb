@@ -48,7 +48,7 @@ Public Class frmGraphVaporLines
             Me.Chart1.Series("Vapor Line 1").Enabled = True
             ' The point is taken from the displayed text, so it is in the shown units and rounded
             ' to one decimal.
-            Me.Chart1.Series("Vapor Line 1").Points.AddY(ParseReading(EEV1VaporLine.Text))
+            Me.Chart1.Series("Vapor Line 1").Points.AddY(ParseShown(EEV1VaporLine.Text))
 
         Else
             Me.Chart1.Series("Vapor Line 1").Enabled = False
@@ -57,7 +57,7 @@ Public Class frmGraphVaporLines
 
         If EEV2VaporLineChkBox.Checked = True Then
             Me.Chart1.Series("Vapor Line 2").Enabled = True
-            Me.Chart1.Series("Vapor Line 2").Points.AddY(ParseReading(EEV2VaporLine.Text))
+            Me.Chart1.Series("Vapor Line 2").Points.AddY(ParseShown(EEV2VaporLine.Text))
         Else
             Me.Chart1.Series("Vapor Line 2").Enabled = False
         End If
@@ -155,10 +155,4 @@ Public Class frmGraphVaporLines
         EEV2VaporLine.Visible = True
         UnitsLabel4.Visible = True
     End Sub
-
-    Private Function ParseReading(ByVal text As String) As Double
-        Dim value As Double
-        If Double.TryParse(text, Globalization.NumberStyles.Number, Globalization.CultureInfo.CurrentCulture, value) Then Return value
-        Return 0
-    End Function
 End Class
