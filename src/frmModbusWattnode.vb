@@ -206,9 +206,9 @@ Public Class frmModbusWattnode
 
     Public Sub UpdateForm()
         Dim RegisterLoop As Int16
-        Dim DisplayValue As Int16
-        Dim A As Int16
-        Dim B As Int16
+        Dim DisplayValue As Int32
+        Dim A As Int64
+        Dim B As Int64
 
 
         DatalogPower.Text = obj(95).IntValue
@@ -217,9 +217,10 @@ Public Class frmModbusWattnode
         If UpdateValuesTimer.Enabled = False Then
             If AutoRefresh.SelectedIndex = 1 And AutoPollTimer.Enabled = False Then
 
-                ' Asks for 13 registers starting one below 1209. Index 0 is then register 1209
-                ' (input power), index 9 is 1218 (voltage) and index 12 is 1221 (frequency).
-                Dim command = "WM 3 7 1208 13"
+                ' Asks for 21 registers starting one below 1201. Indexes 0 and 1 are then the
+                ' 1201 energy pair, index 8 is 1209 (input power), index 17 is 1218 (voltage) and
+                ' index 20 is 1221 (frequency).
+                Dim command = "WM 3 7 1200 21"
                 PushComd("WM", command)
                 PushComd("RM", "RM")
 
@@ -242,9 +243,9 @@ Public Class frmModbusWattnode
         End If
 
         If AutoRefresh.SelectedIndex = 1 Then
-            InputPower.Text = ModbusData(0)
-            Voltage.Text = ModbusData(9) / 10
-            Frequency.Text = ModbusData(12) / 10
+            InputPower.Text = ModbusData(8)
+            Voltage.Text = ModbusData(17) / 10
+            Frequency.Text = ModbusData(20) / 10
 
             A = ModbusData(0)
             B = ModbusData(1)

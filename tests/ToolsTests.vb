@@ -244,6 +244,9 @@ Public Class ToolsTests
             ModbusData(0) = 100 : ModbusData(1) = 1
             f.UpdateForm()
             Assert.Equal("6563.6", f.TotalEnergy.Text)
+            ModbusData(0) = 40000 : ModbusQty = 2 : ModbusRegistersReady = True   ' a low word above 32767
+            f.UpdateForm()
+            Assert.Equal({"40000", "10553.6"}, {CStr(f.RawDataList.Items(0)), f.TotalEnergy.Text})
         End Using
     End Sub
 
@@ -254,12 +257,13 @@ Public Class ToolsTests
             Queued()
             Choose(f.AutoRefresh, 1)
             f.UpdateForm()
-            Assert.Equal({"WM 3 7 1208 13", "RM"}, Queued())
-            ModbusData(0) = 2500 : ModbusData(1) = 0 : ModbusData(9) = 2400 : ModbusData(12) = 600
+            Assert.Equal({"WM 3 7 1200 21", "RM"}, Queued())
+            ModbusData(0) = 100 : ModbusData(1) = 1 : ModbusData(8) = 2500 : ModbusData(17) = 2400 : ModbusData(20) = 600
             obj(58).SingleValue = 10 : obj(42).SingleValue = 50 : obj(41).SingleValue = 40
             f.UpdateForm()                                  ' the 1 s timer still runs: no second poll
             Assert.Empty(Queued())
             Assert.Equal({"2500", "240", "60", "50,000", "14,650", "5.86"}, {f.InputPower.Text, f.Voltage.Text, f.Frequency.Text, f.CurentDraw1.Text, f.CurentDraw2.Text, f.CurentDraw3.Text})
+            Assert.Equal("6563.6", f.TotalEnergy.Text)              ' the 1201 energy pair
         End Using
     End Sub
 
