@@ -101,8 +101,8 @@ Public Class frmModbusGeneric
 
     Private Sub Address_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Address.Validating
 
-        ' Val reads the leading number and gives 0 for empty text. CShort throws above 32767.
-        ChangeParameterValue(195, CShort(Int(Val(Address.Text))))
+        ' Val reads the leading number and gives 0 for empty text.
+        ChangeParameterValue(195, CInt(Int(Val(Address.Text))))
 
         SendReadParameters()
 

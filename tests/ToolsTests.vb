@@ -169,6 +169,9 @@ Public Class ToolsTests
             f.Address.Text = "12"
             Raise(f.Address, "OnValidating", New CancelEventArgs())
             Assert.Equal({"WP 7 64", "RP", "WP 196 11520", "RP", "WP 197 2", "RP", "WP 195 12", "RP"}, Queued())
+            f.Address.Text = "40000"
+            Raise(f.Address, "OnValidating", New CancelEventArgs())
+            Assert.Equal({"WP 195 40000", "RP"}, Queued())
         End Using
     End Sub
 
