@@ -46,8 +46,8 @@ Public Class frmSelfTest
         Me.Location = New Point(0, 0)
         Me.Size = New Size(674, 916)
         ObjectsTable.Rows.Clear()
-        ' first_load lets UpdateForm add the 36 grid rows only on this call; later calls reuse
-        ' them.
+        ' first_load lets UpdateForm add the 36 grid rows on this call; later calls reuse them,
+        ' or add them if ObjectsRead was still below 110 here.
         first_load = True
         UpdateForm()
         first_load = False
@@ -72,10 +72,10 @@ Public Class frmSelfTest
 
         'Row labels
         actrow = 0
-        ' Grid rows are created only during the Load call. If ObjectsRead is below 110 at that
-        ' moment, the exit above runs first and no rows are added.
+        ' Grid rows are created during the Load call, or on the first call that gets past the exit
+        ' above if ObjectsRead was below 110 at Load.
         Do
-            If first_load Then
+            If first_load OrElse actrow >= ObjectsTable.Rows.Count Then
                 ObjectsTable.Rows.Add()
                 ' The test number shown is the row index plus 4, so row 0 shows 4 and row 35 shows
                 ' 39.

@@ -498,6 +498,18 @@ Public Class ToolsTests
     End Sub
 
     <Fact>
+    Public Sub Self_test_opened_before_the_objects_are_read_gets_its_rows_later()
+        SelfTestResults()
+        Main.ObjectsRead.Text = "5"
+        Using f As New frmSelfTest()
+            Load(f)
+            Main.ObjectsRead.Text = "110"
+            f.UpdateForm()
+            Assert.Equal({"39", "FAIL"}, {CStr(f.ObjectsTable.Item(0, 35).Value), CStr(f.ObjectsTable.Item(5, 1).Value)})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J111_key_c_copies_the_selected_results()
         SelfTestResults()
         Using f As New frmSelfTest()
