@@ -1152,9 +1152,8 @@ Partial Public Class frmConfiguration
         ChangeParameterValue(109, 0)
         PushComd("WN", "WN " & Trim(Str(OBJECT_INDEX_E.AI0)) & " Stage1_Current")
         PushComd("WU", "WU " & Trim(Str(OBJECT_INDEX_E.AI0)) & " 3")
-        ' Matching is on the exact item text. The list holds "WP", not "WP (Pool)", so an item
-        ' named "WP (Pool)" falls to Case Else and gets the 8 and 4 values rather than the 2 and 1
-        ' values given to "W", "WP", "EMW" and "TF".
+        ' Matching is on the exact item text. "W", "WP (Pool)", "EMW" and "TF" get the 2 and 1
+        ' values; every model not named here falls to Case Else and gets the 8 and 4 values.
         Select Case ModelSeriesDropBox.SelectedItem
             Case "ATA", "ATF", "ATW"
                 ChangeParameterValue(169, 2)
@@ -1195,7 +1194,7 @@ Partial Public Class frmConfiguration
                 ChangeParameterValue(177, 2)
                 ChangeParameterValue(178, 0)
                 ChangeParameterValue(179, 4)
-            Case "W", "WP", "EMW", "TF"
+            Case "W", "WP (Pool)", "EMW", "TF"
                 ChangeParameterValue(169, 2)
                 ChangeParameterValue(170, 0)
                 ChangeParameterValue(171, 2)

@@ -88,6 +88,8 @@ Public Class ConfigurationTests
         Assert.Equal("WP 54 0", sent.Last())
         Assert.False(f.ConfigurationTabs.Enabled)
         Assert.True(f.DelaySendReadParametersTimer.Enabled)
+        Choose(f.ModelSeriesDropBox, "WP (Pool)")
+        Assert.Contains("WP 171 2 S", Queued())                 ' the pool model's staging values
     End Sub
 
     <Fact>
